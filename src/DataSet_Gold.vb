@@ -1,0 +1,2 @@
+Partial Public Class DataSet_Gold
+End Class

@@ -1,0 +1,4 @@
+Partial Class Form_purchase_new01
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Form_salesRetrun
+    Inherits System.Windows.Forms.Form
+
+End Class

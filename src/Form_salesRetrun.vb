@@ -1,0 +1,175 @@
+Imports System.Data.OleDb
+Partial Public Class Form_salesRetrun
+    Inherits System.Windows.Forms.Form
+
+    Sub calculate_total()
+        Me.Tx_subTotal.Text = (0)
+        Me.Tx_subTotal_digit.Text = (0)
+        Me.Tx_Total.Text = (0)
+        For i = 0 To Me.DataGridView1.Rows.Count - 1
+            DataGridView1.Rows(i).Cells(Me.Sortno_Column.Name).Value = i + 1
+            If Not IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.Qty_Column.Name).Value) And Not IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.Price_Column.Name).Value) Then
+                Dim res As Decimal = Nothing
+                ' Discount is an amount taken off the line, not a percentage. For example, qty 3,
+                ' price 50 and discount 20 give 130. A null discount counts as 0.
+                res = (Me.DataGridView1.Rows(i).Cells(Me.Qty_Column.Name).Value * Me.DataGridView1.Rows(i).Cells(Me.Price_Column.Name).Value) - IIf(IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.Discount_Column.Name).Value), 0, Me.DataGridView1.Rows(i).Cells(Me.Discount_Column.Name).Value)
+                Me.DataGridView1.Rows(i).Cells(Me.Total_Column.Name).Value = res
+            Else
+                Me.DataGridView1.Rows(i).Cells(Me.Total_Column.Name).Value = 0
+            End If
+            Me.Tx_subTotal.Text = Decimal.Parse(Me.Tx_subTotal.Text) + Decimal.Parse(Me.DataGridView1.Rows(i).Cells(Me.Total_Column.Name).Value)
+        Next
+        ' This keeps the unformatted subtotal for the tax calculation, because Tx_subTotal is
+        ' turned into a currency string at the end.
+        Me.Tx_subTotal_digit.Text = Me.Tx_subTotal.Text
+        ''''''''''' taxAmount
+        Me.tx_taxAmount.Text = (0)
+        If Me.tx_taxAmountPercent.Text = "" Then
+            Me.tx_taxAmountPercent.Text = 0
+        End If
+        ' An empty or zero percentage falls back to the sales VAT on Form_invoice_header.
+        If Me.tx_taxAmountPercent.Text = 0 Then
+            Me.tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT.Text)
+        End If
+        Me.tx_taxAmountPercent.Text = Decimal.Parse(Me.tx_taxAmountPercent.Text)
+        Me.tx_taxAmountPercent.Refresh()
+        ' Only a positive percentage produces tax. For example, 15% of 200 gives 30.
+        If Me.tx_taxAmountPercent.Text > 0 Then
+            Me.tx_taxAmount.Text = Me.tx_taxAmountPercent.Text * Me.Tx_subTotal_digit.Text / 100
+        Else : Me.tx_taxAmount.Text = (0)
+        End If
+        Me.Tx_Total.Text = (0)
+        ' When the subtotal is zero or negative, the total stays 0 and the paid, remaining and net
+        ' fields are left unchanged.
+        If Me.Tx_subTotal.Text > 0 Then
+            ' If extra, tax or discount cannot be parsed, the total stays 0. For example, 200 + 10
+            ' + 30 - 5 gives 235.
+            Try
+                Me.Tx_Total.Text = Decimal.Parse(Me.Tx_subTotal.Text) + Decimal.Parse(Me.Tx_extra.Text) + Decimal.Parse(Me.tx_taxAmount.Text) - Decimal.Parse(Me.tx_discount.Text)
+            Catch ex As Exception
+            End Try
+            ' For buyer ID 72001 the full total counts as paid, so the remaining amount comes out
+            ' as 0.
+            If Me.tx_buyerID.Text = 72001 Then Me.Tx_Total_paid.Text = Me.Tx_Total.Text
+            Me.Tx_Total_net_to_pay.Text = Me.Tx_Total.Text
+            ' A cash purchase is paid in full, so the remaining amount comes out as 0.
+            If Me.CheckBox_cashPurchase.Checked = True Then
+                Me.tx_cash_payment.Text = Me.Tx_Total_net_to_pay.Text
+                Me.Tx_Total_paid.Text = Me.Tx_Total_net_to_pay.Text
+            End If
+            Me.Tx_Total_remained.Text = Me.Tx_Total.Text - Me.Tx_Total_paid.Text
+
+            Me.Tx_Total_net_to_pay.Text = FormatCurrency(Me.Tx_Total_net_to_pay.Text)
+            Me.Tx_Total.Text = FormatCurrency(Me.Tx_Total.Text)
+            Me.Tx_subTotal.Text = FormatCurrency(Me.Tx_subTotal.Text)
+
+        End If
+
+    End Sub
+    ''' <summary>
+    ''' Unlike calculate_total, this keeps a non-zero tax amount already entered. It uses the VAT
+    ''' fallback only when the percentage is empty, and it does not handle cash purchases.
+    ''' </summary>
+    Sub calculate_total01()
+        Me.Tx_subTotal.Text = (0)
+        Me.Tx_subTotal_digit.Text = (0)
+        Me.Tx_Total.Text = (0)
+        For i = 0 To Me.DataGridView1.Rows.Count - 1
+            DataGridView1.Rows(i).Cells(Me.Sortno_Column.Name).Value = i + 1
+            If Not IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.Qty_Column.Name).Value) And Not IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.Price_Column.Name).Value) Then
+                Dim res As Decimal = Nothing
+                res = (Me.DataGridView1.Rows(i).Cells(Me.Qty_Column.Name).Value * Me.DataGridView1.Rows(i).Cells(Me.Price_Column.Name).Value) - IIf(IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.Discount_Column.Name).Value), 0, Me.DataGridView1.Rows(i).Cells(Me.Discount_Column.Name).Value)
+                Me.DataGridView1.Rows(i).Cells(Me.Total_Column.Name).Value = res
+            Else
+                Me.DataGridView1.Rows(i).Cells(Me.Total_Column.Name).Value = 0
+            End If
+            Me.Tx_subTotal.Text = Decimal.Parse(Me.Tx_subTotal.Text) + Decimal.Parse(Me.DataGridView1.Rows(i).Cells(Me.Total_Column.Name).Value)
+        Next
+        Me.Tx_subTotal_digit.Text = Me.Tx_subTotal.Text
+        If Me.tx_taxAmount.Text = "" Then
+            Me.tx_taxAmount.Text = 0
+        End If
+        If Me.tx_taxAmountPercent.Text = "" Then
+            Me.tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT.Text)
+        End If
+        If Me.tx_taxAmount.Text = 0 Then
+            Me.tx_taxAmount.Text = (Me.tx_taxAmountPercent.Text / 100) * Me.Tx_subTotal_digit.Text
+        End If
+        Me.Tx_Total.Text = (0)
+        If Me.Tx_subTotal.Text > 0 Then
+            Try
+                Me.Tx_Total.Text = Decimal.Parse(Me.Tx_subTotal.Text) + Decimal.Parse(Me.Tx_extra.Text) + Decimal.Parse(Me.tx_taxAmount.Text) - Decimal.Parse(Me.tx_discount.Text)
+            Catch ex As Exception
+            End Try
+            If Me.tx_buyerID.Text = 72001 Then Me.Tx_Total_paid.Text = Me.Tx_Total.Text
+            Me.Tx_Total_net_to_pay.Text = Me.Tx_Total.Text
+            Me.Tx_Total_remained.Text = Me.Tx_Total.Text - Me.Tx_Total_paid.Text
+
+            Me.Tx_Total_net_to_pay.Text = FormatCurrency(Me.Tx_Total_net_to_pay.Text)
+            Me.Tx_Total.Text = FormatCurrency(Me.Tx_Total.Text)
+            Me.Tx_subTotal.Text = FormatCurrency(Me.Tx_subTotal.Text)
+
+        End If
+
+    End Sub
+    Sub AddRow()
+        InvoicedetailsBindingSource.AddNew()
+        ' The Position of the binding source is used as the grid row index, so grid rows must stay
+        ' in the same order as the binding source.
+        Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.pricecode_column.Name).Value = 0
+        Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.Id_Column.Index).Value = tx_voucherNo.Text
+        ' Item ID, price and quantity all start at 0, so RemoveBadRows drops this row until it is
+        ' filled in.
+        Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.ItemID_Column.Index).Value = 0
+        ' This number is provisional; calculate_total and sortRow renumber every row from 1.
+        Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.Sortno_Column.Index).Value = Me.DataGridView1.Rows.Count + 1
+        Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.ItemDescrption_Column.Index).Value = ""
+        Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.StoreID_Column.Index).Value = 1
+        Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.Price_Column.Index).Value = 0
+        Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.Qty_Column.Index).Value = 0
+        Me.CheckBox1.Checked = True
+        Me.DataGridView1.CurrentCell = Me.DataGridView1.Rows(Me.DataGridView1.Rows.Count - 1).Cells(Me.ItemID_Column.Index)
+    End Sub
+    Public Function FarsiNumber(ByVal str As String) As Integer
+
+        Dim intIndex As Integer
+        Dim FaNumber As String = ""
+
+        For intIndex = 0 To str.Length - 1
+            If IsNumeric(str.Chars(intIndex)) Then
+                ' Shifting a digit by 1728 moves it to the Extended Arabic-Indic digits. For
+                ' example, '0' (U+0030) becomes U+06F0.
+                FaNumber += ChrW(AscW(str.Chars(intIndex)) + 1728)
+            Else
+                FaNumber += str.Chars(intIndex)
+            End If
+        Next
+
+        Return FaNumber
+    End Function
+    Sub sortRow()
+        ' With one record or none, a blank row is added and nothing is renumbered.
+        If Me.InvoicedetailsBindingSource.Count > 1 Then
+            For i = 0 To Me.InvoicedetailsBindingSource.Count - 1
+                Me.DataGridView1.Rows(i).Cells(Me.Sortno_Column.Index).Value = i + 1
+            Next i
+        Else
+            AddRow()
+        End If
+    End Sub
+    Sub RemoveBadRows()
+        Try
+            If Me.DataGridView1.Rows.Count > 0 Then
+                For i = Me.DataGridView1.Rows.Count - 1 To 0 Step -1
+                    ' Rows are walked from last to first so that RemoveAt does not shift the rows
+                    ' still to be checked. The uncommitted new row is skipped. A line is removed
+                    ' when its item ID, price or quantity is 0, or its item ID is null.
+                    If Not Me.DataGridView1.Rows(i).IsNewRow AndAlso (Me.DataGridView1.Rows(i).Cells(Me.ItemID_Column.Index).Value = 0 Or IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.ItemID_Column.Index).Value) Or Me.DataGridView1.Rows(i).Cells(Me.Price_Column.Index).Value = 0 Or Me.DataGridView1.Rows(i).Cells(Me.Qty_Column.Index).Value = 0) Then
+                        Me.DataGridView1.Rows.RemoveAt(i)
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+End Class

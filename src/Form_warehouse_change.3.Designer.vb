@@ -1,0 +1,4 @@
+Partial Class Form_warehouse_change
+    Inherits System.Windows.Forms.Form
+
+End Class
