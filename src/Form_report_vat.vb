@@ -73,7 +73,7 @@ Public Class Form_report_vat
 
     Public Sub subtotaler()
         Dim _SalesInvoices As List(Of String) = Class_invoices.ListOfSalesInvoices()
-        For io = 0 To _SalesInvoices.Count - 1
+        For io As Integer = 0 To _SalesInvoices.Count - 1
             ' The invoice id arrives as text and is converted here; a non-numeric entry throws.
             Dim _ch As Integer = _SalesInvoices(io)
             Dim _sum As Decimal = Class_invoices.load_total_items_invoice(_ch)
