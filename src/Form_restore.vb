@@ -32,7 +32,7 @@ Public Class Form_restore
 
             Dim mcomd As New SqlCommand
             Dim mconn As New SqlConnection
-            mconn.ConnectionString = "Data Source=(localdb)\talvoviodata;Initial Catalog=master;Integrated Security=True;"
+            mconn.ConnectionString = masterDBConnection()
 
             'open the connection
 

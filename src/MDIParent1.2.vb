@@ -2,12 +2,6 @@ Partial Public Class MDIParent1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Shared, so every instance sees one value. A Boolean starts as False, and while it stays
-    ''' False Button80_Click and Button81_Click show a message instead of opening their screens.
-    ''' </summary>
-    Public Shared ispad As Boolean
-
-    ''' <summary>
     ''' Records the chosen dashboard as one empty marker file in the per-user application data
     ''' folder. All seven markers are removed first, so after a matching selection exactly one
     ''' remains.
