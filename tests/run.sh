@@ -9,8 +9,7 @@ dotnet build stubs/SqlServerStandIn -nologo -v q || exit 1
 dotnet build tests/talvovio.Tests -nologo -v q || exit 1
 
 export STANDIN_DATA=$(mktemp -d /tmp/talvovio-test.XXXX) STANDIN_PORT=14331 STANDIN_BROWSER_PORT=0 STANDIN_MYSQL_PORT=3317
-export NTLM_USER_FILE=$STANDIN_DATA/ntlm_users
-echo "WORKGROUP:$(id -un):test" > "$NTLM_USER_FILE"
+export NTLM_USER_FILE=$STANDIN_DATA/ntlm-user
 export TALVOVIO_TEST_SERVER="127.0.0.1,$STANDIN_PORT"
 bash stubs/SqlServerStandIn/start-services.sh start || exit 1
 
