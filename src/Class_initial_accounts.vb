@@ -634,15 +634,15 @@ Public Class Class_initial_accounts
                 ")"
             ' All test prices are numeric(18, 2). Text1Pakat to Text3Pakat take up to 450
             ' characters each. Every column allows NULL.
-            Case 16 '  ld_Labratory_Profile
-                sql = "CREATE TABLE [ld_Labratory_Profile](" & _
+            Case 16 '  Gold_Labratory_Profile
+                sql = "CREATE TABLE [Gold_Labratory_Profile](" & _
                 "  [id] [int] NULL," & _
                 "  [active] [bit] NULL," & _
                 "  [labratoryName] [nvarchar](50) NULL," & _
                 "  [manager] [nvarchar](50) NULL," & _
                 "  [footer] [nvarchar](250) NULL," & _
-                "  [lo] [image] NULL," & _
-                "  [ldTestPrice] [numeric](18, 2) NULL," & _
+                "  [logo] [image] NULL," & _
+                "  [GoldTestPrice] [numeric](18, 2) NULL," & _
                 "  [SilverTestPrice] [numeric](18, 2) NULL," & _
                 "  [PlatiniumTestPrice] [numeric](18, 2) NULL," & _
                 "  [JewelryTestPrice] [numeric](18, 2) NULL," & _
@@ -658,7 +658,7 @@ Public Class Class_initial_accounts
                 "  [Address] [nvarchar](50) NULL," & _
                 "  [City] [nvarchar](50) NULL," & _
                 "  [Country] [nvarchar](50) NULL," & _
-                "  [ldUnionNo] [nvarchar](50) NULL," & _
+                "  [GoldUnionNo] [nvarchar](50) NULL," & _
                 "  [CertificateImage] [image] NULL," & _
                 "  [imageID] [int] NULL" & _
                 ")"
@@ -667,8 +667,8 @@ Public Class Class_initial_accounts
             ' the point and six after, so the maximum is 99.999999. RayAvarage and RayResult are
             ' numeric(5, 2), at most 999.99. A value beyond these limits fails with an arithmetic
             ' overflow error. TimeIN and TimeOut are time(7) and sit beside the date column.
-            Case 17 '  ld_tests
-                sql = "CREATE TABLE [ld_tests](" & _
+            Case 17 '  Gold_tests
+                sql = "CREATE TABLE [Gold_tests](" & _
                 "  [id] [int] NULL," & _
                 "  [testno] [int] NULL," & _
                 "  [clientID] [int] NULL," & _
@@ -712,7 +712,7 @@ Public Class Class_initial_accounts
                 "  [ComplainScan] [image] NULL," & _
                 "  [currencyID] [int] NULL," & _
                 "  [CurrencyRate] [numeric](18, 2) NULL," & _
-                "  [ldPricePerGram750] [numeric](18, 2) NULL" & _
+                "  [GoldPricePerGram750] [numeric](18, 2) NULL" & _
                 ")"
             ' Besides id, sortno and image are Not NULL, so every insert has to supply the image
             ' bytes and a sort number. tumbimage and originalImage are optional.
