@@ -375,7 +375,7 @@ Public Class Class_initial_accounts
                 "  [manager] [nvarchar](50) NULL," & _
                 "  [langtitude] [nvarchar](50) NULL," & _
                 "  [latitude] [nvarchar](50) NULL," & _
-                "  [oglemaplink] [nvarchar](max) NULL," & _
+                "  [googlemaplink] [nvarchar](max) NULL," & _
                 "  [tel] [nvarchar](50) NULL," & _
                 "  [tel2] [nvarchar](50) NULL," & _
                 "  [fax] [nvarchar](50) NULL," & _
@@ -1246,7 +1246,7 @@ Public Class Class_initial_accounts
                 "  [country] [nvarchar](50) NULL," & _
                 "  [langtitude] [nvarchar](50) NULL," & _
                 "  [Latitude] [nvarchar](50) NULL," & _
-                "  [ogleMapLink] [nvarchar](550) NULL," & _
+                "  [googleMapLink] [nvarchar](550) NULL," & _
                 "  [Manager] [nvarchar](50) NULL," & _
                 "  [tel] [nvarchar](50) NULL," & _
                 "  [fax] [nvarchar](50) NULL," & _

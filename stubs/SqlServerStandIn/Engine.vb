@@ -28,6 +28,8 @@ Partial Public Class Session
     Friend LastError As Integer
     Private results As List(Of SqlResult)
     Private lastUse As DateTime = DateTime.UtcNow
+    Private ReadOnly tempTables As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+    Private ReadOnly tempMeta As New Dictionary(Of String, Dictionary(Of String, TType))(StringComparer.OrdinalIgnoreCase)
 
     Private Shared ReadOnly initLock As New Object()
     Private Shared initialized As Boolean
@@ -42,6 +44,7 @@ Partial Public Class Session
         b.UseAffectedRows = False
         b.AllowUserVariables = True
         b.DefaultCommandTimeout = 0
+        b.GuidFormat = MySqlGuidFormat.None
         b.Database = ""
         conn = New MySqlConnection(b.ConnectionString)
         conn.Open()
@@ -156,9 +159,13 @@ Partial Public Class Session
         vars.Clear()
         noCount = False
         Try
-            For Each t In TempTables()
+            EnsureOpen()
+            Run("ROLLBACK")
+            For Each t In tempTables
                 Run("DROP TEMPORARY TABLE IF EXISTS " & Translator.Q(t))
             Next
+            tempTables.Clear()
+            tempMeta.Clear()
             Run("USE " & Translator.Q(loginDb))
             currentDb = loginDb
         Catch ex As MySqlException
@@ -261,6 +268,10 @@ Partial Public Class Session
                 Next
             Case TypeOf st Is CreateTableStatement : CreateTable(DirectCast(st, CreateTableStatement))
             Case TypeOf st Is AlterTableAddTableElementStatement : AlterTableAdd(DirectCast(st, AlterTableAddTableElementStatement))
+            Case TypeOf st Is AlterTableAlterColumnStatement : AlterTableAlterColumn(DirectCast(st, AlterTableAlterColumnStatement))
+            Case TypeOf st Is AlterTableDropTableElementStatement : AlterTableDrop(DirectCast(st, AlterTableDropTableElementStatement))
+            Case TypeOf st Is SetIdentityInsertStatement
+                ' MariaDB takes explicit values for AUTO_INCREMENT columns at any time
             Case TypeOf st Is DropTableStatement
                 Dim s = DirectCast(st, DropTableStatement)
                 Dim tr As New Translator(Me)
@@ -517,20 +528,6 @@ Partial Public Class Session
         End Using
     End Function
 
-    Private Function TempTables() As List(Of String)
-        Dim l As New List(Of String)
-        Try
-            Using cmd = Command("SELECT `NAME` FROM `information_schema`.`INNODB_SYS_TEMP_TABLEINFO`", Nothing), rd = cmd.ExecuteReader()
-                While rd.Read()
-                    Dim n = rd.GetString(0)
-                    If n.Contains("#") Then l.Add(n.Substring(n.LastIndexOf("/"c) + 1))
-                End While
-            End Using
-        Catch ex As MySqlException
-        End Try
-        Return l.Where(Function(n) n.StartsWith("#")).ToList()
-    End Function
-
     ''' <summary>The MariaDB schema for a SQL Server database name.</summary>
     Friend Function MariaDbName(name As String) As String
         Return name.ToLowerInvariant()
@@ -539,7 +536,11 @@ Partial Public Class Session
     ''' <summary>T-SQL types of a table's columns (from the column comments), Nothing when the table is unknown.</summary>
     Friend Function ColumnTypes(db As String, table As String) As Dictionary(Of String, TType)
         Dim schema = If(db, MariaDbName(currentDb))
-        If table.StartsWith("#") Then Return Nothing
+        If table.StartsWith("#") Then
+            Dim tt As Dictionary(Of String, TType) = Nothing
+            tempMeta.TryGetValue(table, tt)
+            Return tt
+        End If
         Dim key = schema & "." & table
         SyncLock metaLock
             Dim d As Dictionary(Of String, TType) = Nothing
@@ -597,6 +598,14 @@ Partial Public Class Session
         Dim ident = colsDef.FirstOrDefault(Function(c) c.IdentityOptions IsNot Nothing AndAlso c.IdentityOptions.IdentitySeed IsNot Nothing)
         If ident IsNot Nothing Then sql &= " AUTO_INCREMENT=" & Translator.FragmentText(ident.IdentityOptions.IdentitySeed).Trim()
         Run(sql, tr)
+        If isTemp Then
+            tempTables.Add(name.BaseIdentifier.Value)
+            Dim d As New Dictionary(Of String, TType)(StringComparer.OrdinalIgnoreCase)
+            For Each c In colsDef
+                d(c.ColumnIdentifier.Value) = TType.FromReference(c.DataType)
+            Next
+            tempMeta(name.BaseIdentifier.Value) = d
+        End If
         InvalidateMeta()
         Done()
     End Sub
@@ -644,6 +653,31 @@ Partial Public Class Session
         Finally
             InvalidateMeta()
         End Try
+        Done()
+    End Sub
+    Private Sub AlterTableAlterColumn(st As AlterTableAlterColumnStatement)
+        Dim tr As New Translator(Me)
+        If st.DataType Is Nothing Then Throw New TsqlException(50000, "The SQL Server stand-in supports ALTER COLUMN only with a data type.")
+        Dim t = TType.FromReference(st.DataType)
+        Dim notNull = System.Text.RegularExpressions.Regex.IsMatch(Translator.FragmentText(st).ToUpperInvariant(), "\bNOT\s+NULL\s*;?\s*$")
+        Run("ALTER TABLE " & tr.Tbl(st.SchemaObjectName) & " MODIFY COLUMN " & Translator.Q(st.ColumnIdentifier.Value) & " " & t.MariaColumnType() &
+            If(notNull, " NOT NULL", " NULL") & " COMMENT " & Translator.Lit("tsql:" & t.ToString()), tr)
+        InvalidateMeta()
+        Done()
+    End Sub
+
+    Private Sub AlterTableDrop(st As AlterTableDropTableElementStatement)
+        Dim tr As New Translator(Me)
+        Dim parts As New List(Of String)
+        For Each el In st.AlterTableDropTableElements
+            If el.TableElementType = TableElementType.Column Then
+                parts.Add("DROP COLUMN " & Translator.Q(el.Name.Value))
+            ElseIf el.TableElementType = TableElementType.Constraint Then
+                ' defaults and keys named by SQL Server are not kept: nothing to drop
+            End If
+        Next
+        If parts.Count > 0 Then Run("ALTER TABLE " & tr.Tbl(st.SchemaObjectName) & " " & String.Join(", ", parts), tr)
+        InvalidateMeta()
         Done()
     End Sub
 End Class

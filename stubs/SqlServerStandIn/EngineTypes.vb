@@ -210,16 +210,19 @@ Friend Class TType
                         Return Decimal.Parse(s, CultureInfo.InvariantCulture) <> 0D
                     End If
                     Return Convert.ToDecimal(v, CultureInfo.InvariantCulture) <> 0D
-                Case "int" : Return Convert.ToInt32(AsNumber(v), CultureInfo.InvariantCulture)
-                Case "bigint" : Return Convert.ToInt64(AsNumber(v), CultureInfo.InvariantCulture)
-                Case "smallint" : Return Convert.ToInt16(AsNumber(v), CultureInfo.InvariantCulture)
-                Case "tinyint" : Return Convert.ToByte(AsNumber(v), CultureInfo.InvariantCulture)
+                Case "int" : Return Convert.ToInt32(Whole(v), CultureInfo.InvariantCulture)
+                Case "bigint" : Return Convert.ToInt64(Whole(v), CultureInfo.InvariantCulture)
+                Case "smallint" : Return Convert.ToInt16(Whole(v), CultureInfo.InvariantCulture)
+                Case "tinyint" : Return Convert.ToByte(Whole(v), CultureInfo.InvariantCulture)
                 Case "decimal", "numeric", "money", "smallmoney"
                     Dim d = Convert.ToDecimal(AsNumber(v), CultureInfo.InvariantCulture)
                     Return Math.Round(d, Math.Min(Scale, 28), MidpointRounding.AwayFromZero)
                 Case "float" : Return Convert.ToDouble(v, CultureInfo.InvariantCulture)
                 Case "real" : Return Convert.ToSingle(v, CultureInfo.InvariantCulture)
-                Case "nvarchar", "varchar", "ntext", "text", "xml", "uniqueidentifier", "sql_variant"
+                Case "uniqueidentifier"
+                    If TypeOf v Is Guid Then Return v
+                    Return New Guid(AsText(v))
+                Case "nvarchar", "varchar", "ntext", "text", "xml", "sql_variant"
                     Return AsText(v)
                 Case "nchar", "char"
                     Return AsText(v).PadRight(Length)
@@ -246,8 +249,18 @@ Friend Class TType
 
     Private Shared Function AsNumber(v As Object) As Object
         If TypeOf v Is Boolean Then Return If(DirectCast(v, Boolean), 1, 0)
+        If TypeOf v Is Decimal Then Return v
+        If TypeOf v Is Double OrElse TypeOf v Is Single Then Return Convert.ToDouble(v)
         If TypeOf v Is String Then Return Decimal.Parse(DirectCast(v, String).Trim(), NumberStyles.Float, CultureInfo.InvariantCulture)
         Return v
+    End Function
+
+    ''' <summary>A number cut to its whole part, as T-SQL converts to an integer type.</summary>
+    Private Shared Function Whole(v As Object) As Object
+        Dim n = AsNumber(v)
+        If TypeOf n Is Decimal Then Return Decimal.Truncate(DirectCast(n, Decimal))
+        If TypeOf n Is Double Then Return Math.Truncate(DirectCast(n, Double))
+        Return n
     End Function
 
     Friend Shared Function AsText(v As Object) As String

@@ -500,6 +500,8 @@ Friend Class Translator
                 result = "COUNT(" & distinct & If(ps.Count = 0, "*", args()) & ")"
             Case "sum", "avg", "max", "min"
                 result = name.ToUpperInvariant() & "(" & distinct & args() & ")"
+                Dim t = InferType(ps(0))
+                If name = "avg" AndAlso t IsNot Nothing AndAlso t.IsInteger Then result = "TRUNCATE(" & result & ", 0)"
             Case "scope_identity" : result = "LAST_INSERT_ID()"
             Case "db_name"
                 If ps.Count = 0 Then
