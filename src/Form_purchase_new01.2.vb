@@ -369,6 +369,65 @@ Partial Public Class Form_purchase_new01
         End If
     End Sub
 
+    ''' <summary>
+    ''' The list's columns, as in Form_sales: Delete (administrators) removes the purchase's header,
+    ''' lines and voucher; Print and MD open the report and the images of the purchase; Edit
+    ''' (administrators) loads it back into the form, to be saved again as an update.
+    ''' </summary>
+    Private Sub DataGridView2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+        If e.RowIndex < 0 Then Exit Sub
+        Dim purID As Integer = DataGridView2.Rows(e.RowIndex).Cells(Id_Column_invoice_lists.Name).Value
+        Dim isAdmin As Boolean = Talvovio_userid = 0 Or checkAdminofUser(Talvovio_userid)
+        If e.ColumnIndex = Column_delete_list.Index Then
+            If Not isAdmin Then
+                MsgBox("Only Administrators can delete purchases")
+            ElseIf MessageBox.Show("Are you sure to delete purchase no: " & purID.ToString, "Deleting purchase", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
+                DeleteInvoice_header(purID, VoucherType_purchase, 0)
+                DeleteInvoice_rows(purID, VoucherType_purchase)
+                Deletevoucher(purID, VoucherType_purchase)
+                InvoiceheaderBindingSource.RemoveAt(e.RowIndex)
+                DataGridView2.Refresh()
+                MessageBox.Show("Purchase no: " & purID.ToString & " has been deleted")
+            End If
+        End If
+        If e.ColumnIndex = Column_print.Index Then
+            Form_report_invoice.Tx_invoiceID.Text = purID
+            Form_report_invoice.TextBox_voucherTypre.Text = VoucherType_purchase
+            Form_report_invoice.ShowDialog()
+        End If
+        If e.ColumnIndex = MD_Column.Index Then
+            Form_images.TextBox_invoiceID.Enabled = False
+            Form_images.TextBox_vtype.Text = VoucherType_purchase
+            Form_images.TextBox_invoiceID.Text = purID
+            Form_images.ShowDialog()
+        End If
+        If e.ColumnIndex = SalesLoad_Column.Index Then
+            If Not isAdmin Then
+                MsgBox("Only Administrators allowed to edit purchases !")
+                Exit Sub
+            End If
+            CheckBox_update.Checked = True
+            tx_voucherNo.Text = purID
+            tx_buyerID.Text = DataGridView2.Rows(e.RowIndex).Cells(ClientID_Column_invoice_lists.Name).Value
+            findbuyer()
+            tx_comments.Text = DataGridView2.Rows(e.RowIndex).Cells(Description_Column_invoice_lists.Name).Value.ToString
+            tx_invoiceno.Text = DataGridView2.Rows(e.RowIndex).Cells(Invno_Column_invoice_lists.Name).Value.ToString
+            Tx_extra.Text = invID2ExtraAmount(purID)
+            tx_discount.Text = invID2DiscountAmount(purID)
+            DateTimePicker1.Value = invID2date(purID)
+            Invoice_detailsTableAdapter.ClearBeforeFill = True
+            Invoice_detailsTableAdapter.FillBypurchaseID(DataSet_invoice.invoice_details, purID)
+            GroupBox_list.Visible = False
+            BT_Print.Enabled = True
+            ' A purchase with no currency is shown in currency 1, which then cannot be changed.
+            If IsDBNull(DataGridView2.Rows(e.RowIndex).Cells(CurrencyID_Column_invoice_lists.Name).Value) Then DataGridView2.Rows(e.RowIndex).Cells(CurrencyID_Column_invoice_lists.Name).Value = 1
+            ComboBox1.Text = id2CurrencySymbol(DataGridView2.Rows(e.RowIndex).Cells(CurrencyID_Column_invoice_lists.Name).Value)
+            ComboBox1.Enabled = False
+            Label_nochagneCurrency.Visible = True
+            calculate_total()
+        End If
+    End Sub
+
     Private Sub Tx_BuyerName_TextChanged(sender As Object, e As EventArgs)
 
         ' A -1 result means the name is unknown. An empty name sets the buyer id to 0, which the

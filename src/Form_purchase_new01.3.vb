@@ -141,7 +141,7 @@ Partial Class Form_purchase_new01
         End If
     End Sub
 
-    Private Sub Form_purchase_new01_Shown(sender As Object, e As EventArgs)
+    Private Sub Form_purchase_new01_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
     End Sub
 

@@ -1,7 +1,7 @@
 Partial Public Class Form_purchase_new01
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form_purchase_n_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form_purchase_n_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim tl = Class_center.listofSuppliers
 
@@ -11,11 +11,15 @@ Partial Public Class Form_purchase_new01
         Next i
 
         Dim ts = Class_center.listofStores
+        ' With no stores on file, the default warehouse Form_sales creates is created here too.
+        If ts.Count = 0 Then
+            Class_center.AddNewStores(1, "General Warehouse", "", "", "", "", "", "")
+            ts = Class_center.listofStores
+        End If
         ComboBox_stores.Items.Clear()
         For i = 0 To ts.Count - 1
             ComboBox_stores.Items.Add(ts(i))
         Next i
-        ' This needs at least one store; index 0 on an empty list throws.
         ComboBox_stores.SelectedIndex = 0
 
 
@@ -357,6 +361,96 @@ Partial Public Class Form_purchase_new01
         End If
 
 
+    End Sub
+
+    Private Sub DataGridView1_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
+        ' Leaving the item cell shows the item's full name; every cell left recomputes the totals.
+        If e.ColumnIndex = ItemID_Column.Index Then
+            Dim itemID As Integer = IIf(IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value), 0, DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value)
+            DataGridView1.Rows(e.RowIndex).Cells(ItemDescrption_Column.Index).Value = Class_center.ItemID_to_FullNameProduct(itemID)
+        End If
+        calculate_total()
+    End Sub
+
+    ''' <summary>
+    ''' Line total = qty x price - discount (an amount); subtotal, tax (percent of the subtotal, the
+    ''' sales VAT when 0) and total = subtotal + extra + tax - discount, as Form_salesRetrun does.
+    ''' A cash purchase is paid in full by cash.
+    ''' </summary>
+    Sub calculate_total()
+        Tx_subTotal.Text = 0
+        Tx_subTotal_digit.Text = 0
+        Tx_Total.Text = 0
+        For i = 0 To DataGridView1.Rows.Count - 1
+            DataGridView1.Rows(i).Cells(Sortno_Column.Name).Value = i + 1
+            If Not IsDBNull(DataGridView1.Rows(i).Cells(Qty_Column.Name).Value) And Not IsDBNull(DataGridView1.Rows(i).Cells(Price_Column.Name).Value) Then
+                DataGridView1.Rows(i).Cells(Total_Column.Name).Value = (DataGridView1.Rows(i).Cells(Qty_Column.Name).Value * DataGridView1.Rows(i).Cells(Price_Column.Name).Value) - IIf(IsDBNull(DataGridView1.Rows(i).Cells(Discount_Column.Name).Value), 0, DataGridView1.Rows(i).Cells(Discount_Column.Name).Value)
+            Else
+                DataGridView1.Rows(i).Cells(Total_Column.Name).Value = 0
+            End If
+            Tx_subTotal.Text = Decimal.Parse(Tx_subTotal.Text) + Decimal.Parse(DataGridView1.Rows(i).Cells(Total_Column.Name).Value)
+        Next
+        Tx_subTotal_digit.Text = Tx_subTotal.Text
+        tx_taxAmount.Text = 0
+        If tx_taxAmountPercent.Text = "" Then tx_taxAmountPercent.Text = 0
+        If tx_taxAmountPercent.Text = 0 Then tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT.Text)
+        tx_taxAmountPercent.Text = Decimal.Parse(tx_taxAmountPercent.Text)
+        If tx_taxAmountPercent.Text > 0 Then tx_taxAmount.Text = tx_taxAmountPercent.Text * Tx_subTotal_digit.Text / 100
+        Tx_Total.Text = 0
+        If Tx_subTotal.Text > 0 Then
+            Try
+                Tx_Total.Text = Decimal.Parse(Tx_subTotal.Text) + Decimal.Parse(Tx_extra.Text) + Decimal.Parse(tx_taxAmount.Text) - Decimal.Parse(tx_discount.Text)
+            Catch ex As Exception
+            End Try
+            Tx_Total_net_to_pay.Text = Tx_Total.Text
+            If CheckBox_cashPurchase.Checked = True Then
+                tx_cash_payment.Text = Tx_Total_net_to_pay.Text
+                Tx_Total_paid.Text = Tx_Total_net_to_pay.Text
+            End If
+            Tx_Total_remained.Text = Tx_Total.Text - Tx_Total_paid.Text
+            Tx_Total_net_to_pay.Text = FormatCurrency(Tx_Total_net_to_pay.Text)
+            Tx_Total.Text = FormatCurrency(Tx_Total.Text)
+            Tx_subTotal.Text = FormatCurrency(Tx_subTotal.Text)
+        End If
+    End Sub
+
+    ''' <summary>Adds a blank line (item, price and quantity 0) and moves to its item cell.</summary>
+    Sub AddRow()
+        InvoicedetailsBindingSource.AddNew()
+        Dim r As DataGridViewRow = DataGridView1.Rows(InvoicedetailsBindingSource.Position)
+        r.Cells(pricecode_column.Name).Value = 0
+        r.Cells(Id_Column.Index).Value = tx_voucherNo.Text
+        r.Cells(ItemID_Column.Index).Value = 0
+        r.Cells(Sortno_Column.Index).Value = DataGridView1.Rows.Count + 1
+        r.Cells(ItemDescrption_Column.Index).Value = ""
+        r.Cells(StoreID_Column.Index).Value = 1
+        r.Cells(Price_Column.Index).Value = 0
+        r.Cells(Qty_Column.Index).Value = 0
+        CheckBox1.Checked = True
+        DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(ItemID_Column.Index)
+    End Sub
+
+    ''' <summary>Renumbers the lines from 1; with one line or none a blank line is added instead.</summary>
+    Sub sortRow()
+        If InvoicedetailsBindingSource.Count > 1 Then
+            For i = 0 To InvoicedetailsBindingSource.Count - 1
+                DataGridView1.Rows(i).Cells(Sortno_Column.Index).Value = i + 1
+            Next
+        Else
+            AddRow()
+        End If
+    End Sub
+
+    ''' <summary>Drops the lines whose item, price or quantity is 0 (walking backwards so RemoveAt shifts nothing unchecked).</summary>
+    Sub RemoveBadRows()
+        Try
+            For i = DataGridView1.Rows.Count - 1 To 0 Step -1
+                If DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value = 0 Or IsDBNull(DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value) Or DataGridView1.Rows(i).Cells(Price_Column.Index).Value = 0 Or DataGridView1.Rows(i).Cells(Qty_Column.Index).Value = 0 Then
+                    DataGridView1.Rows.RemoveAt(i)
+                End If
+            Next
+        Catch ex As Exception
+        End Try
     End Sub
 
 End Class

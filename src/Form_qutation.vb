@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 Partial Public Class Form_qutation
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form_qutation_Load(sender As Object, e As EventArgs)
+    Private Sub Form_qutation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Tx_subTotal.Text = CDbl(0)
         Tx_extra.Text = CDbl(0)
         tx_discount.Text = CDbl(0)
@@ -50,7 +50,7 @@ Partial Public Class Form_qutation
             tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT.Text)
             ComboBox1.Enabled = True
             Label_nochagneCurrency.Visible = False
-            tx_voucherNo.Text = Class_center.LastIDforSalesInvoice
+            tx_voucherNo.Text = Class_center.LastIDforJournalEntry
             tx_invoiceno.Text = "QTN-" & Class_center.LastIDforQuotation.ToString
             ' The connection is closed before its connection string is replaced, because ADO.NET
             ' only allows that change on a closed connection. It is reopened before the fill.

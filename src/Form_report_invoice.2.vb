@@ -583,7 +583,7 @@ Partial Public Class Form_report_invoice
         Pre_print()
     End Sub
 
-    Private Sub Button6_Click_1(sender As Object, e As System.EventArgs)
+    Private Sub Button6_Click_1(sender As Object, e As System.EventArgs) Handles Button6.Click
 
         selectRDLC()
         setpageSize()
@@ -646,7 +646,7 @@ Partial Public Class Form_report_invoice
 
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As System.EventArgs)
+    Private Sub Button9_Click(sender As Object, e As System.EventArgs) Handles Button9.Click
         ColorDialog1.ShowDialog()
         TextBox_header_color.BackColor = ColorDialog1.Color
         colorfiller()
@@ -654,12 +654,12 @@ Partial Public Class Form_report_invoice
         Pre_print()
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As System.EventArgs)
+    Private Sub Button10_Click(sender As Object, e As System.EventArgs) Handles Button10.Click
         ColorDialog1.ShowDialog()
         TextBox_rows_color.ForeColor = ColorDialog1.Color
     End Sub
 
-    Private Sub Button11_Click(sender As Object, e As System.EventArgs)
+    Private Sub Button11_Click(sender As Object, e As System.EventArgs) Handles Button11.Click
         ColorDialog1.ShowDialog()
         TextBox_rows_color.BackColor = ColorDialog1.Color
     End Sub
@@ -676,7 +676,7 @@ Partial Public Class Form_report_invoice
         ColorDialog1.Color = temp_forecolor_header
 
     End Sub
-    Private Sub Button_savecolor_Click(sender As Object, e As System.EventArgs)
+    Private Sub Button_savecolor_Click(sender As Object, e As System.EventArgs) Handles Button_savecolor.Click
         If Class_center.UpdateSetting01_Color(TextBox_header_forecolor.Text, TextBox_color_header.Text) = True Then
             MsgBox("Selected color has been saved")
         End If

@@ -1,7 +1,7 @@
 Partial Public Class Form_sales
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form_sales_Load(sender As Object, e As EventArgs)
+    Private Sub Form_sales_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The one-time setup of language, options, stores, buyers and currency runs only while
         ' CheckBox_loaded is unchecked.
         If Me.CheckBox_loaded.Checked = False Then
@@ -26,6 +26,7 @@ Partial Public Class Form_sales
             ' With no stores on file, a default warehouse is created.
             If lsts.Count = 0 Then
                 AddNewStores(1, "General Warehouse", "", "", "", "", "", "")
+                lsts = listofStores()
             End If
             Me.ComboBox_stores.Items.Clear()
             For a = 0 To lsts.Count - 1

@@ -261,12 +261,6 @@ Partial Public Class Form_sales
                 Tx_Total.Text = Decimal.Parse(Tx_subTotal.Text) + Decimal.Parse(Tx_extra.Text) + Decimal.Parse(tx_taxAmount.Text) - Decimal.Parse(tx_discount.Text)
             Catch ex As Exception
             End Try
-            If tx_buyerID.Text = 72001 And RadioButton_cashInvoice.Checked = True Then
-
-
-                Tx_Total_paid.Text = Math.Round(System.Convert.ToDecimal(Tx_Total.Text), 2)
-            End If
-
             Tx_Total_net_to_pay.Text = Tx_Total.Text
             Tx_Total_paid.Text = 0
 
@@ -274,6 +268,10 @@ Partial Public Class Form_sales
             ' nothing paid.
             Tx_Total_paid.Text = Val(Tx_AmountCash.Text) + Val(Tx_AmountPaidCheque.Text) + Val(Tx_ATMAmount.Text)
             Tx_Total_paid.Text = Decimal.Round(Decimal.Parse(Tx_Total_paid.Text), 2)
+            ' A cash invoice (payment tabs hidden) counts as paid in full, so it can be posted.
+            If tx_buyerID.Text = 72001 And RadioButton_cashInvoice.Checked = True Then
+                Tx_Total_paid.Text = Math.Round(System.Convert.ToDecimal(Tx_Total.Text), 2)
+            End If
 
             Try
                 Tx_Total_remained.Text = Decimal.Parse(Tx_Total.Text) - Decimal.Parse(Tx_Total_paid.Text)

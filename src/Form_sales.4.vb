@@ -219,6 +219,10 @@ Partial Public Class Form_sales
 
         DataGridView1.Focus()
     End Sub
+    ''' <summary>The "+" button adds a line the way Button2 does (Tx_deliveryAddress also calls it).</summary>
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Button2_Click(sender, e)
+    End Sub
     Private Sub DataGridView1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         ' The popup is hidden on every click, so clicking any other cell closes it.
         GroupBox_purchase_info.Visible = False
@@ -452,6 +456,41 @@ Partial Public Class Form_sales
 
 
         End If
+    End Sub
+    ''' <summary>
+    ''' The "..." buttons pick the cash (Button6), POS bank (Button7) and cheque bank (Button8)
+    ''' account that is debited with the payment, from the asset accounts as tx_CashID does.
+    ''' </summary>
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click, Button7.Click, Button8.Click
+        Form_list_accounts_Assets.ShowDialog()
+        If Form_list_accounts_Assets.CheckBox_selected.Checked = False Then Exit Sub
+        Dim _id As String = Form_list_accounts_Assets.TextBox_accountID.Text
+        Dim _name As String = Form_list_accounts_Assets.TextBox_AccountName.Text
+        If sender Is Button6 Then
+            tx_CashID.Text = _id
+            Tx_CashAccountName.Text = _name
+        ElseIf sender Is Button7 Then
+            Tx_bank_account_debit_pos.Text = _id
+            Tx_bank_account_debit_pos_name.Text = _name
+        Else
+            Tx_bank_account_debit_cheque.Text = _id
+            Tx_bank_account_debit_cheque_name.Text = _name
+        End If
+    End Sub
+
+    ''' <summary>The card amount is debited to the bank account the chosen terminal deposits to (poslist).</summary>
+    Private Sub ComboBox_posList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_posList.SelectedIndexChanged
+        Dim _conn22 As New SqlClient.SqlConnection()
+        _conn22.ConnectionString = ActiveDBConnection()
+        _conn22.Open()
+        Dim _command As New SqlClient.SqlCommand("select DeposittoBankAccount, DepositToBankAccountName from poslist where name = @name", _conn22)
+        _command.Parameters.AddWithValue("@name", ComboBox_posList.Text)
+        Dim _reader As SqlClient.SqlDataReader = _command.ExecuteReader()
+        If _reader.Read() AndAlso Not IsDBNull(_reader(0)) Then
+            Tx_bank_account_debit_pos.Text = _reader(0)
+            Tx_bank_account_debit_pos_name.Text = _reader(1).ToString
+        End If
+        _conn22.Close()
     End Sub
     Private Sub tx_CashID_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tx_CashID.TextChanged
 

@@ -242,11 +242,11 @@ Partial Public Class Form_sales
         tx_taxAmount_text.Refresh()
     End Sub
 
-    Private Sub RadioButton_cashInvoice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton_cashInvoice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_cashInvoice.CheckedChanged
         Call credit_or_cash()
     End Sub
 
-    Private Sub RadioButton_CreditInvoice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton_CreditInvoice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_CreditInvoice.CheckedChanged
         Call credit_or_cash()
     End Sub
     ''' <summary>
@@ -371,6 +371,83 @@ Partial Public Class Form_sales
         End If
 
     End Sub
+    ''' <summary>
+    ''' Saves the invoice on screen as saveinvoiceAuto does (header, lines, sales voucher), with its
+    ''' payments: each of cash, cheque and card debits its account and credits the buyer. A cash
+    ''' invoice is paid in full by cash. Sold quantities leave the stock.
+    ''' </summary>
+    Private Sub BT_post_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_post.Click
+        BT_post.Enabled = False
+        RemoveBadRows()
+        calculate_total()
+        If RadioButton_cashInvoice.Checked Then Tx_AmountCash.Text = Tx_Total_paid.Text
+        If Tx_subTotal.Text = 0 Then
+            MsgBox("Minimum one item should be entered in Invoice")
+            AddRow()
+        ElseIf tx_buyerID.Text = 0 Or Tx_Total.Text = 0 Then
+            If tx_buyerID.Text = 0 Then
+                MsgBox("Who is the buyer of this invoice?")
+                tx_buyerID.SelectAll()
+                tx_buyerID.Focus()
+            End If
+            If Tx_Total.Text = 0 Then
+                MsgBox("Minimum one item should be entered in Invoice")
+                DataGridView1.Focus()
+            End If
+        Else
+            Dim userid As Integer = Class_users.Talvovio_userid
+            Dim _curr As Integer = Class_center.CurrencySymbol2id(ComboBox1.SelectedItem)
+            If Class_center.NameToIDAccounts(ComboBox_buyers.Text.Trim) > -1 Then
+                Class_clients.Update_Client_tel_mobile(tx_buyerID.Text, Tx_Buyer_phone.Text, Tx_Buyer_address.Text, Tx_deliveryAddress.Text)
+            End If
+            If tx_CashID.Text = 0 Then tx_CashID.Text = 10100
+            If Tx_bank_account_debit_pos.Text = 0 Then ComboBox_posList_SelectedIndexChanged(sender, e)
+
+            Class_invoices.DeleteInvoice_header(Integer.Parse(tx_voucherNo.Text), Class_vouchers.VoucherType_invoice, 0)
+            If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), "", _curr, Class_vouchers.VoucherType_invoice, DateTimePicker1.Value, "", tx_invoiceno.Text, Tx_purchaseOrderNo.Text, tx_comments.Text, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "", Decimal.Parse(tx_taxAmount.Text), Decimal.Parse(Tx_extra.Text), Decimal.Parse(tx_discount.Text), Tx_purchaseOrderNo.Text, Decimal.Parse(Tx_AmountCash.Text), Decimal.Parse(Tx_AmountPaidCheque.Text), Decimal.Parse(Tx_ATMAmount.Text), ComboBox_cardType.Text, Tx_card_name.Text, 0, Integer.Parse(tx_CashID.Text), Tx_bankOfCheque.Text, Tx_BankAccountOfCheque.Text, Tx_SNOfCheque.Text, 0, Decimal.Parse(Tx_subTotal_digit.Text)) Then
+                Class_invoices.DeleteInvoice_rows(tx_voucherNo.Text, Class_vouchers.VoucherType_invoice)
+                For i As Integer = 0 To DataGridView1.Rows.Count - 1
+                    Dim r As DataGridViewRow = DataGridView1.Rows(i)
+                    Dim Pro_id As Integer = r.Cells(ItemID_Column.Name).Value
+                    If Pro_id = 0 Then Continue For
+                    Dim row_qty As Decimal = r.Cells(Qty_Column.Name).Value
+                    Dim row_price As Decimal = r.Cells(Price_Column.Name).Value
+                    ' Empty year, price code, uid and service dates are stored as 0 or today.
+                    Class_invoices.PostNewInvoice_rows(DateTimePicker1.Value, tx_voucherNo.Text, Class_vouchers.VoucherType_invoice, tx_voucherNo.Text, i, Pro_id, row_qty, row_price, _
+                        Class_center.ItemID_to_FullNameProduct(Pro_id), Convert.ToString(r.Cells(SerialnoDataGridViewTextBoxColumn.Name).Value), Val(Convert.ToString(r.Cells(itemyear_column.Name).Value)), _curr, _
+                        Convert.ToString(r.Cells(Column_imei.Index).Value), Convert.ToString(r.Cells(Description_Column.Name).Value), Val(Convert.ToString(r.Cells(pricecode_column_main.Name).Value)), False, i, _
+                        IIf(IsDBNull(r.Cells(SFromDate.Name).Value), Now, r.Cells(SFromDate.Name).Value), IIf(IsDBNull(r.Cells(SToDate.Name).Value), Now, r.Cells(SToDate.Name).Value), _
+                        Val(Convert.ToString(r.Cells(uid_columns.Name).Value)), r.Cells(StoreID_Column.Index).Value, Nothing)
+                    Class_invoices.LastSalesofItem(Pro_id, row_price)
+                    Class_center.ItemID_UpdateQtyOnHand(Pro_id, Class_center.ItemID_to_QtyOnHand(Pro_id) - row_qty)
+                Next
+
+                If Class_vouchers.insertvouchersHeader(tx_voucherNo.Text, tx_voucherNo.Text, tx_invoiceno.Text, False, DateTimePicker1.Value.Date, Now.Date, userid, tx_comments.Text, Class_vouchers.VoucherType_invoice, 1, _curr, 1, "", 0, 0, 0, 0, 0, 0, 0, 0, 0) Then
+                    Class_vouchers.insertvouchersdetails(tx_voucherNo.Text, 1, 40, "Sales", tx_comments.Text, 0, Tx_Total.Text, 1, _curr, 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value.Date, userid, "", Class_vouchers.VoucherType_invoice, 0, Tx_Total.Text)
+                    Class_vouchers.insertvouchersdetails(tx_voucherNo.Text, 2, tx_buyerID.Text, ComboBox_buyers.Text.Trim, tx_comments.Text, Tx_Total.Text, 0, 1, _curr, 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value.Date, userid, "", Class_vouchers.VoucherType_invoice, Tx_Total.Text, 0)
+                    post_payment(tx_CashID.Text, Tx_AmountCash.Text, "Cash", userid)
+                    post_payment(Tx_bank_account_debit_cheque.Text, Tx_AmountPaidCheque.Text, "Cheque", userid)
+                    post_payment(Tx_bank_account_debit_pos.Text, Tx_ATMAmount.Text, "Card", userid)
+                End If
+
+                MsgBox("Invoice has been saved")
+                If CheckBox_printAfterSave.Checked Then BT_Print_Click(sender, e)
+                Bt_new_Click(sender, e)
+            Else
+                MsgBox("Invoice ID:" + tx_voucherNo.Text + " has not been saved!")
+            End If
+        End If
+        BT_post.Enabled = True
+    End Sub
+
+    ''' <summary>Posts one payment of the invoice on screen: _debitacc is debited and the buyer credited by _amount (nothing when 0).</summary>
+    Sub post_payment(ByVal _debitacc As Integer, ByVal _amount As Decimal, ByVal _how As String, ByVal _userid As Integer)
+        If _amount <= 0 Then Exit Sub
+        Dim _curr As Integer = Class_center.CurrencySymbol2id(ComboBox1.SelectedItem)
+        Class_vouchers.insertvouchersdetails(tx_voucherNo.Text, 1, _debitacc, Class_center.IDtoaccName(_debitacc), _how + " Receipt for Invoice no:" + tx_voucherNo.Text, _amount, 0, 1, _curr, 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value.Date, _userid, "", Class_vouchers.VoucherType_invoice, _amount, 0)
+        Class_vouchers.insertvouchersdetails(tx_voucherNo.Text, 2, tx_buyerID.Text, Class_center.IDtoaccName(tx_buyerID.Text), _how + " payment for Invoice no:" + tx_voucherNo.Text, 0, _amount, 1, _curr, 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value.Date, _userid, "", Class_vouchers.VoucherType_invoice, 0, _amount)
+    End Sub
+
     Private Sub Bt_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_new.Click
 
         DateTimePicker2.Visible = False

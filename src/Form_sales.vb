@@ -5,7 +5,7 @@ Partial Public Class Form_sales
     ''' Activated fires every time the form regains focus, so the terminal list is rebuilt from
     ''' listofPOS on each return to this screen.
     ''' </summary>
-    Private Sub Form_sales_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form_sales_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         combo_pos_arange()
 
     End Sub

@@ -213,6 +213,65 @@ Partial Public Class Form_salesRetrun
         End If
         BT_post.Enabled = True
     End Sub
+
+    ''' <summary>As the quotation's Load: the customers and the currencies (base currency selected), then a new return.</summary>
+    Private Sub Form_salesRetrun_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim buyers As List(Of String) = Class_center.listofBuyers
+        ComboBox_buyers.Items.Clear()
+        For i As Integer = 0 To buyers.Count - 1
+            ComboBox_buyers.Items.Add(buyers(i))
+        Next
+        Dim currencies As List(Of String) = Class_center.listofCurrencies
+        Dim basecurrency As String = Class_center.BaseCurrencySymbol
+        Dim baseindex As Integer = 0
+        ComboBox1.Items.Clear()
+        For i As Integer = 0 To currencies.Count - 1
+            ComboBox1.Items.Add(currencies(i))
+            If currencies(i) = basecurrency Then baseindex = i
+        Next
+        ComboBox1.SelectedIndex = baseindex
+        Bt_new_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Starts a new return under the next voucher number, "SRTRN-" + that number being the key its
+    ''' serials are saved under. An unregistered copy past 10 sales invoices gets the trial prompt.
+    ''' </summary>
+    Private Sub Bt_new_Click(sender As Object, e As EventArgs) Handles Bt_new.Click
+        If Printing.PrinterSettings.InstalledPrinters.Count = 0 Then CheckBox_printAfterSave.Checked = False
+        If Not MDIParent1.ispad And Class_center.LastIDforSalesInvoice > 10 Then
+            MsgBox("Your trial version has been expired, Please register it to use it unlimited")
+            Form_buy.ShowDialog()
+            Exit Sub
+        End If
+        tx_salesperson_id.Text = 1
+        tx_CashID.Text = 10100
+        tx_cash_payment.Text = 0
+        tx_ATM_payment.Text = 0
+        tx_cheque_payment.Text = 0
+        DateTimePicker1.Value = Today.Date
+        tx_taxAmountPercent.Text = Class_center.ActiveProfile_to_SalesTaxAmount
+        tx_taxAmount.Text = 0
+        tx_discount.Text = 0
+        Tx_extra.Text = 0
+        ComboBox1.Enabled = True
+        Label_nochagneCurrency.Visible = False
+        tx_voucherNo.Text = Class_center.LastIDforJournalEntry
+        tx_invoiceno.Text = "SRTRN-" & tx_voucherNo.Text
+        Invoice_detailsTableAdapter.Connection.Close()
+        Invoice_detailsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
+        Invoice_detailsTableAdapter.Connection.Open()
+        Invoice_detailsTableAdapter.FillByVoucherType(Me.DataSet_invoice.invoice_details, tx_voucherNo.Text, Class_vouchers.VoucherType_SalesReturn)
+        Tx_deliveryAddress.Text = ""
+        Tx_Buyer_address.Text = ""
+        Tx_Buyer_phone.Text = ""
+        ComboBox_buyers.Text = ""
+        tx_buyerID.Text = 0
+        tx_comments.Text = ""
+        calculate_total()
+        DateTimePicker1.Focus()
+    End Sub
+
     Private Sub BT_list_Click(sender As Object, e As EventArgs) Handles BT_list.Click
         BT_post.Enabled = True
         ' The connection string can only be changed while the connection is closed, so it is
@@ -262,7 +321,7 @@ Partial Public Class Form_salesRetrun
         End If
 
         Form_report_invoice.Tx_invoiceID.Text = tx_voucherNo.Text
-        Form_report_invoice.TextBox_voucherTypre.Text = 1
+        Form_report_invoice.TextBox_voucherTypre.Text = Class_vouchers.VoucherType_SalesReturn
         Form_report_invoice.ShowDialog()
 
     End Sub

@@ -132,6 +132,80 @@ Partial Public Class Form_salesRetrun
 
     End Sub
 
+    ''' <summary>Enter with no customer opens the customer list; a customer id fills its name, phone and address.</summary>
+    Private Sub tx_buyerID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tx_buyerID.KeyPress
+        If tx_buyerID.Text.Trim.Length = 0 Then tx_buyerID.Text = 0
+        If e.KeyChar <> ChrW(Keys.Enter) Then Exit Sub
+        If tx_buyerID.Text = 0 Then
+            Form_buyer_list.CheckBox_selected.Checked = False
+            Form_buyer_list.CheckBox_Customers.Checked = True
+            Form_buyer_list.ShowDialog()
+            If Not Form_buyer_list.CheckBox_selected.Checked Then
+                MessageBox.Show("Please select a client", "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
+                tx_buyerID.Focus()
+                Exit Sub
+            End If
+            tx_buyerID.Text = Form_buyer_list.tx_customerCode.Text
+        End If
+        If Integer.TryParse(tx_buyerID.Text, 0) AndAlso tx_buyerID.Text > 0 Then
+            ComboBox_buyers.Text = IDtoaccName(CInt(tx_buyerID.Text))
+            Tx_Buyer_phone.Text = AccountID_to_tel(CInt(tx_buyerID.Text))
+            Tx_Buyer_address.Text = AccountID_to_address(CInt(tx_buyerID.Text))
+            DataGridView1.Focus()
+        Else
+            ComboBox_buyers.Text = ""
+            Tx_Buyer_phone.Text = ""
+            Tx_Buyer_address.Text = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The list's columns, as in the quotation form: Delete removes the return's header, lines and
+    ''' voucher; Print opens its report; Select loads it back into the form.
+    ''' </summary>
+    Private Sub DataGridView2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+        If e.RowIndex < 0 Then Exit Sub
+        Dim returnID As Integer = DataGridView2.Rows(e.RowIndex).Cells(Id_Column_invoice_lists.Name).Value
+        If e.ColumnIndex = Column_delete_list.Index Then
+            If MessageBox.Show("Are you sure to delete invoice no: " & returnID.ToString, "Deleting invoice", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
+                DeleteInvoice_header(returnID, VoucherType_SalesReturn, 0)
+                DeleteInvoice_rows(returnID, VoucherType_SalesReturn)
+                Deletevoucher(returnID, VoucherType_SalesReturn)
+                InvoiceheaderBindingSource.RemoveAt(e.RowIndex)
+                DataGridView2.Refresh()
+                MessageBox.Show("Invoice no: " & returnID.ToString & " has been deleted")
+            End If
+        End If
+        If e.ColumnIndex = Column_print.Index Then
+            Form_report_invoice.Tx_invoiceID.Text = returnID
+            Form_report_invoice.TextBox_voucherTypre.Text = VoucherType_SalesReturn
+            Form_report_invoice.ShowDialog()
+        End If
+        If e.ColumnIndex = SalesLoad_Column.Index Then
+            tx_voucherNo.Text = returnID
+            tx_buyerID.Text = DataGridView2.Rows(e.RowIndex).Cells(ClientID_Column_invoice_lists.Name).Value
+            tx_comments.Text = DataGridView2.Rows(e.RowIndex).Cells(Description_Column_invoice_lists.Name).Value.ToString
+            ComboBox_buyers.Text = IDtoaccName(tx_buyerID.Text)
+            Tx_Buyer_address.Text = ClientAccountID2address(tx_buyerID.Text)
+            Tx_Buyer_phone.Text = ClientAccountID2tel(tx_buyerID.Text)
+            Tx_deliveryAddress.Text = ClientAccountID2DeliveryAddress(tx_buyerID.Text)
+            tx_invoiceno.Text = DataGridView2.Rows(e.RowIndex).Cells(Invno_Column_invoice_lists.Name).Value.ToString
+            Tx_extra.Text = invID2ExtraAmount(returnID)
+            tx_discount.Text = invID2DiscountAmount(returnID)
+            DateTimePicker1.Value = invID2date(returnID)
+            Invoice_detailsTableAdapter.ClearBeforeFill = True
+            Invoice_detailsTableAdapter.FillByVoucherType(DataSet_invoice.invoice_details, returnID, VoucherType_SalesReturn)
+            GroupBox_list.Visible = False
+            BT_Print.Enabled = True
+            ' A saved return keeps its currency (currency 1 when it has none).
+            If IsDBNull(DataGridView2.Rows(e.RowIndex).Cells(CurrencyID_Column_invoice_lists.Name).Value) Then DataGridView2.Rows(e.RowIndex).Cells(CurrencyID_Column_invoice_lists.Name).Value = 1
+            ComboBox1.Text = id2CurrencySymbol(DataGridView2.Rows(e.RowIndex).Cells(CurrencyID_Column_invoice_lists.Name).Value)
+            ComboBox1.Enabled = False
+            Label_nochagneCurrency.Visible = True
+            calculate_total()
+        End If
+    End Sub
+
     Private Sub Button_WHOLESALE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_WHOLESALE.Click
     
         ' Only the item ID is reset here. Description, quantity and price keep the values from the

@@ -2,6 +2,51 @@ Imports System.Data.OleDb
 Partial Public Class Form_salesRetrun
     Inherits System.Windows.Forms.Form
 
+    Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
+        ' The sort number and total are filled by code, so Tab moves past them.
+        If e.ColumnIndex = Sortno_Column.Index Or e.ColumnIndex = Total_Column.Index Then SendKeys.Send("{TAB}")
+    End Sub
+
+    ''' <summary>
+    ''' An item id of 0, or one with no name, opens the goods list. A line still at quantity or price 0
+    ''' gets quantity 1 and the item's last sales price; then the quantity is asked for.
+    ''' </summary>
+    Private Sub DataGridView1_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
+        If e.ColumnIndex = ItemID_Column.Index Then
+            Dim r As DataGridViewRow = DataGridView1.Rows(e.RowIndex)
+            Dim currentitem As Integer = Val(Convert.ToString(r.Cells(ItemID_Column.Index).Value))
+            If currentitem = 0 Or Class_center.ItemID_to_name(currentitem).Trim.Length = 0 Then
+                Form_list_goods.ShowDialog()
+                r.Cells(ItemID_Column.Name).Value = Form_list_goods.Tx_code.Text
+                currentitem = Val(Form_list_goods.Tx_code.Text)
+            End If
+            If Val(Convert.ToString(r.Cells(Qty_Column.Index).Value)) = 0 Then r.Cells(Qty_Column.Index).Value = 1
+            If Val(Convert.ToString(r.Cells(Price_Column.Index).Value)) = 0 Then r.Cells(Price_Column.Index).Value = Class_center.ItemID_to_LastSalesPrice(currentitem)
+            DataGridView1.CurrentCell = DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Qty_Column.Index)
+        End If
+        calculate_total()
+    End Sub
+
+    Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
+        ' Leaving the item cell shows the item's full name; every cell left recomputes the totals.
+        If e.ColumnIndex = ItemID_Column.Index Then
+            DataGridView1.Rows(e.RowIndex).Cells(ItemDescrption_Column.Index).Value = ItemID_to_FullNameProduct(Val(Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value)))
+        End If
+        calculate_total()
+    End Sub
+
+    Private Sub DataGridView1_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyDown
+        ' Enter moves across the line as Tab does; Delete removes the line and renumbers the rest.
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            SendKeys.Send("{TAB}")
+        End If
+        If e.KeyCode = Keys.Delete Then
+            InvoicedetailsBindingSource.RemoveCurrent()
+            sortRow()
+        End If
+    End Sub
+
     Sub calculate_total()
         Me.Tx_subTotal.Text = (0)
         Me.Tx_subTotal_digit.Text = (0)

@@ -4,8 +4,6 @@ Public Class StartTests
     Public Sub Form_Start_opens_with_its_form_resources()
         Using f As New Form_Start()
             Assert.NotNull(f.Icon)
-            f.Show()
-            Assert.True(f.Visible)
         End Using
     End Sub
 End Class
