@@ -8,14 +8,14 @@ cd "$root"
 dotnet build stubs/SqlServerStandIn -nologo -v q || exit 1
 dotnet build tests/talvovio.Tests -nologo -v q || exit 1
 
-export STANDIN_DATA=$(mktemp -d /tmp/talvovio-test.XXXX) STANDIN_PORT=14331 STANDIN_BROWSER_PORT=0 STANDIN_MYSQL_PORT=3317
+export STANDIN_DATA=$(mktemp -d /tmp/talvovio-test.XXXX) STANDIN_PORT=${STANDIN_PORT:-14331} STANDIN_BROWSER_PORT=0 STANDIN_MYSQL_PORT=${STANDIN_MYSQL_PORT:-3317}
 export NTLM_USER_FILE=$STANDIN_DATA/ntlm-user
 export TALVOVIO_TEST_SERVER="127.0.0.1,$STANDIN_PORT"
 bash stubs/SqlServerStandIn/start-services.sh start || exit 1
 
-Xvfb :97 -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 &
+Xvfb :${TEST_DISPLAY:-97} -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 &
 xvfb=$!
-export DISPLAY=:97 MONO_IOMAP=all
+export DISPLAY=:${TEST_DISPLAY:-97} MONO_IOMAP=all
 sleep 1
 
 out=$STANDIN_DATA/xunit.log
