@@ -202,7 +202,7 @@ Partial Public Class Class_center
         End Try
     End Function
 
-    ''' <summary>Creates every table of Class_initial_accounts.TabelSql that the active database lacks, then its initial accounts, currencies and languages.</summary>
+    ''' <summary>Creates every table of Class_initial_accounts.TabelSql that the active database lacks, then its initial accounts, currencies and languages, and brings the tables up to date.</summary>
     Public Shared Function addTables() As Boolean
         For n As Integer = 1 To 58
             AddOneTable(n)
@@ -211,6 +211,8 @@ Partial Public Class Class_center
             execOnDB(ActiveDBConnection(), Class_initial_accounts.addInitialAccounts())
             execOnDB(ActiveDBConnection(), Class_initial_accounts.addInitialCurrency())
             Class_initial_accounts.AddInitiallanguage()
+            ' A new book takes the upgraded table structure at once; Form_Start runs Update_tables only on LocalDB.
+            Class_alters.Update_tables()
             Return True
         Catch ex As Exception
             MsgBox(ex.Message)

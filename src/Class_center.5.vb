@@ -259,12 +259,13 @@ Partial Public Class Class_center
         Return Center5_Execute("update setting01 set print_size_invoice = @size where ID = 1", Center5_Par("@size", _papersize))
     End Function
 
-    ''' <summary>Stores the printer of each paper size, [0prnt] to [3prnt], and the default paper size.</summary>
+    ''' <summary>Stores the printer of each paper size, [0prnt] to [3prnt], and the default paper size, given in the
+    ''' order of Form_invoice_header's list (7 cm, A5, A4, A3) and kept as Form_report_invoice reads it (A5, A4, letter, 7 cm).</summary>
     Public Shared Function Save_to_seting01_PrinterofPsize_inv(ByVal _printer0 As String, ByVal _printer1 As String, ByVal _printer2 As String, ByVal _printer3 As String, ByVal _papersize As Integer) As Boolean
         Center5_seting01_row()
         Return Center5_Execute("update setting01 set [0prnt] = @p0, [1prnt] = @p1, [2prnt] = @p2, [3prnt] = @p3, print_size_invoice = @size where ID = 1",
                                Center5_Par("@p0", If(_printer0, "")), Center5_Par("@p1", If(_printer1, "")), Center5_Par("@p2", If(_printer2, "")),
-                               Center5_Par("@p3", If(_printer3, "")), Center5_Par("@size", _papersize))
+                               Center5_Par("@p3", If(_printer3, "")), Center5_Par("@size", If(_papersize = 0, 3, Math.Min(_papersize - 1, 1))))
     End Function
 
     ''' <summary>Stores the ten letters that stand for the digits 0 to 9 on price labels.</summary>

@@ -32,7 +32,7 @@ Partial Public Class Class_center
             Dim myConverter22 As New ImageConverter
             ' ImageConverter encodes the Image as a byte array. That array, not the Image object,
             ' is what the image column receives.
-            Dim _w() As Byte = DirectCast(myConverter22.ConvertTo(_watermarkImage, GetType(Byte())), Byte())
+            Dim _w() As Byte = If(_watermarkImage Is Nothing, New Byte() {}, DirectCast(myConverter22.ConvertTo(_watermarkImage, GetType(Byte())), Byte()))
 
             ' Size 0 lets the parameter take its length from the byte array. The source column and
             ' row version matter only to a data adapter; a plain command uses just the value.
@@ -190,7 +190,7 @@ Partial Public Class Class_center
             .Connection = _conn22
             .CommandType = CommandType.Text
             Dim myConverter22 As New ImageConverter
-            Dim _w() As Byte = DirectCast(myConverter22.ConvertTo(_logoImage, GetType(Byte())), Byte())
+            Dim _w() As Byte = If(_logoImage Is Nothing, New Byte() {}, DirectCast(myConverter22.ConvertTo(_logoImage, GetType(Byte())), Byte()))
 
             .Parameters.Add(New SqlParameter("@_logoimage", SqlDbType.Image, 0, ParameterDirection.Input, 0, 0, "Print_invoice_footer", DataRowVersion.Current, False, _w, "", "", ""))
             _commandtext = "update profiles  set Print_invoice_footer= @_logoimage where isActive = 1"

@@ -150,6 +150,7 @@ Public Class Form_Start
             Form_CreateBook.ShowDialog()
             If Form_CreateBook.CheckBox_created.Checked = True Then
                 Me.Hide()
+                MDIParent1.ShowDialog()
             Else
                 MsgBox("You should create a company to start!")
                 Application.Exit()

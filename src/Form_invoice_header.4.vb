@@ -58,8 +58,8 @@ Partial Public Class Form_invoice_header
             ComboBox_printer_default_paper_size.Text = r(11)
             TextBox_autobackup_path.Text = r(12)
             Dim ic As New ImageConverter
-            If Not IsDBNull(r(13)) Then PictureBox_footerImage.BackgroundImage = ic.ConvertFrom(r(13))
-            If Not IsDBNull(r(14)) Then PictureBox_watermark.BackgroundImage = ic.ConvertFrom(r(14))
+            If Not IsDBNull(r(13)) AndAlso r(13).Length > 0 Then PictureBox_footerImage.BackgroundImage = ic.ConvertFrom(r(13))
+            If Not IsDBNull(r(14)) AndAlso r(14).Length > 0 Then PictureBox_watermark.BackgroundImage = ic.ConvertFrom(r(14))
             PictureBox_footerImage.BackgroundImageLayout = ImageLayout.Zoom
             PictureBox_watermark.BackgroundImageLayout = ImageLayout.Zoom
         End If

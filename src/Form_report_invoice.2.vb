@@ -21,8 +21,8 @@ Partial Public Class Form_report_invoice
         Invoice_detailsTableAdapter.ClearBeforeFill = True
 
 
-        ' 1 is a purchase, 2 an invoice and 3 a quotation. Any other value loads nothing and
-        ' leaves the title from the previous run.
+        ' 1 is a purchase, 2 an invoice, 3 a quotation and 4 a sales return. Any other value loads
+        ' nothing and leaves the title from the previous run.
         If _invtype = 1 Then ' Purchase
 
 
@@ -48,6 +48,9 @@ Partial Public Class Form_report_invoice
 
 
             __reportTitle = "QUOTATION"
+        ElseIf _invtype = 4 Then
+            Invoice_detailsTableAdapter.FillByVoucherType(Me.DataSet_invoice.invoice_details, Tx_invoiceID.Text, _invtype)
+            __reportTitle = "SALES RETURN"
         End If
 
         txtfiller()
@@ -515,11 +518,9 @@ Partial Public Class Form_report_invoice
 
 
         ps.PaperSize = New PaperSize(ComboBox1.Text, _w, _h)
-        ps.Margins.Left = _ml
-        ps.Margins.Right = _mr
-        ps.Margins.Top = _mt
-        ps.Margins.Bottom = _mb
-        ReportViewer1.PrinterSettings.DefaultPageSettings.PaperSize = ps.PaperSize
+        ' Set, not read back: Mono's PageSettings getters throw while no printer is installed.
+        ps.Margins = New Margins(_ml, _mr, _mt, _mb)
+        ReportViewer1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize(ComboBox1.Text, _w, _h)
         ReportViewer1.PrinterSettings = ps.PrinterSettings
         ReportViewer1.SetPageSettings(ps)
         reportzoom()

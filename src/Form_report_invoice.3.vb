@@ -5,7 +5,7 @@ Partial Public Class Form_report_invoice
     Inherits System.Windows.Forms.Form
 
     ' The callers put the voucher id in Tx_invoiceID and its type (1 purchase, 2 invoice,
-    ' 3 quotation) in TextBox_voucherTypre before ShowDialog.
+    ' 3 quotation, 4 sales return) in TextBox_voucherTypre before ShowDialog.
     Private Sub Form_report_invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CheckBox_afterload.Checked = False
         _invtype = Val(TextBox_voucherTypre.Text)
@@ -82,6 +82,8 @@ Partial Public Class Form_report_invoice
             tx_invoiceno.Text = "Inovice No:" & _invoiceno & " ID:" & Tx_invoiceID.Text
         ElseIf _invtype = 3 Then
             tx_invoiceno.Text = "QUOTATION No: " & _invoiceno & " ID:" & Tx_invoiceID.Text
+        ElseIf _invtype = 4 Then
+            tx_invoiceno.Text = "Return No:" & _invoiceno & " ID:" & Tx_invoiceID.Text
         End If
     End Sub
 

@@ -254,6 +254,8 @@ Partial Public Class Form_sales
     ''' credit clears the buyer only if it still holds 72001, so a buyer already chosen is kept.
     ''' </summary>
     Sub credit_or_cash()
+        ' The designer checks the credit button before the form's boxes hold numbers.
+        If Not IsHandleCreated Then Exit Sub
         If RadioButton_cashInvoice.Checked = True Then
             RadioButton_CreditInvoice.Checked = False
             tx_buyerID.Text = 72001

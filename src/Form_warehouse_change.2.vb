@@ -245,7 +245,7 @@ Partial Public Class Form_warehouse_change
         End If
     End Sub
 
-    Private Sub Form_warehouse_change_Load(sender As Object, e As EventArgs)
+    Private Sub Form_warehouse_change_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The connection is closed first because its connection string cannot be changed while it
         ' is open.
         WarehouseTableAdapter.Connection.Close()

@@ -1,4 +1,5 @@
 Imports System.Drawing.Printing
+Imports System.Data.SqlClient
 
 Partial Public Class Form_warehouse_report
     Inherits System.Windows.Forms.Form
@@ -111,13 +112,21 @@ Partial Public Class Form_warehouse_report
         Button6.Enabled = True
     End Sub
 
-    ' Records whether the cargo row is settled.
+    ' Records whether the cargo row is settled (the warehouse adapter has no update command).
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         For Each r As DataRow In DataSet_warehouse.warehouse.Rows
             If r.Item("id").ToString = _gTx_recno.Text Then
                 r.Item("settled") = CheckBox_IsSettled.Checked
                 r.Item("last_settle_date") = Today
-                WarehouseTableAdapter.Update(r)
+                Dim _conn22 As New SqlConnection()
+                _conn22.ConnectionString = Class_center.ActiveDBConnection()
+                _conn22.Open()
+                Dim _command As New SqlCommand("update warehouse set settled = @settled, last_settle_date = @date where id = @id and deleted = 0", _conn22)
+                _command.Parameters.AddWithValue("@settled", CheckBox_IsSettled.Checked)
+                _command.Parameters.AddWithValue("@date", Today)
+                _command.Parameters.AddWithValue("@id", CInt(_gTx_recno.Text))
+                _command.ExecuteNonQuery()
+                _conn22.Close()
                 MsgBox("وضعیت تسویه بارنامه " & _gTx_recno.Text & " ثبت شد")
                 Exit For
             End If

@@ -101,6 +101,7 @@ Partial Class MDIParent1
         Me.BeginningToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BeginningInventoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AirTravelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GoldLaboratoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VisaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewVisaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TicketToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -799,7 +800,7 @@ Partial Class MDIParent1
         '
         'MenuStrip
         '
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.مدیریتدورههایحسابداریToolStripMenuItem, Me.AccountsToolStripMenuItem, Me.BeginningToolStripMenuItem, Me.AirTravelToolStripMenuItem, Me.REPORTSToolStripMenuItem, Me.SettingToolStripMenuItem, Me.AdministratorToolStripMenuItem, Me.AboutIGreenToolStripMenuItem, Me.Exit_menu})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.مدیریتدورههایحسابداریToolStripMenuItem, Me.AccountsToolStripMenuItem, Me.BeginningToolStripMenuItem, Me.AirTravelToolStripMenuItem, Me.GoldLaboratoryToolStripMenuItem, Me.REPORTSToolStripMenuItem, Me.SettingToolStripMenuItem, Me.AdministratorToolStripMenuItem, Me.AboutIGreenToolStripMenuItem, Me.Exit_menu})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.Name = "MenuStrip"
         Me.MenuStrip.Size = New System.Drawing.Size(1273, 24)
@@ -968,6 +969,12 @@ Partial Class MDIParent1
         Me.AirAgenciesToolStripMenuItem.Name = "AirAgenciesToolStripMenuItem"
         Me.AirAgenciesToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
         Me.AirAgenciesToolStripMenuItem.Text = "Air Agencies"
+        '
+        'GoldLaboratoryToolStripMenuItem
+        '
+        Me.GoldLaboratoryToolStripMenuItem.Name = "GoldLaboratoryToolStripMenuItem"
+        Me.GoldLaboratoryToolStripMenuItem.Size = New System.Drawing.Size(103, 20)
+        Me.GoldLaboratoryToolStripMenuItem.Text = "Gold Laboratory"
         '
         'REPORTSToolStripMenuItem
         '

@@ -124,6 +124,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub air_Button_Expense_entry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles air_Button_Expense_entry.Click
+        BT_Expense_Click(sender, e)
     End Sub
 
     ''' <summary>
@@ -622,27 +623,27 @@ Partial Public Class MDIParent1
         Form_stores.ShowDialog()
     End Sub
 
-    Private Sub StoresToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StoresToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoresToolStripMenuItem.Click
         Form_stores.ShowDialog()
     End Sub
 
-    Private Sub ImportExcelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportExcelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportExcelToolStripMenuItem.Click
         Form_excelImport.ShowDialog()
     End Sub
 
-    Private Sub Bt_items_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bt_items_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_items_new.Click
         Form_goods_new.ShowDialog()
     End Sub
 
-    Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button74.Click
         BT_Invoice_profits_Click(sender, e)
     End Sub
 
-    Private Sub Button75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button75.Click
         Form_sales_items.ShowDialog()
     End Sub
 
-    Private Sub Button76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button76.Click
         Form_hotel_change_bed.ShowDialog()
     End Sub
 

@@ -128,6 +128,7 @@ Partial Class MDIParent1
     Friend WithEvents ToolStripButton_images As System.Windows.Forms.ToolStripButton
     Friend WithEvents BRANCHESToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AirTravelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoldLaboratoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VisaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewVisaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TicketToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -35,6 +35,18 @@ Partial Public Class MDIParent1
         Next
         CheckBox_isstart.Checked = True
 
+        loadCurrencies()
+        StatusLabel_1euroPrice.Text = ""
+        StatusLabel_OneSelectCurrency_dollar.Text = ""
+
+        ToolStripStatusLabel1.Text = "Server: " & Class_center.mmsrv
+        ToolStripStatusLabel2.Text = "Database: " & Class_center.ActiveDataBase()
+        showUser()
+        showProfile()
+    End Sub
+
+    ''' <summary>Fills the home currency box (ComboBox1) with the currencies, the home one selected.</summary>
+    Sub loadCurrencies()
         ComboBox1.Items.Clear()
         For Each _row As DataRow In readTable("select symbol, isbase from currency order by id").Rows
             ComboBox1.Items.Add(_row.Item("symbol").ToString.Trim)
@@ -43,13 +55,10 @@ Partial Public Class MDIParent1
                 StatusLabel_currency.Text = "Home Currency: " & ComboBox1.Text
             End If
         Next
-        StatusLabel_1euroPrice.Text = ""
-        StatusLabel_OneSelectCurrency_dollar.Text = ""
+    End Sub
 
-        ToolStripStatusLabel1.Text = "Server: " & Class_center.mmsrv
-        ToolStripStatusLabel2.Text = "Database: " & Class_center.ActiveDataBase()
-        showUser()
-
+    ''' <summary>Shows the active company profile in GroupBox_profile.</summary>
+    Sub showProfile()
         For Each _row As DataRow In readTable("select Business, OfficeAddress, tel, tel2 from profiles where isActive = 1").Rows
             Label_profile_company.Text = _row.Item("Business").ToString.Trim
             LabelLabel_profile_address.Text = _row.Item("OfficeAddress").ToString.Trim

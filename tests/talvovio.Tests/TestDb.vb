@@ -58,9 +58,8 @@ Public Class Dialogs
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().FullName.EndsWith("MessageBoxForm") Then
                 Texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                Dim buttons = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
-                Dim b = buttons.FirstOrDefault(Function(x) x IsNot Nothing AndAlso x.DialogResult = Answer)
-                If b IsNot Nothing Then b.PerformClick() Else f.Close()
+                ' Mono's message box buttons set the form's DialogResult in their Click handlers, so the answer is set there.
+                f.DialogResult = Answer
             ElseIf f.Modal AndAlso Not _seen.Contains(f) Then
                 _seen.Add(f)
                 If OnDialog IsNot Nothing Then OnDialog(f) Else f.Close()

@@ -1,0 +1,93 @@
+' The main window's handlers that do more than open a form: home currency, password change,
+' deleted-invoice recovery and update of the tables. The window is not shown (closing it ends the program).
+Public Class MainWindowTests
+    <Fact>
+    Public Sub Home_currency_chosen_in_ComboBox1_becomes_the_only_base_currency()
+        TestDb.NewBook()
+        Using f As New MDIParent1()
+            f.loadCurrencies()
+            Assert.Equal("USD", f.ComboBox1.Text)
+            f.ComboBox1.SelectedItem = "EUR"
+            Assert.Equal("Home Currency: EUR", f.StatusLabel_currency.Text)
+        End Using
+        Assert.Equal("EUR", Class_center.BaseCurrencySymbol())
+        Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from currency where isbase = 1")))
+    End Sub
+
+    ''' <summary>Answers each InputBox with the next of the texts.</summary>
+    Private Shared Function InputBoxAnswers(ParamArray texts() As String) As Action(Of Form)
+        Dim queue As New Queue(Of String)(texts)
+        Return Sub(f)
+                   f.Controls.OfType(Of TextBox)().First().Text = queue.Dequeue()
+                   f.BeginInvoke(Sub() f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub Change_your_password_needs_the_current_password_and_the_new_one_twice()
+        TestDb.NewBook()
+        Class_users.AddUser(1, "old1", "tester", "", 1, False)
+        Assert.True(Class_users.LoginUser("tester", "old1"))
+        Try
+            Using f As New MDIParent1()
+                Using d As New Dialogs(InputBoxAnswers("wrong"))
+                    f.ChangeYourPasswordToolStripMenuItem.PerformClick()
+                    Assert.Contains("Password is not correct", d.Texts)
+                End Using
+                Using d As New Dialogs(InputBoxAnswers("old1", "new22", "new2"))
+                    f.ChangeYourPasswordToolStripMenuItem.PerformClick()
+                    Assert.Contains("Please enter password twist same in textbox of passwords", d.Texts)
+                End Using
+                Assert.True(Class_users.LoginUser("tester", "old1"))
+                Using d As New Dialogs(InputBoxAnswers("old1", "new22", "new22"))
+                    f.ChangeYourPasswordToolStripMenuItem.PerformClick()
+                    Assert.Contains("Your password has been changed", d.Texts)
+                End Using
+            End Using
+            Assert.False(Class_users.LoginUser("tester", "old1"))
+            Assert.True(Class_users.LoginUser("tester", "new22"))
+        Finally
+            Class_users.Talvovio_userid = 0
+            Class_users.Talvovio_userName = ""
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Deleted_invoice_is_recovered_unless_a_live_invoice_has_its_number()
+        TestDb.NewBook()
+        TestDb.Scalar("insert into Invoice_header (id, type, deleted, invno) values (7, 2, 0, 'INV-7'), (8, 2, 0, 'INV-8')")
+        Class_invoices.DeleteInvoice_header(7, Class_vouchers.VoucherType_invoice, 0)
+        Class_invoices.DeleteInvoice_header(8, Class_vouchers.VoucherType_invoice, 0)
+        TestDb.Scalar("insert into Invoice_header (id, type, deleted, invno) values (8, 2, 0, 'INV-8')")
+        Dim recoverRow As Action(Of Integer) =
+            Sub(id)
+                Using f As New MDIParent1(), d As New Dialogs()
+                    d.OnDialog = Sub(w)
+                                     Dim grid = w.Controls.OfType(Of DataGridView)().First()
+                                     grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("id").Value = id).Cells(0)
+                                     w.BeginInvoke(Sub()
+                                                       w.Controls.OfType(Of Button)().First(Function(b) b.Text = "Recover").PerformClick()
+                                                       w.Close()
+                                                   End Sub)
+                                 End Sub
+                    f.DeletedInvoicesToolStripMenuItem.PerformClick()
+                    Assert.Contains("Invoice no: " & id & If(id = 7, " has been recovered", " exists"), d.Texts)
+                End Using
+            End Sub
+        recoverRow(7)
+        Assert.True(Class_center.invID2Exits(7))
+        recoverRow(8)
+        Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from Invoice_header where id = 8 and deleted = 0")))
+    End Sub
+
+    <Fact>
+    Public Sub Update_tables_adds_back_a_missing_column()
+        TestDb.NewBook()
+        TestDb.Scalar("alter table profiles drop column lupda")
+        Using f As New MDIParent1(), d As New Dialogs()
+            f.UpdateTablesToolStripMenuItem.PerformClick()
+            Assert.Contains("Data Structures have been updated to the latest version", d.Texts)
+        End Using
+        Assert.NotNull(TestDb.Scalar("select lupda from profiles where isActive = 1"))
+    End Sub
+End Class
