@@ -213,6 +213,7 @@ Partial Public Class Class_center
             Class_initial_accounts.AddInitiallanguage()
             ' A new book takes the upgraded table structure at once; Form_Start runs Update_tables only on LocalDB.
             Class_alters.Update_tables()
+            Class_alters.Update_tables01()
             Return True
         Catch ex As Exception
             MsgBox(ex.Message)

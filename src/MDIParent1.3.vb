@@ -200,9 +200,10 @@ Partial Public Class MDIParent1
     End Sub
 
     ''' <summary>
-    ''' Currency Management: the currency table in a grid. The adapter only inserts (the table has
-    ''' no key), so changed rows are written by id here; which currency is home is chosen in
-    ''' ComboBox1, and rows are not deleted because vouchers keep their currency id.
+    ''' Currency Management: the currency table in a grid, and a button that adds a currency. The
+    ''' adapter only inserts (the table has no key), so changed rows are written by id here; which
+    ''' currency is home is chosen in ComboBox1, and rows are not deleted because vouchers keep
+    ''' their currency id.
     ''' </summary>
     Private Sub CurrencyManagementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrencyManagementToolStripMenuItem.Click, ToolStripButton1.Click, StatusLabel_currency.Click, StatusLabel_1euroPrice.Click, StatusLabel_OneSelectCurrency_dollar.Click
         Dim _currency As New DataSet_currency
@@ -216,7 +217,15 @@ Partial Public Class MDIParent1
         Dim _window As Form = tableWindow("Currency Management", _currency.currency)
         Dim _grid As DataGridView = _window.Controls(0)
         _grid.ReadOnly = False
-        _grid.AllowUserToAddRows = True
+        Dim _add As New Button With {.Text = "Add currency", .Dock = DockStyle.Bottom}
+        _window.Controls.Add(_add)
+        AddHandler _add.Click, Sub()
+                                   Dim _symbol As String = InputBox("Symbol of the new currency:", "Currency Management").Trim
+                                   If _symbol.Length = 0 Then Exit Sub
+                                   Dim _new As DataRow = _currency.currency.NewRow()
+                                   _new("symbol") = _symbol
+                                   _currency.currency.Rows.Add(_new)
+                               End Sub
         _window.ShowDialog(Me)
         _grid.EndEdit()
         For Each _row As DataRow In _currency.currency.Rows
@@ -228,10 +237,6 @@ Partial Public Class MDIParent1
                     New SqlParameter("@id", _row("id")))
                 _row.AcceptChanges()
             End If
-        Next
-        ' A new row left without a symbol is not kept.
-        For Each _row As DataRow In _currency.currency.Select("symbol is null")
-            _row.Delete()
         Next
         _adapter.Update(_currency.currency)
         loadCurrencies()
