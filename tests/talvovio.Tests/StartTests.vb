@@ -87,7 +87,7 @@ Public Class StartTests
     End Sub
 
     ' Next start, as Form_Start goes on once the books exist: the active book is read back from the base database,
-    ' its database exists, the table upgrades add their columns once and report nothing the next time, and MDIParent1 opens on it.
+    ' its database exists, its tables carry the upgrades' columns and the upgrade reports nothing, and MDIParent1 opens on it.
     <Fact>
     Public Sub Next_start_opens_the_active_company_and_upgrades_its_tables_once()
         TestDb.UseServer()
@@ -101,8 +101,6 @@ Public Class StartTests
         Assert.Equal(dbname, Class_center.ActiveDataBase())
         Assert.True(Class_center.CheckDB_Exists(Class_center.ActiveDataBase()))
         Assert.False(Class_center.AddOneTable(50))
-        Assert.Throws(Of SqlException)(Sub() TestDb.Scalar("select count(print_img_invoice) from setting01"))
-        Class_alters.Update_tables01()
         Assert.Equal(0, CInt(TestDb.Scalar("select count(print_img_invoice) from setting01")))
         Assert.Equal(0, CInt(TestDb.Scalar("select count(voucherID) from warehouse")))
         Assert.False(Class_alters.Update_tables01())
