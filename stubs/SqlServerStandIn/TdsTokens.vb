@@ -429,7 +429,7 @@ Public Module TdsTokens
         d = Decimal.Round(d, Math.Min(scale, 28), MidpointRounding.AwayFromZero)
         Dim bits = Decimal.GetBits(d)
         Dim valueScale = (bits(3) >> 16) And &HFF
-        Dim mag = (New BigInteger(CUInt(bits(2))) << 64) + (New BigInteger(CUInt(bits(1))) << 32) + New BigInteger(CUInt(bits(0)))
+        Dim mag = (New BigInteger(CUInt(bits(2) And &HFFFFFFFFL)) << 64) + (New BigInteger(CUInt(bits(1) And &HFFFFFFFFL)) << 32) + New BigInteger(CUInt(bits(0) And &HFFFFFFFFL))
         If scale > valueScale Then mag *= BigInteger.Pow(10, scale - valueScale)
         Dim n = DecimalBytes(precision) - 1
         Dim raw = mag.ToByteArray()
