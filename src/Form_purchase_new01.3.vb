@@ -185,6 +185,7 @@ Partial Class Form_purchase_new01
 
                 c = c + 1
                 InvoicedetailsBindingSource.AddNew()
+                InvoicedetailsBindingSource.MoveLast()
                 ' Rows are addressed by the binding source position, so this assumes the grid row
                 ' index equals the position. A sorted grid would write these values into the wrong
                 ' row.
@@ -197,6 +198,10 @@ Partial Class Form_purchase_new01
                 DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(StoreID_Column.Index).Value = 1
                 DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Price_Column.Index).Value = ws_tx_price.Text
                 DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Qty_Column.Index).Value = 1
+                ' Mono's grid shows a new line twice when it is committed with list events on, so it is committed quietly.
+                InvoicedetailsBindingSource.RaiseListChangedEvents = False
+                InvoicedetailsBindingSource.EndEdit()
+                InvoicedetailsBindingSource.RaiseListChangedEvents = True
             Next
             CheckBox1.Checked = True
             GroupBox_WHOLESALE.Visible = False

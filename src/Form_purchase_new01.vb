@@ -364,6 +364,8 @@ Partial Public Class Form_purchase_new01
     End Sub
 
     Private Sub DataGridView1_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
+        ' Mono leaves the cell while the table is being cleared, when its rows have no line behind them.
+        If DataGridView1.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
         ' Leaving the item cell shows the item's full name; every cell left recomputes the totals.
         If e.ColumnIndex = ItemID_Column.Index Then
             Dim itemID As Integer = IIf(IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value), 0, DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value)
@@ -417,6 +419,7 @@ Partial Public Class Form_purchase_new01
     ''' <summary>Adds a blank line (item, price and quantity 0) and moves to its item cell.</summary>
     Sub AddRow()
         InvoicedetailsBindingSource.AddNew()
+        InvoicedetailsBindingSource.MoveLast()
         Dim r As DataGridViewRow = DataGridView1.Rows(InvoicedetailsBindingSource.Position)
         r.Cells(pricecode_column.Name).Value = 0
         r.Cells(Id_Column.Index).Value = tx_voucherNo.Text
@@ -426,6 +429,10 @@ Partial Public Class Form_purchase_new01
         r.Cells(StoreID_Column.Index).Value = 1
         r.Cells(Price_Column.Index).Value = 0
         r.Cells(Qty_Column.Index).Value = 0
+        ' Mono's grid shows a new line twice when it is committed with list events on, so it is committed quietly.
+        InvoicedetailsBindingSource.RaiseListChangedEvents = False
+        InvoicedetailsBindingSource.EndEdit()
+        InvoicedetailsBindingSource.RaiseListChangedEvents = True
         CheckBox1.Checked = True
         DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(ItemID_Column.Index)
     End Sub

@@ -96,6 +96,7 @@ Partial Public Class Form_qutation
 
         BT_post.Enabled = True
         InvoicedetailsBindingSource.AddNew()
+        InvoicedetailsBindingSource.MoveLast()
 
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Id_Column.Index).Value = 10
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(ItemID_Column.Index).Value = 0
@@ -105,6 +106,10 @@ Partial Public Class Form_qutation
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(StoreID_Column.Index).Value = 1
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Price_Column.Index).Value = 0
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Qty_Column.Index).Value = 0
+        ' Mono's grid shows a new line twice when it is committed with list events on, so it is committed quietly.
+        InvoicedetailsBindingSource.RaiseListChangedEvents = False
+        InvoicedetailsBindingSource.EndEdit()
+        InvoicedetailsBindingSource.RaiseListChangedEvents = True
 
         CheckBox1.Checked = True
     End Sub

@@ -168,6 +168,8 @@ Partial Public Class Form_sales
     End Function
 
     Private Sub DataGridView1_CellLeave(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
+        ' Mono leaves the cell while the table is being cleared, when its rows have no line behind them.
+        If DataGridView1.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
         If e.ColumnIndex = Me.ItemID_Column.Index Then
             ' An empty item id is looked up as 0.
             Dim itemID As Integer = IIf(IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(Me.ItemID_Column.Name).Value), 0, DataGridView1.Rows(e.RowIndex).Cells(Me.ItemID_Column.Index).Value)
@@ -315,6 +317,7 @@ Partial Public Class Form_sales
         BT_post.Enabled = True
 
         Me.InvoicedetailsBindingSource.AddNew()
+        Me.InvoicedetailsBindingSource.MoveLast()
 
         ' (Default row values assignment)
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Me.Id_Column.Index).Value = tx_voucherNo.Text
@@ -327,6 +330,10 @@ Partial Public Class Form_sales
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Me.ItemDescrption_Column.Index).Value = ""
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Me.Price_Column.Index).Value = 0
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Me.Qty_Column.Index).Value = 0
+        ' Mono's grid shows a new line twice when it is committed with list events on, so it is committed quietly.
+        Me.InvoicedetailsBindingSource.RaiseListChangedEvents = False
+        Me.InvoicedetailsBindingSource.EndEdit()
+        Me.InvoicedetailsBindingSource.RaiseListChangedEvents = True
         CheckBox1.Checked = True
 
         ' Entry starts in the item text column of the new row.

@@ -137,9 +137,9 @@ Partial Public Class Form_salesRetrun
 
             Else
 
-                Class_vouchers.insertvouchersdetails(tx_voucherNo.Text, 1, 52, "Sales Return", tx_comments.Text, 0, Tx_Total.Text, 1, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value.Date, user_Id, "", invoice_type, Tx_Total.Text, 0)
+                Class_vouchers.insertvouchersdetails(tx_voucherNo.Text, 1, 52, "Sales Return", tx_comments.Text, Tx_Total.Text, 0, 1, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value.Date, user_Id, "", invoice_type, Tx_Total.Text, 0)
 
-                Class_vouchers.insertvouchersdetails(tx_voucherNo.Text, 2, tx_buyerID.Text, ComboBox_buyers.Text.Trim, tx_comments.Text, Tx_Total.Text, 0, 1, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value.Date, user_Id, "", invoice_type, 0, Tx_Total.Text)
+                Class_vouchers.insertvouchersdetails(tx_voucherNo.Text, 2, tx_buyerID.Text, ComboBox_buyers.Text.Trim, tx_comments.Text, 0, Tx_Total.Text, 1, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value.Date, user_Id, "", invoice_type, 0, Tx_Total.Text)
 
             End If
 

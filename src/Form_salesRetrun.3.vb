@@ -239,6 +239,7 @@ Partial Public Class Form_salesRetrun
                 ' AddNew moves Position to the new item, and that item's grid row is filled
                 ' through this index.
                 InvoicedetailsBindingSource.AddNew()
+                InvoicedetailsBindingSource.MoveLast()
                 'add the item selected previously by user and the number of items in the group
                 DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(pricecode_column.Name).Value = 0
                 DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Id_Column.Index).Value = tx_voucherNo.Text
@@ -248,6 +249,10 @@ Partial Public Class Form_salesRetrun
                 DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(StoreID_Column.Index).Value = 1
                 DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Price_Column.Index).Value = ws_tx_price.Text
                 DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Qty_Column.Index).Value = 1
+                ' Mono's grid shows a new line twice when it is committed with list events on, so it is committed quietly.
+                InvoicedetailsBindingSource.RaiseListChangedEvents = False
+                InvoicedetailsBindingSource.EndEdit()
+                InvoicedetailsBindingSource.RaiseListChangedEvents = True
             Next
             CheckBox1.Checked = True 'use it to save as whole sale
             'remove the popup group box 

@@ -28,6 +28,8 @@ Partial Public Class Form_salesRetrun
     End Sub
 
     Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
+        ' Mono leaves the cell while the table is being cleared, when its rows have no line behind them.
+        If DataGridView1.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
         ' Leaving the item cell shows the item's full name; every cell left recomputes the totals.
         If e.ColumnIndex = ItemID_Column.Index Then
             DataGridView1.Rows(e.RowIndex).Cells(ItemDescrption_Column.Index).Value = ItemID_to_FullNameProduct(Val(Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value)))
@@ -159,6 +161,7 @@ Partial Public Class Form_salesRetrun
     End Sub
     Sub AddRow()
         InvoicedetailsBindingSource.AddNew()
+        InvoicedetailsBindingSource.MoveLast()
         ' The Position of the binding source is used as the grid row index, so grid rows must stay
         ' in the same order as the binding source.
         Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.pricecode_column.Name).Value = 0
@@ -172,6 +175,10 @@ Partial Public Class Form_salesRetrun
         Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.StoreID_Column.Index).Value = 1
         Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.Price_Column.Index).Value = 0
         Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.Qty_Column.Index).Value = 0
+        ' Mono's grid shows a new line twice when it is committed with list events on, so it is committed quietly.
+        Me.InvoicedetailsBindingSource.RaiseListChangedEvents = False
+        Me.InvoicedetailsBindingSource.EndEdit()
+        Me.InvoicedetailsBindingSource.RaiseListChangedEvents = True
         Me.CheckBox1.Checked = True
         Me.DataGridView1.CurrentCell = Me.DataGridView1.Rows(Me.DataGridView1.Rows.Count - 1).Cells(Me.ItemID_Column.Index)
     End Sub

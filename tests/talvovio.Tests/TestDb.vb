@@ -55,6 +55,7 @@ Public Class Dialogs
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs) Handles _timer.Tick
+        _seen.RemoveWhere(Function(f) Not f.Visible)       ' a form shown again (e.g. a default instance) is a new dialog
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().FullName.EndsWith("MessageBoxForm") Then
                 Texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
