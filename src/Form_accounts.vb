@@ -26,7 +26,7 @@ Public Class Form_accounts
     ' checks parents.
     Sub addChildren(ByVal nodes As TreeNodeCollection, ByVal parentID As Integer, ByVal depth As Integer)
         If depth > 8 Then Exit Sub
-        For Each r As DataRow In Me.DataSet_accounts.accounts.Select("parent = " & parentID.ToString, "id")
+        For Each r As DataRow In Me.DataSet_accounts.accounts.Select("[parent] = " & parentID.ToString, "id")
             Dim n As TreeNode = nodes.Add(r("id").ToString & " - " & r("accname").ToString)
             n.Tag = r("id")
             addChildren(n.Nodes, r("id"), depth + 1)

@@ -61,6 +61,7 @@ Partial Public Class Form_goods
         TabControl1.Top = 65
         TabControl1.Left = 8
         TabControl1.Visible = True
+        TabControl1.BringToFront()
         TabControl1.Focus()
         TX_Name.Focus()
     End Sub
@@ -109,6 +110,7 @@ Partial Public Class Form_goods
         TabControl1.Top = 65
         TabControl1.Left = 8
         TabControl1.Visible = True
+        TabControl1.BringToFront()
         TX_Name.Focus()
     End Sub
 

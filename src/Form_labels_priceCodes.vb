@@ -26,6 +26,8 @@ Public Class Form_labels_priceCodes
 
     Sub loadQueue()
         Me.PricecodesTableAdapter.FillByNotPrinted(Me.DataSet_pricecodes.pricecodes)
+        ' Mono raises no DataBindingComplete for a refill, so the item names are filled in here as well.
+        DataGridView1_DataBindingComplete(DataGridView1, Nothing)
     End Sub
 
     ''' <summary>The Item column is not bound; it is filled with the item names once the rows are in.</summary>
