@@ -120,7 +120,6 @@ Partial Class Form_ExistingPassengers
         '
         Me.StaysBindingSource.DataMember = "stays"
         Me.StaysBindingSource.DataSource = Me.DataSet_Stay
-        Me.StaysBindingSource.Sort = "EnterDate"
         '
         'DataSet_Stay
         '

@@ -80,7 +80,6 @@ Partial Class Form_buyer_list
         '
         Me.ClientsBindingSource.DataMember = "clients"
         Me.ClientsBindingSource.DataSource = Me.DataSet_Clients_new
-        Me.ClientsBindingSource.Sort = "name"
         '
         'DataSet_Clients_new
         '

@@ -62,7 +62,6 @@ Partial Class Form_list_accounts
         '
         Me.AccountsBindingSource.DataMember = "accounts"
         Me.AccountsBindingSource.DataSource = Me.DataSet_accounts
-        Me.AccountsBindingSource.Sort = "id"
         '
         'DataSet_accounts
         '

@@ -53,10 +53,15 @@ Public Class Form_journal
             i = DataGridView1.Rows.Count - 1
         End If
         VoucherdtlsBindingSource.AddNew()
+        VoucherdtlsBindingSource.MoveLast()
         Dim last As Integer
         For j As Integer = 0 To DataGridView1.Rows.Count - 1
             DataGridView1.Rows(j).Cells(_Column_sortNo.Index).Value = j + 1
         Next j
+        ' Mono's grid shows a new line twice when it is committed with list events on, so it is committed quietly.
+        VoucherdtlsBindingSource.RaiseListChangedEvents = False
+        VoucherdtlsBindingSource.EndEdit()
+        VoucherdtlsBindingSource.RaiseListChangedEvents = True
         last = DataGridView1.Rows.Count - 1
         DataGridView1.CurrentCell = DataGridView1.Rows(last).Cells(_Column_AccountID.Index)
     End Sub
@@ -93,6 +98,8 @@ Public Class Form_journal
     ''' with id 0 or a blank name opens the account picker.
     ''' </summary>
     Private Sub DataGridView1_CellLeave(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
+        ' Mono leaves the cell while the table is being cleared, when its rows have no line behind them.
+        If DataGridView1.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
         If IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountID.Index).Value) Then
             DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountID.Index).Value = 0
         End If
