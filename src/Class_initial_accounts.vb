@@ -292,7 +292,7 @@ Public Class Class_initial_accounts
                 " [parent] [int] Not NULL," & _
                 "  [acclevel] [int] NULL," & _
                 "  [deldate] [date] NULL," & _
-                "  [deleted] [bit] NULL," & _
+                "  [deleted] [bit] NULL default 0," & _
                 "  [delby] [int] NULL," & _
                 "  [delreason]  [nvarchar](550) NULL," & _
                 "  [accType] [int] NULL," & _

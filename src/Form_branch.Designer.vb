@@ -79,7 +79,6 @@ Partial Class Form_branch
         '
         '_Column_editt
         '
-        Me._Column_editt.DataPropertyName = "id"
         Me._Column_editt.HeaderText = "..."
         Me._Column_editt.Image = Global.talvovio.My.Resources.Resources.Find
         Me._Column_editt.Name = "_Column_editt"

@@ -125,7 +125,7 @@ Partial Class Form_login
         Me.MinimizeBox = False
         Me.Name = "Form_login"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Login to iGreen accounting"
+        Me.Text = "Login"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -150,7 +150,7 @@ Partial Class Form_selectBook
         Me.Controls.Add(Me.DataGridView1)
         Me.Name = "Form_selectBook"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Companies in iGreen accounting"
+        Me.Text = "Companies"
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

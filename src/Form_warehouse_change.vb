@@ -28,6 +28,9 @@ Partial Public Class Form_warehouse_change
             Exit Sub
         End If
 
+        ' The list is shown before its days and amounts are written: Mono makes the rows anew when the list
+        ' first shows, which drops values written into its unbound columns.
+        GB_list.Visible = True
         ProgressBar1.Value = 0
         ProgressBar1.Visible = True
 
@@ -76,7 +79,6 @@ Partial Public Class Form_warehouse_change
         Label_percent.Text = "ثبت خروج بار از انبار"
         Label_percent.Refresh()
 
-        GB_list.Visible = True
         GB_list.Focus()
 
     End Sub

@@ -239,7 +239,6 @@ Partial Class Form_wr_report01
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateTimePicker1.Location = New System.Drawing.Point(0, 360)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(100, 20)
@@ -247,7 +246,6 @@ Partial Class Form_wr_report01
         '
         'DateTimePicker_exit
         '
-        Me.DateTimePicker_exit.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateTimePicker_exit.Location = New System.Drawing.Point(0, 380)
         Me.DateTimePicker_exit.Name = "DateTimePicker_exit"
         Me.DateTimePicker_exit.Size = New System.Drawing.Size(100, 20)

@@ -47,7 +47,7 @@ Partial Class form_Payam
         Me.Name = "form_Payam"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "iGreen accounting"
+        Me.Text = "Message"
         Me.TopMost = True
         Me.ResumeLayout(False)
 

@@ -9,7 +9,7 @@
 ' The schema `standin_meta` keeps sys.databases (table sys_databases, with the names in their original case).
 ' Every column keeps its T-SQL type in its COMMENT ('tsql:nvarchar(50)'), so result metadata reports SQL Server's types.
 ' Backup files (BACKUP DATABASE … TO DISK, also read by RESTORE and by CREATE DATABASE … FOR ATTACH) are the stand-in's
-' own binary format (EngineDb.vb). Windows paths map to the data folder: 'c:\igreen\x.bak' → $STANDIN_DATA/c/igreen/x.bak
+' own binary format (EngineDb.vb). Windows paths map to the data folder: 'c:\data\x.bak' → $STANDIN_DATA/c/data/x.bak
 ' (STANDIN_DATA defaults to <program folder>/data); an absolute Unix path is used as it is.
 Imports System.Collections.Generic
 Imports System.Data

@@ -172,7 +172,7 @@ Partial Public Class Session
 
     ' ================================================================ backup files
     ''' <summary>Where a backup/data file path of the client lives here: an absolute Unix path as it is; a Windows path
-    ''' ('c:\igreen\x.bak') or a relative one under the data folder ($STANDIN_DATA/c/igreen/x.bak), folders created.</summary>
+    ''' ('c:\data\x.bak') or a relative one under the data folder ($STANDIN_DATA/c/data/x.bak), folders created.</summary>
     Friend Shared Function MapPath(p As String) As String
         p = p.Trim()
         If p.StartsWith("/") Then Return p
