@@ -14,6 +14,8 @@ Public Class Form_report_vat
         Invoice_headerTableAdapter.Connection.Close()
         Invoice_headerTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Invoice_headerTableAdapter.Connection.Open()
+        ' Each invoice's total is rewritten from its lines before the list is read.
+        subtotaler()
         Me.Invoice_headerTableAdapter.ClearBeforeFill = True
         Me.Invoice_headerTableAdapter.FillOnlyInvoices(Me.DataSet_invoice.Invoice_header)
 
@@ -28,8 +30,6 @@ Public Class Form_report_vat
             DateTimePicker_to.Value = DataSet_invoice.Invoice_header.Rows(tottot)("date")
 
         End If
-
-        subtotaler()
 
         ' From here on, any change to either picker refills the table for the chosen range.
         CheckBox1.Checked = True

@@ -362,6 +362,7 @@ Partial Class Form_journal
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.AutoGenerateColumns = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me._column_Select, Me._column_hdr_date, Me._column_hdr_journalNo, Me._column_hdr_comments, Me._column_hdr_RefID, Me._Column_delete_hdr})
