@@ -321,6 +321,26 @@ Partial Public Class Class_center
         Return Center6_NextID("select max(voucherID) from visa")
     End Function
 
+    ''' <summary>The next free ticket voucher id.</summary>
+    Public Shared Function LastIDforticketVoucher() As Integer
+        Return Center6_NextID("select max(voucherid) from tickets")
+    End Function
+
+    ''' <summary>
+    ''' Adds one ticket voucher: its date, sales person, remarks, ticket number, the flight (date, number,
+    ''' airline, route, class) and the passenger.
+    ''' </summary>
+    Public Shared Function AddTicket(ByVal _voucherid As Integer, ByVal _entryDate As Date, ByVal _salesperson As Integer, ByVal _remarks As String,
+                                     ByVal _ticketID As Integer, ByVal _goDate As Date, ByVal _goFlightNo As String, ByVal _goAirline As Integer,
+                                     ByVal _goDestination As String, ByVal _passengerID As Integer, ByVal _goClass As Integer) As Boolean
+        Return Center6_Execute("insert into tickets (voucherid, entryDate, Salesperson, remarks, ticketID, GoDate, GoFlightNo, GoAirline, GoDestination, PassengerID, GoClass) " _
+                               & "values (@voucherid, @entryDate, @Salesperson, @remarks, @ticketID, @GoDate, @GoFlightNo, @GoAirline, @GoDestination, @PassengerID, @GoClass)",
+                               Center6_Par("@voucherid", _voucherid), Center6_Par("@entryDate", _entryDate.Date), Center6_Par("@Salesperson", _salesperson),
+                               Center6_Par("@remarks", If(_remarks, "")), Center6_Par("@ticketID", _ticketID), Center6_Par("@GoDate", _goDate.Date),
+                               Center6_Par("@GoFlightNo", If(_goFlightNo, "")), Center6_Par("@GoAirline", _goAirline),
+                               Center6_Par("@GoDestination", If(_goDestination, "")), Center6_Par("@PassengerID", _passengerID), Center6_Par("@GoClass", _goClass))
+    End Function
+
     ''' <summary>
     ''' Adds one passenger. The form passes the last name before the first name. sex is 1 for male
     ''' and 2 for female.
@@ -348,12 +368,13 @@ Partial Public Class Class_center
                                Center6_Par("@passportno", If(_passportno, "")), Center6_Par("@id", _id))
     End Function
 
-    ''' <summary>Adds one passport: its number (serialno), issue and expiry dates, place and country of issue.</summary>
+    ''' <summary>Adds one passport: its number (serialno), issue and expiry dates, place and country of issue, and its scan if any.</summary>
     Public Shared Function Addpassport(ByVal _id As Integer, ByVal _serialno As String, ByVal _issue As Date, ByVal _expire As Date,
-                                       ByVal _place As String, ByVal _country As String) As Boolean
-        Return Center6_Execute("insert into passports (id, serialno, issue, expire, place, country) values (@id, @serialno, @issue, @expire, @place, @country)",
+                                       ByVal _place As String, ByVal _country As String, Optional ByVal _scan As Image = Nothing) As Boolean
+        Return Center6_Execute("insert into passports (id, serialno, issue, expire, place, country, scan) values (@id, @serialno, @issue, @expire, @place, @country, @scan)",
                                Center6_Par("@id", _id), Center6_Par("@serialno", If(_serialno, "")), Center6_Par("@issue", _issue.Date),
-                               Center6_Par("@expire", _expire.Date), Center6_Par("@place", If(_place, "")), Center6_Par("@country", If(_country, "")))
+                               Center6_Par("@expire", _expire.Date), Center6_Par("@place", If(_place, "")), Center6_Par("@country", If(_country, "")),
+                               Center6_ImagePar("@scan", _scan))
     End Function
 
     ''' <summary>The next free room id.</summary>

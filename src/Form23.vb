@@ -43,11 +43,38 @@ Public Class Form23
     End Sub
 
 
+    ''' <summary>The lines of the account in tx_CashID, in the report.</summary>
     Sub showstatement()
-
+        Me.voucher_dtlsTableAdapter.FillByAccountID(Me.DataSet_journal.voucher_dtls, CInt(Val(tx_CashID.Text)))
+        Me.ReportViewer1.RefreshReport()
     End Sub
 
     Private Sub Button_statement_Click(sender As Object, e As EventArgs) Handles Button_statement.Click
+        showstatement()
+    End Sub
 
+    ''' <summary>List and Select from chart of accounts pick the account as the statement of accounts form does.</summary>
+    Private Sub Button_S_Client_Click(sender As Object, e As EventArgs) Handles Button_S_Client.Click
+        Form_buyer_list.CheckBox_selected.Checked = False
+        Form_buyer_list.ShowDialog()
+        If Form_buyer_list.CheckBox_selected.Checked Then
+            tx_CashID.Text = Form_buyer_list.tx_customerCode.Text
+            ComboBox_buyers.Text = Form_buyer_list.tx_customerName.Text
+            showstatement()
+        End If
+    End Sub
+
+    Private Sub Button_S_chartofAccounts_Click(sender As Object, e As EventArgs) Handles Button_S_chartofAccounts.Click
+        Form_list_accounts.CheckBox_selected.Checked = False
+        Form_list_accounts.ShowDialog()
+        If Form_list_accounts.CheckBox_selected.Checked Then
+            tx_CashID.Text = Form_list_accounts.TextBox_accountID.Text
+            ComboBox_buyers.Text = Form_list_accounts.TextBox_AccountName.Text
+            showstatement()
+        End If
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ReportViewer1.PrintDialog()
     End Sub
 End Class

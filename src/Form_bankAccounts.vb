@@ -48,6 +48,16 @@ Public Class Form_bankAccounts
         End If
     End Sub
 
+    ''' <summary>Picks the group account the bank accounts go under, as the POS form picks its bank account.</summary>
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Form_list_accounts.CheckBox_selected.Checked = False
+        Form_list_accounts.ShowDialog()
+        If Form_list_accounts.CheckBox_selected.Checked = True Then
+            Tx_bank_account_debit_pos.Text = Form_list_accounts.TextBox_accountID.Text
+            Tx_bank_account_debit_pos_name.Text = Form_list_accounts.TextBox_AccountName.Text
+        End If
+    End Sub
+
     Private Sub Tx_bank_account_debit_pos_name_TextChanged(sender As Object, e As EventArgs) Handles Tx_bank_account_debit_pos_name.TextChanged
         GroupBox1.Text = "New Bank Account under group account: " + Tx_bank_account_debit_pos.Text.ToString + " " + Tx_bank_account_debit_pos_name.Text
 

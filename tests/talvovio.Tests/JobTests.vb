@@ -326,7 +326,7 @@ Public Class JobTests
         Using d As New Dialogs(), f As New Form_ticket()
             f.Show()
             f.BT_NEW_TICKET.PerformClick()
-            Assert.Equal(CStr(Class_center.LastIDforvisaVoucher()), f.tx_voucherid.Text)
+            Assert.Equal(CStr(Class_center.LastIDforticketVoucher()), f.tx_voucherid.Text)
             f.ComboBox_salesperson.SelectedItem = "2"
             Assert.Equal("Sara Lind", f.Label_salespersons.Text)
         End Using
