@@ -20,7 +20,7 @@ sleep 1
 
 out=$STANDIN_DATA/xunit.log
 mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
-  tests/talvovio.Tests/bin/Debug/net48/talvovio.Tests.dll -parallel none -noshadow "$@" 2>&1 | tee "$out"
+  tests/talvovio.Tests/bin/Debug/net48/talvovio.Tests.dll -parallel none -noshadow -noappdomain "$@" 2>&1 | tee "$out"
 rc=${PIPESTATUS[0]}
 
 kill $xvfb 2>/dev/null

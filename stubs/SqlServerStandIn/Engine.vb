@@ -4,7 +4,8 @@
 ' MariaDB it needs (mysqld options): --lower-case-table-names=1 --character-set-server=utf8mb4
 '   --collation-server=utf8mb4_general_ci --max-allowed-packet=256M (images). The session sets its own
 '   sql_mode = STRICT_ALL_TABLES,NO_ENGINE_SUBSTITUTION,ERROR_FOR_DIVISION_BY_ZERO
-'   (a global --sql-mode with the same value does no harm).
+'   (a global --sql-mode with the same value does no harm). --max-connections well above 151: the program leaves many
+'   connections open until they are collected, and each is one session with a MariaDB connection of its own.
 ' Each SQL Server database is one MariaDB schema (utf8mb4_general_ci: case- and trailing-space-insensitive like CI_AS).
 ' The schema `standin_meta` keeps sys.databases (table sys_databases, with the names in their original case).
 ' Every column keeps its T-SQL type in its COMMENT ('tsql:nvarchar(50)'), so result metadata reports SQL Server's types.
@@ -42,6 +43,7 @@ Partial Public Class Session
     Public Sub New(mysqlConnectionString As String)
         Dim b As New MySqlConnectionStringBuilder(mysqlConnectionString)
         b.UseAffectedRows = False
+        b.Pooling = False               ' each session keeps its own MariaDB connection for its lifetime
         b.AllowUserVariables = True
         b.DefaultCommandTimeout = 0
         b.GuidFormat = MySqlGuidFormat.None

@@ -58,7 +58,7 @@ if ! mysql_up; then
     nohup mysqld --no-defaults --datadir="$DATA/mysql" --socket="$SOCK" --port="$MYSQL_PORT" --bind-address=127.0.0.1 \
         --pid-file="$DATA/mysqld.pid" --log-error="$DATA/mysqld.log" --user=root \
         --lower-case-table-names=1 --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \
-        --max-allowed-packet=256M --sql-mode="$SQL_MODE" > /dev/null 2>&1 &
+        --max-allowed-packet=256M --max-connections=4000 --sql-mode="$SQL_MODE" > /dev/null 2>&1 &
     for _ in $(seq 1 150); do mysql_up && break; sleep 0.2; done
     mysql_up || { echo "MariaDB did not start; see $DATA/mysqld.log" >&2; exit 1; }
 fi

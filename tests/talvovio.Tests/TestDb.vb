@@ -18,7 +18,10 @@ Public Module TestDb
             Assert.True(Class_center.AddTablesToBase())
         End If
         Dim code As Integer = CInt(Class_center.LastIDforBooks())
-        Assert.True(Class_center.createBook(code, Class_center.LastNameforBooks(), "Company " & code, "", "", "", "", "", ""))
+        Using d As New Dialogs()
+            Dim created As Boolean = Class_center.createBook(code, Class_center.LastNameforBooks(), "Company " & code, "", "", "", "", "", "")
+            Assert.True(created, String.Join(" / ", d.Texts))
+        End Using
         Assert.True(Class_center.addTables())
         Class_alters.Update_tables01()
         Return Class_center.ActiveDataBase()
@@ -47,6 +50,8 @@ Public Class Dialogs
     Private WithEvents _timer As New Timer With {.Interval = 50}
 
     Public Sub New(Optional onDialog As Action(Of Form) = Nothing)
+        ' A quit that an earlier form posted (Application.Exit) would end the next modal loop at once.
+        Application.DoEvents()
         Me.OnDialog = onDialog
         For Each f As Form In Application.OpenForms
             _seen.Add(f)
