@@ -1,4 +1,13 @@
+''' <summary>
+''' Cash payment voucher. Form_cash_receipt and Form_paidCharges inherit it and set in their
+''' constructors the voucher type, reference prefix, name and which line is debited.
+''' </summary>
 Public Class Form_cash_payment
+    Protected VoucherType As Integer = Class_vouchers.VoucherType_Cash_payment
+    Protected RefPrefix As String = "CP-"
+    Protected VoucherName As String = "Cash Payment"
+    ''' <summary>True where the cash or bank account is debited (a receipt), else the other account.</summary>
+    Protected CashDebited As Boolean = False
 
     Private Sub Form_cash_payment_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Bt_new_Click(sender, e)
@@ -10,7 +19,7 @@ Public Class Form_cash_payment
     ''' </summary>
     Private Sub Bt_new_Click(sender As Object, e As EventArgs) Handles Bt_new.Click
         tx_voucherNo.Text = Class_center.LastIDforJournalEntry()
-        Tx_RefID.Text = "CP-" & tx_voucherNo.Text
+        Tx_RefID.Text = RefPrefix & tx_voucherNo.Text
         DateTimePicker1.Value = Today
         Dim listofCurrencies_ As List(Of String) = Class_center.listofCurrencies()
         Dim sym As String = Class_center.BaseCurrencySymbol()
@@ -54,7 +63,8 @@ Public Class Form_cash_payment
     End Sub
 
     ''' <summary>
-    ''' Posts the voucher: a header of type VoucherType_Cash_payment and two lines, the payee debited first and the cash or bank account credited. The
+    ''' Posts the voucher: a header of type VoucherType, its number in the header's field for that type, and two lines,
+    ''' the one debited first (the cash or bank account where CashDebited, else the other account) and the other credited. The
     ''' statement of account shows it under both accounts.
     ''' </summary>
     Private Sub BT_post_Click(sender As Object, e As EventArgs) Handles BT_post.Click
@@ -71,22 +81,32 @@ Public Class Form_cash_payment
 
         Dim voucherid As Integer = Class_center.LastIDforJournalEntry()
         tx_voucherNo.Text = voucherid
-        Tx_RefID.Text = "CP-" & voucherid.ToString
+        Tx_RefID.Text = RefPrefix & voucherid.ToString
         Dim amount As Decimal = CDec(Tx_amount.Text)
         Dim accountID As Integer = CInt(tx_accountID.Text)
         Dim cashID As Integer = CInt(tx_CashID.Text)
         Dim curr_id As Integer = Class_center.CurrencySymbol2id(ComboBox1.Text)
         Dim userid As Integer = Class_users.Talvovio_userid
 
+        Dim debitID As Integer = accountID, debitName As String = Tx_accountName.Text
+        Dim creditID As Integer = cashID, creditName As String = Tx_CashAccountName.Text
+        If CashDebited Then
+            debitID = cashID : debitName = Tx_CashAccountName.Text
+            creditID = accountID : creditName = Tx_accountName.Text
+        End If
+        Dim crID As Integer = If(VoucherType = Class_vouchers.VoucherType_Cash_Receive, voucherid, 0)
+        Dim cpID As Integer = If(VoucherType = Class_vouchers.VoucherType_Cash_payment, voucherid, 0)
+        Dim exID As Integer = If(VoucherType = Class_vouchers.VoucherType_expense_payment, voucherid, 0)
+
         If Class_vouchers.insertvouchersHeader(voucherid, voucherid, Tx_RefID.Text, False, DateTimePicker1.Value, Now, userid, tx_comments.Text, _
-                                               Class_vouchers.VoucherType_Cash_payment, 0, curr_id, 1, "", 0, 0, 0, voucherid, 0, 0, 0, 0, 0) Then
+                                               VoucherType, 0, curr_id, 1, "", crID, 0, 0, cpID, 0, exID, 0, 0, 0) Then
             ' The first line is the one debited.
-            Class_vouchers.insertvouchersdetails(voucherid, 1, accountID, Tx_accountName.Text, Tx_RefID.Text, amount, 0, 0, curr_id, 1, ComboBox1.Text, voucherid, DateTimePicker1.Value, userid, Tx_CashAccountName.Text, Class_vouchers.VoucherType_Cash_payment, amount, 0)
-            Class_vouchers.insertvouchersdetails(voucherid, 2, cashID, Tx_CashAccountName.Text, Tx_RefID.Text, 0, amount, 0, curr_id, 1, ComboBox1.Text, voucherid, DateTimePicker1.Value, userid, Tx_accountName.Text, Class_vouchers.VoucherType_Cash_payment, 0, amount)
-            MsgBox("Cash Payment " & Tx_RefID.Text & " has been saved")
+            Class_vouchers.insertvouchersdetails(voucherid, 1, debitID, debitName, Tx_RefID.Text, amount, 0, 0, curr_id, 1, ComboBox1.Text, voucherid, DateTimePicker1.Value, userid, creditName, VoucherType, amount, 0)
+            Class_vouchers.insertvouchersdetails(voucherid, 2, creditID, creditName, Tx_RefID.Text, 0, amount, 0, curr_id, 1, ComboBox1.Text, voucherid, DateTimePicker1.Value, userid, debitName, VoucherType, 0, amount)
+            MsgBox(VoucherName & " " & Tx_RefID.Text & " has been saved")
             Bt_new_Click(sender, e)
         Else
-            MsgBox("Cash Payment has not been saved !")
+            MsgBox(VoucherName & " has not been saved !")
         End If
     End Sub
 End Class

@@ -11,10 +11,15 @@ Public Class Form_list_accounts
         Me.AccountsTableAdapter.Connection.Close()
         Me.AccountsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.AccountsTableAdapter.Connection.Open()
-        Me.AccountsTableAdapter.Fill(Me.DataSet_accounts.accounts)
+        fillAccounts()
         ' Sorted once the rows are in: Mono refuses a sort set while the form is being built.
         Me.AccountsBindingSource.Sort = "id"
         TextBox_filter.Focus()
+    End Sub
+
+    ''' <summary>All accounts; Form_list_accounts_Assets fills its own.</summary>
+    Protected Overridable Sub fillAccounts()
+        Me.AccountsTableAdapter.Fill(Me.DataSet_accounts.accounts)
     End Sub
 
     ''' <summary>Shows the accounts whose name or number contains the typed text.</summary>
