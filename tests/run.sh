@@ -19,7 +19,7 @@ export DISPLAY=:${TEST_DISPLAY:-97} MONO_IOMAP=all
 sleep 1
 
 out=$STANDIN_DATA/xunit.log
-mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
+timeout 1800 mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
   tests/talvovio.Tests/bin/Debug/net48/talvovio.Tests.dll -parallel none -noshadow -noappdomain "$@" 2>&1 | tee "$out"
 rc=${PIPESTATUS[0]}
 
@@ -30,6 +30,9 @@ failed=$(grep -oE 'Failed: [0-9]+' "$out" | tail -1 | grep -oE '[0-9]+')
 errors=$(grep -oE 'Errors: [0-9]+' "$out" | tail -1 | grep -oE '[0-9]+')
 skipped=$(grep -oE 'Skipped: [0-9]+' "$out" | tail -1 | grep -oE '[0-9]+')
 total=${total:-0}; failed=$(( ${failed:-0} + ${errors:-0} )); skipped=${skipped:-0}
+# The runner's totals decide; its exit code only where it printed none (WinForms finalizers may throw at Mono's
+# shutdown, after the totals are out).
+[ "$total" -gt 0 ] && rc=0
 rm -rf "$STANDIN_DATA"
 echo "$(( total - failed - skipped )) passed, $failed failed"
 [ "$rc" -eq 0 ] && [ "$failed" -eq 0 ] && [ "$total" -gt 0 ]
