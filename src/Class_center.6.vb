@@ -26,18 +26,18 @@ Partial Public Class Class_center
                                         ByVal _country As String, ByVal _TRAno As String, ByVal _color As String, ByVal _fixedprc As Boolean,
                                         ByVal _description As String, ByVal _service As Boolean, ByVal _lastPurchasePrice As Decimal,
                                         ByVal _lastSalesPrice As Decimal, ByVal _beginningPrice As Decimal) As Boolean
-        Return Center6_Execute("insert into items (id, barcode2, name, model, brand, barcode1, partno, image, country, TRAno, color, fixedprc, " _
+        Return center_Execute("insert into items (id, barcode2, name, model, brand, barcode1, partno, image, country, TRAno, color, fixedprc, " _
                                & "description, Service, LastPurchasePrice, LastSalesPrice, beginningPrice, deleted) values (@id, @barcode2, " _
                                & "@name, @model, @brand, @barcode1, @partno, @image, @country, @TRAno, @color, @fixedprc, @description, " _
                                & "@Service, @LastPurchasePrice, @LastSalesPrice, @beginningPrice, 0)",
-                               Center6_Par("@id", _id), Center6_Par("@barcode2", If(_itemCode, "").Trim), Center6_Par("@name", If(_name, "").Trim),
-                               Center6_Par("@model", If(_model, "").Trim), Center6_Par("@brand", If(_brand, "").Trim),
-                               Center6_Par("@barcode1", If(_barcode1, "").Trim), Center6_Par("@partno", If(_partno, "").Trim),
-                               Center6_ImagePar("@image", _image), Center6_Par("@country", If(_country, "").Trim),
-                               Center6_Par("@TRAno", If(_TRAno, "").Trim), Center6_Par("@color", If(_color, "").Trim),
-                               Center6_Par("@fixedprc", _fixedprc), Center6_Par("@description", If(_description, "")),
-                               Center6_Par("@Service", _service), Center6_Par("@LastPurchasePrice", _lastPurchasePrice),
-                               Center6_Par("@LastSalesPrice", _lastSalesPrice), Center6_Par("@beginningPrice", _beginningPrice))
+                               center_Par("@id", _id), center_Par("@barcode2", If(_itemCode, "").Trim), center_Par("@name", If(_name, "").Trim),
+                               center_Par("@model", If(_model, "").Trim), center_Par("@brand", If(_brand, "").Trim),
+                               center_Par("@barcode1", If(_barcode1, "").Trim), center_Par("@partno", If(_partno, "").Trim),
+                               Center6_ImagePar("@image", _image), center_Par("@country", If(_country, "").Trim),
+                               center_Par("@TRAno", If(_TRAno, "").Trim), center_Par("@color", If(_color, "").Trim),
+                               center_Par("@fixedprc", _fixedprc), center_Par("@description", If(_description, "")),
+                               center_Par("@Service", _service), center_Par("@LastPurchasePrice", _lastPurchasePrice),
+                               center_Par("@LastSalesPrice", _lastSalesPrice), center_Par("@beginningPrice", _beginningPrice))
     End Function
 
     ''' <summary>
@@ -49,34 +49,34 @@ Partial Public Class Class_center
                                            ByVal _image As Image, ByVal _country As String, ByVal _TRAno As String, ByVal _color As String,
                                            ByVal _fixedprc As Boolean, ByVal _description As String, ByVal _service As Boolean,
                                            ByVal _lastPurchasePrice As Decimal, ByVal _lastSalesPrice As Decimal, ByVal _beginningPrice As Decimal) As Boolean
-        Return Center6_Execute("update items set barcode2 = @barcode2, name = @name, model = @model, brand = @brand, barcode1 = @barcode1, " _
+        Return center_Execute("update items set barcode2 = @barcode2, name = @name, model = @model, brand = @brand, barcode1 = @barcode1, " _
                                & "partno = @partno, image = @image, country = @country, TRAno = @TRAno, color = @color, fixedprc = @fixedprc, " _
                                & "description = @description, Service = @Service, LastPurchasePrice = @LastPurchasePrice, " _
                                & "LastSalesPrice = @LastSalesPrice, beginningPrice = @beginningPrice where id = @id and deleted = 0",
-                               Center6_Par("@barcode2", If(_itemCode, "").Trim), Center6_Par("@name", If(_name, "").Trim),
-                               Center6_Par("@model", If(_model, "").Trim), Center6_Par("@brand", If(_brand, "").Trim),
-                               Center6_Par("@barcode1", If(_barcode1, "").Trim), Center6_Par("@partno", If(_partno, "").Trim),
-                               Center6_ImagePar("@image", _image), Center6_Par("@country", If(_country, "").Trim),
-                               Center6_Par("@TRAno", If(_TRAno, "").Trim), Center6_Par("@color", If(_color, "").Trim),
-                               Center6_Par("@fixedprc", _fixedprc), Center6_Par("@description", If(_description, "")),
-                               Center6_Par("@Service", _service), Center6_Par("@LastPurchasePrice", _lastPurchasePrice),
-                               Center6_Par("@LastSalesPrice", _lastSalesPrice), Center6_Par("@beginningPrice", _beginningPrice),
-                               Center6_Par("@id", _id))
+                               center_Par("@barcode2", If(_itemCode, "").Trim), center_Par("@name", If(_name, "").Trim),
+                               center_Par("@model", If(_model, "").Trim), center_Par("@brand", If(_brand, "").Trim),
+                               center_Par("@barcode1", If(_barcode1, "").Trim), center_Par("@partno", If(_partno, "").Trim),
+                               Center6_ImagePar("@image", _image), center_Par("@country", If(_country, "").Trim),
+                               center_Par("@TRAno", If(_TRAno, "").Trim), center_Par("@color", If(_color, "").Trim),
+                               center_Par("@fixedprc", _fixedprc), center_Par("@description", If(_description, "")),
+                               center_Par("@Service", _service), center_Par("@LastPurchasePrice", _lastPurchasePrice),
+                               center_Par("@LastSalesPrice", _lastSalesPrice), center_Par("@beginningPrice", _beginningPrice),
+                               center_Par("@id", _id))
     End Function
 
     ''' <summary>True when an item that is not deleted has this barcode.</summary>
     Public Shared Function ItemBarcode_exists(ByVal _barcode As String) As Boolean
-        Return Center6_FirstRow("select id from items where barcode1 = @barcode1 and deleted = 0", Center6_Par("@barcode1", If(_barcode, ""))) IsNot Nothing
+        Return center_FirstRow("select id from items where barcode1 = @barcode1 and deleted = 0", center_Par("@barcode1", If(_barcode, ""))) IsNot Nothing
     End Function
 
     ''' <summary>True when an item that is not deleted has this id.</summary>
     Public Shared Function ItemID_exists(ByVal _id As Integer) As Boolean
-        Return Center6_FirstRow("select id from items where id = @id and deleted = 0", Center6_Par("@id", _id)) IsNot Nothing
+        Return center_FirstRow("select id from items where id = @id and deleted = 0", center_Par("@id", _id)) IsNot Nothing
     End Function
 
     ''' <summary>The name of the item, or "" for an unknown id.</summary>
     Public Shared Function ItemID_to_name(ByVal _id As Integer) As String
-        Dim r As Object = Center6_FirstValue("select name from items where id = @id", Center6_Par("@id", _id))
+        Dim r As Object = center_FirstValue("select name from items where id = @id", center_Par("@id", _id))
         Return IIf(IsDBNull(r), "", r)
     End Function
 
@@ -85,7 +85,7 @@ Partial Public Class Class_center
     ''' Blue". An unknown id gives "", which the forms take as "no such item".
     ''' </summary>
     Public Shared Function ItemID_to_FullNameProduct(ByVal _id As Integer) As String
-        Dim r() As Object = Center6_FirstRow("select name, brand, model, color from items where id = @id", Center6_Par("@id", _id))
+        Dim r() As Object = center_FirstRow("select name, brand, model, color from items where id = @id", center_Par("@id", _id))
         If r Is Nothing Then Return ""
         Dim _full As String = ""
         For Each v As Object In r
@@ -96,41 +96,41 @@ Partial Public Class Class_center
 
     ''' <summary>The description (comments) of the item, or "".</summary>
     Public Shared Function ItemID_to_description(ByVal _id As Integer) As String
-        Dim r As Object = Center6_FirstValue("select description from items where id = @id", Center6_Par("@id", _id))
+        Dim r As Object = center_FirstValue("select description from items where id = @id", center_Par("@id", _id))
         Return IIf(IsDBNull(r), "", r)
     End Function
 
     ''' <summary>The colour of the item, or "".</summary>
     Public Shared Function ItemID_to_color(ByVal _id As Integer) As String
-        Dim r As Object = Center6_FirstValue("select color from items where id = @id", Center6_Par("@id", _id))
+        Dim r As Object = center_FirstValue("select color from items where id = @id", center_Par("@id", _id))
         Return IIf(IsDBNull(r), "", r)
     End Function
 
     ''' <summary>The stored picture bytes of the item, or DBNull.Value when it has none or the id is unknown.</summary>
     Public Shared Function ItemID_to_image(ByVal _id As Integer) As Object
-        Return Center6_FirstValue("select image from items where id = @id", Center6_Par("@id", _id))
+        Return center_FirstValue("select image from items where id = @id", center_Par("@id", _id))
     End Function
 
     ''' <summary>The stored quantity on hand, or 0.</summary>
     Public Shared Function ItemID_to_QtyOnHand(ByVal _id As Integer) As Decimal
-        Dim r As Object = Center6_FirstValue("select QtyOnHand from items where id = @id", Center6_Par("@id", _id))
+        Dim r As Object = center_FirstValue("select QtyOnHand from items where id = @id", center_Par("@id", _id))
         Return IIf(IsDBNull(r), 0, r)
     End Function
 
     ''' <summary>Writes the quantity on hand of the item.</summary>
     Public Shared Function ItemID_UpdateQtyOnHand(ByVal _id As Integer, ByVal _qty As Decimal) As Boolean
-        Return Center6_Execute("update items set QtyOnHand = @QtyOnHand where id = @id", Center6_Par("@QtyOnHand", _qty), Center6_Par("@id", _id))
+        Return center_Execute("update items set QtyOnHand = @QtyOnHand where id = @id", center_Par("@QtyOnHand", _qty), center_Par("@id", _id))
     End Function
 
     ''' <summary>Total quantity of the item on purchase lines (vtype 1) that are not deleted, or 0.</summary>
     Public Shared Function ItemID_to_PurchaseQTY(ByVal _id As Integer) As Decimal
-        Dim r As Object = Center6_FirstValue("select sum(qty) from invoice_details where itemid = @itemid and vtype = 1 and deleted = 0", Center6_Par("@itemid", _id))
+        Dim r As Object = center_FirstValue("select sum(qty) from invoice_details where itemid = @itemid and vtype = 1 and deleted = 0", center_Par("@itemid", _id))
         Return IIf(IsDBNull(r), 0, r)
     End Function
 
     ''' <summary>Total quantity of the item on sales lines (vtype 2) that are not deleted, or 0.</summary>
     Public Shared Function ItemID_to_SalesQTY(ByVal _id As Integer) As Decimal
-        Dim r As Object = Center6_FirstValue("select sum(qty) from invoice_details where itemid = @itemid and vtype = 2 and deleted = 0", Center6_Par("@itemid", _id))
+        Dim r As Object = center_FirstValue("select sum(qty) from invoice_details where itemid = @itemid and vtype = 2 and deleted = 0", center_Par("@itemid", _id))
         Return IIf(IsDBNull(r), 0, r)
     End Function
 
@@ -163,25 +163,25 @@ Partial Public Class Class_center
     ''' The purchase number (purno) of a serial with this IMEI, or "none" when no purchase holds it.
     ''' </summary>
     Public Shared Function IMEIExist(ByVal _imei As String) As String
-        Dim r() As Object = Center6_FirstRow("select purno from serials where imei = @imei", Center6_Par("@imei", If(_imei, "").Trim))
+        Dim r() As Object = center_FirstRow("select purno from serials where imei = @imei", center_Par("@imei", If(_imei, "").Trim))
         If r Is Nothing Then Return "none"
         Return IIf(IsDBNull(r(0)), "", r(0))
     End Function
 
     ''' <summary>The item id of the serial with this IMEI that is still in stock (exist = 1), or 0.</summary>
     Public Shared Function IMEI2itemid(ByVal _imei As String) As Integer
-        Dim r As Object = Center6_FirstValue("select itemid from serials where imei = @imei and exist = 1", Center6_Par("@imei", If(_imei, "").Trim))
+        Dim r As Object = center_FirstValue("select itemid from serials where imei = @imei and exist = 1", center_Par("@imei", If(_imei, "").Trim))
         Return IIf(IsDBNull(r), 0, r)
     End Function
 
     ''' <summary>True when a serial with this IMEI is still in stock (exist = 1), so it can be sold.</summary>
     Public Shared Function IMEI2QtyExist(ByVal _imei As String) As Boolean
-        Return Center6_FirstRow("select itemid from serials where imei = @imei and exist = 1", Center6_Par("@imei", If(_imei, "").Trim)) IsNot Nothing
+        Return center_FirstRow("select itemid from serials where imei = @imei and exist = 1", center_Par("@imei", If(_imei, "").Trim)) IsNot Nothing
     End Function
 
     ''' <summary>The sales price of the price code with this id, or 0.</summary>
     Public Shared Function PriceCodeIDtoSalesPrice(ByVal _id As Integer) As Decimal
-        Dim r As Object = Center6_FirstValue("select salesPrice from pricecodes where id = @id", Center6_Par("@id", _id))
+        Dim r As Object = center_FirstValue("select salesPrice from pricecodes where id = @id", center_Par("@id", _id))
         Return IIf(IsDBNull(r), 0, r)
     End Function
 
@@ -190,7 +190,7 @@ Partial Public Class Class_center
     ''' price as beginning price, the same fallback the profit calculation uses.
     ''' </summary>
     Public Shared Function Stp_Updateitems_beginningPrice() As Boolean
-        Return Center6_Execute("update items set beginningPrice = LastPurchasePrice where (beginningPrice is null or beginningPrice = 0) " _
+        Return center_Execute("update items set beginningPrice = LastPurchasePrice where (beginningPrice is null or beginningPrice = 0) " _
                                & "and LastPurchasePrice is not null and deleted = 0")
     End Function
 
@@ -204,9 +204,9 @@ Partial Public Class Class_center
     ''' highest uid: with 7 the highest, three new lines get 8, 9 and 10.
     ''' </summary>
     Public Shared Function UpdateUIDforpurchasediTems() As Boolean
-        Return Center6_Execute("Declare @SRNO INT = @lastuid; " _
+        Return center_Execute("Declare @SRNO INT = @lastuid; " _
                                & "UPDATE invoice_details Set @SRNO = uid = @SRNO + 1 where uid is null and vtype = 1 and deleted = 0;",
-                               Center6_Par("@lastuid", LastUIDforpurchasediTems() - 1))
+                               center_Par("@lastuid", LastUIDforpurchasediTems() - 1))
     End Function
 #End Region
 
@@ -219,21 +219,21 @@ Partial Public Class Class_center
     ''' <summary>Adds one store. Empty texts are stored as "", not NULL, so the stores grid can load them back.</summary>
     Public Shared Function AddNewStores(ByVal _id As Integer, ByVal _storeName As String, ByVal _city As String, ByVal _country As String,
                                         ByVal _manager As String, ByVal _tel As String, ByVal _address As String, ByVal _description As String) As Boolean
-        Return Center6_Execute("insert into stores (id, storeName, city, country, Manager, tel, address, description) " _
+        Return center_Execute("insert into stores (id, storeName, city, country, Manager, tel, address, description) " _
                                & "values (@id, @storeName, @city, @country, @Manager, @tel, @address, @description)",
-                               Center6_Par("@id", _id), Center6_Par("@storeName", If(_storeName, "")), Center6_Par("@city", If(_city, "")),
-                               Center6_Par("@country", If(_country, "")), Center6_Par("@Manager", If(_manager, "")), Center6_Par("@tel", If(_tel, "")),
-                               Center6_Par("@address", If(_address, "")), Center6_Par("@description", If(_description, "")))
+                               center_Par("@id", _id), center_Par("@storeName", If(_storeName, "")), center_Par("@city", If(_city, "")),
+                               center_Par("@country", If(_country, "")), center_Par("@Manager", If(_manager, "")), center_Par("@tel", If(_tel, "")),
+                               center_Par("@address", If(_address, "")), center_Par("@description", If(_description, "")))
     End Function
 
     ''' <summary>Rewrites the store with this id.</summary>
     Public Shared Function UpdateStores(ByVal _id As Integer, ByVal _storeName As String, ByVal _city As String, ByVal _country As String,
                                         ByVal _manager As String, ByVal _tel As String, ByVal _address As String, ByVal _description As String) As Boolean
-        Return Center6_Execute("update stores set storeName = @storeName, city = @city, country = @country, Manager = @Manager, tel = @tel, " _
+        Return center_Execute("update stores set storeName = @storeName, city = @city, country = @country, Manager = @Manager, tel = @tel, " _
                                & "address = @address, description = @description where id = @id",
-                               Center6_Par("@storeName", If(_storeName, "")), Center6_Par("@city", If(_city, "")),
-                               Center6_Par("@country", If(_country, "")), Center6_Par("@Manager", If(_manager, "")), Center6_Par("@tel", If(_tel, "")),
-                               Center6_Par("@address", If(_address, "")), Center6_Par("@description", If(_description, "")), Center6_Par("@id", _id))
+                               center_Par("@storeName", If(_storeName, "")), center_Par("@city", If(_city, "")),
+                               center_Par("@country", If(_country, "")), center_Par("@Manager", If(_manager, "")), center_Par("@tel", If(_tel, "")),
+                               center_Par("@address", If(_address, "")), center_Par("@description", If(_description, "")), center_Par("@id", _id))
     End Function
 
     ''' <summary>
@@ -273,8 +273,8 @@ Partial Public Class Class_center
 
     ''' <summary>Adds one branch with its name.</summary>
     Public Shared Function AddNewBranch(ByVal _id As Integer, ByVal _branchName As String) As Boolean
-        Return Center6_Execute("insert into branch (id, branchName) values (@id, @branchName)",
-                               Center6_Par("@id", _id), Center6_Par("@branchName", If(_branchName, "")))
+        Return center_Execute("insert into branch (id, branchName) values (@id, @branchName)",
+                               center_Par("@id", _id), center_Par("@branchName", If(_branchName, "")))
     End Function
 
     ''' <summary>The next free POS device id.</summary>
@@ -284,9 +284,9 @@ Partial Public Class Class_center
 
     ''' <summary>Adds one POS device and the bank account its takings are deposited to.</summary>
     Public Shared Function AddNewPOSDEVICE(ByVal _id As Integer, ByVal _name As String, ByVal _bankAccountID As Integer, ByVal _bankAccountName As String) As Boolean
-        Return Center6_Execute("insert into poslist (id, name, DeposittoBankAccount, DepositToBankAccountName) values (@id, @name, @account, @accountName)",
-                               Center6_Par("@id", _id), Center6_Par("@name", If(_name, "")), Center6_Par("@account", _bankAccountID),
-                               Center6_Par("@accountName", If(_bankAccountName, "")))
+        Return center_Execute("insert into poslist (id, name, DeposittoBankAccount, DepositToBankAccountName) values (@id, @name, @account, @accountName)",
+                               center_Par("@id", _id), center_Par("@name", If(_name, "")), center_Par("@account", _bankAccountID),
+                               center_Par("@accountName", If(_bankAccountName, "")))
     End Function
 
     ''' <summary>The next free sales person id.</summary>
@@ -297,11 +297,11 @@ Partial Public Class Class_center
     ''' <summary>Adds one sales person with the commission percentage; the last text is the position.</summary>
     Public Shared Function AddNewSalesperson(ByVal _id As Integer, ByVal _name As String, ByVal _family As String, ByVal _mobile As String,
                                              ByVal _email As String, ByVal _percentage As Decimal, ByVal _position As String) As Boolean
-        Return Center6_Execute("insert into salespersons (id, name, family, mobile, email, percentage, position) " _
+        Return center_Execute("insert into salespersons (id, name, family, mobile, email, percentage, position) " _
                                & "values (@id, @name, @family, @mobile, @email, @percentage, @position)",
-                               Center6_Par("@id", _id), Center6_Par("@name", If(_name, "")), Center6_Par("@family", If(_family, "")),
-                               Center6_Par("@mobile", If(_mobile, "")), Center6_Par("@email", If(_email, "")),
-                               Center6_Par("@percentage", _percentage), Center6_Par("@position", If(_position, "")))
+                               center_Par("@id", _id), center_Par("@name", If(_name, "")), center_Par("@family", If(_family, "")),
+                               center_Par("@mobile", If(_mobile, "")), center_Par("@email", If(_email, "")),
+                               center_Par("@percentage", _percentage), center_Par("@position", If(_position, "")))
     End Function
 #End Region
 
@@ -333,12 +333,12 @@ Partial Public Class Class_center
     Public Shared Function AddTicket(ByVal _voucherid As Integer, ByVal _entryDate As Date, ByVal _salesperson As Integer, ByVal _remarks As String,
                                      ByVal _ticketID As Integer, ByVal _goDate As Date, ByVal _goFlightNo As String, ByVal _goAirline As Integer,
                                      ByVal _goDestination As String, ByVal _passengerID As Integer, ByVal _goClass As Integer) As Boolean
-        Return Center6_Execute("insert into tickets (voucherid, entryDate, Salesperson, remarks, ticketID, GoDate, GoFlightNo, GoAirline, GoDestination, PassengerID, GoClass) " _
+        Return center_Execute("insert into tickets (voucherid, entryDate, Salesperson, remarks, ticketID, GoDate, GoFlightNo, GoAirline, GoDestination, PassengerID, GoClass) " _
                                & "values (@voucherid, @entryDate, @Salesperson, @remarks, @ticketID, @GoDate, @GoFlightNo, @GoAirline, @GoDestination, @PassengerID, @GoClass)",
-                               Center6_Par("@voucherid", _voucherid), Center6_Par("@entryDate", _entryDate.Date), Center6_Par("@Salesperson", _salesperson),
-                               Center6_Par("@remarks", If(_remarks, "")), Center6_Par("@ticketID", _ticketID), Center6_Par("@GoDate", _goDate.Date),
-                               Center6_Par("@GoFlightNo", If(_goFlightNo, "")), Center6_Par("@GoAirline", _goAirline),
-                               Center6_Par("@GoDestination", If(_goDestination, "")), Center6_Par("@PassengerID", _passengerID), Center6_Par("@GoClass", _goClass))
+                               center_Par("@voucherid", _voucherid), center_Par("@entryDate", _entryDate.Date), center_Par("@Salesperson", _salesperson),
+                               center_Par("@remarks", If(_remarks, "")), center_Par("@ticketID", _ticketID), center_Par("@GoDate", _goDate.Date),
+                               center_Par("@GoFlightNo", If(_goFlightNo, "")), center_Par("@GoAirline", _goAirline),
+                               center_Par("@GoDestination", If(_goDestination, "")), center_Par("@PassengerID", _passengerID), center_Par("@GoClass", _goClass))
     End Function
 
     ''' <summary>
@@ -348,32 +348,32 @@ Partial Public Class Class_center
     Public Shared Function Addpassenger(ByVal _id As Integer, ByVal _lname As String, ByVal _name As String, ByVal _dob As Date,
                                         ByVal _passportID As Integer, ByVal _profession As String, ByVal _father As String,
                                         ByVal _nationality As String, ByVal _sex As Integer, ByVal _passportno As String) As Boolean
-        Return Center6_Execute("insert into passengers (id, name, lname, dob, passportID, profession, father, nationality, sex, passportno) " _
+        Return center_Execute("insert into passengers (id, name, lname, dob, passportID, profession, father, nationality, sex, passportno) " _
                                & "values (@id, @name, @lname, @dob, @passportID, @profession, @father, @nationality, @sex, @passportno)",
-                               Center6_Par("@id", _id), Center6_Par("@name", If(_name, "")), Center6_Par("@lname", If(_lname, "")),
-                               Center6_Par("@dob", _dob.Date), Center6_Par("@passportID", _passportID), Center6_Par("@profession", If(_profession, "")),
-                               Center6_Par("@father", If(_father, "")), Center6_Par("@nationality", If(_nationality, "")), Center6_Par("@sex", _sex),
-                               Center6_Par("@passportno", If(_passportno, "")))
+                               center_Par("@id", _id), center_Par("@name", If(_name, "")), center_Par("@lname", If(_lname, "")),
+                               center_Par("@dob", _dob.Date), center_Par("@passportID", _passportID), center_Par("@profession", If(_profession, "")),
+                               center_Par("@father", If(_father, "")), center_Par("@nationality", If(_nationality, "")), center_Par("@sex", _sex),
+                               center_Par("@passportno", If(_passportno, "")))
     End Function
 
     ''' <summary>Rewrites the passenger with this id; the arguments are those of Addpassenger.</summary>
     Public Shared Function UpdatePassenger(ByVal _id As Integer, ByVal _lname As String, ByVal _name As String, ByVal _dob As Date,
                                            ByVal _passportID As Integer, ByVal _profession As String, ByVal _father As String,
                                            ByVal _nationality As String, ByVal _sex As Integer, ByVal _passportno As String) As Boolean
-        Return Center6_Execute("update passengers set name = @name, lname = @lname, dob = @dob, passportID = @passportID, profession = @profession, " _
+        Return center_Execute("update passengers set name = @name, lname = @lname, dob = @dob, passportID = @passportID, profession = @profession, " _
                                & "father = @father, nationality = @nationality, sex = @sex, passportno = @passportno where id = @id",
-                               Center6_Par("@name", If(_name, "")), Center6_Par("@lname", If(_lname, "")),
-                               Center6_Par("@dob", _dob.Date), Center6_Par("@passportID", _passportID), Center6_Par("@profession", If(_profession, "")),
-                               Center6_Par("@father", If(_father, "")), Center6_Par("@nationality", If(_nationality, "")), Center6_Par("@sex", _sex),
-                               Center6_Par("@passportno", If(_passportno, "")), Center6_Par("@id", _id))
+                               center_Par("@name", If(_name, "")), center_Par("@lname", If(_lname, "")),
+                               center_Par("@dob", _dob.Date), center_Par("@passportID", _passportID), center_Par("@profession", If(_profession, "")),
+                               center_Par("@father", If(_father, "")), center_Par("@nationality", If(_nationality, "")), center_Par("@sex", _sex),
+                               center_Par("@passportno", If(_passportno, "")), center_Par("@id", _id))
     End Function
 
     ''' <summary>Adds one passport: its number (serialno), issue and expiry dates, place and country of issue, and its scan if any.</summary>
     Public Shared Function Addpassport(ByVal _id As Integer, ByVal _serialno As String, ByVal _issue As Date, ByVal _expire As Date,
                                        ByVal _place As String, ByVal _country As String, Optional ByVal _scan As Image = Nothing) As Boolean
-        Return Center6_Execute("insert into passports (id, serialno, issue, expire, place, country, scan) values (@id, @serialno, @issue, @expire, @place, @country, @scan)",
-                               Center6_Par("@id", _id), Center6_Par("@serialno", If(_serialno, "")), Center6_Par("@issue", _issue.Date),
-                               Center6_Par("@expire", _expire.Date), Center6_Par("@place", If(_place, "")), Center6_Par("@country", If(_country, "")),
+        Return center_Execute("insert into passports (id, serialno, issue, expire, place, country, scan) values (@id, @serialno, @issue, @expire, @place, @country, @scan)",
+                               center_Par("@id", _id), center_Par("@serialno", If(_serialno, "")), center_Par("@issue", _issue.Date),
+                               center_Par("@expire", _expire.Date), center_Par("@place", If(_place, "")), center_Par("@country", If(_country, "")),
                                Center6_ImagePar("@scan", _scan))
     End Function
 
@@ -385,9 +385,9 @@ Partial Public Class Class_center
     ''' <summary>Adds one room with its name, number of beds, floor, description and block.</summary>
     Public Shared Function AddNewRoom(ByVal _roomid As Integer, ByVal _name As String, ByVal _beds As Integer, ByVal _floorno As Integer,
                                       ByVal _description As String, ByVal _blockno As Integer) As Boolean
-        Return Center6_Execute("insert into rooms (roomid, name, beds, floorno, description, blockno) values (@roomid, @name, @beds, @floorno, @description, @blockno)",
-                               Center6_Par("@roomid", _roomid), Center6_Par("@name", If(_name, "")), Center6_Par("@beds", _beds),
-                               Center6_Par("@floorno", _floorno), Center6_Par("@description", If(_description, "")), Center6_Par("@blockno", _blockno))
+        Return center_Execute("insert into rooms (roomid, name, beds, floorno, description, blockno) values (@roomid, @name, @beds, @floorno, @description, @blockno)",
+                               center_Par("@roomid", _roomid), center_Par("@name", If(_name, "")), center_Par("@beds", _beds),
+                               center_Par("@floorno", _floorno), center_Par("@description", If(_description, "")), center_Par("@blockno", _blockno))
     End Function
 
     ''' <summary>The ids of all rooms in order, for the bed form's room list.</summary>
@@ -406,8 +406,8 @@ Partial Public Class Class_center
 
     ''' <summary>Adds one bed to a room. A new bed is free (isFull = 0).</summary>
     Public Shared Function AddNewBeds(ByVal _bedID As Integer, ByVal _bedName As String, ByVal _roomid As Integer) As Boolean
-        Return Center6_Execute("insert into beds (BedID, BedName, roomid, isFull) values (@BedID, @BedName, @roomid, 0)",
-                               Center6_Par("@BedID", _bedID), Center6_Par("@BedName", If(_bedName, "")), Center6_Par("@roomid", _roomid))
+        Return center_Execute("insert into beds (BedID, BedName, roomid, isFull) values (@BedID, @BedName, @roomid, 0)",
+                               center_Par("@BedID", _bedID), center_Par("@BedName", If(_bedName, "")), center_Par("@roomid", _roomid))
     End Function
 
     ''' <summary>
@@ -415,14 +415,14 @@ Partial Public Class Class_center
     ''' on it that is not checked out, or 0 when the bed is free.
     ''' </summary>
     Public Shared Function BedID_exist(ByVal _bedID As Integer) As Integer
-        Dim r As Object = Center6_FirstValue("select PassengerID from stays where BedID = @BedID and (CheckedOut = 0 or CheckedOut is null)", Center6_Par("@BedID", _bedID))
+        Dim r As Object = center_FirstValue("select PassengerID from stays where BedID = @BedID and (CheckedOut = 0 or CheckedOut is null)", center_Par("@BedID", _bedID))
         Return IIf(IsDBNull(r), 0, r)
     End Function
 
     ''' <summary>True when the account has a stay that is not checked out.</summary>
     Public Shared Function AccountisInHotel(ByVal _accountID As Integer) As Boolean
-        Return Center6_FirstRow("select BookID from stays where PassengerID = @PassengerID and (CheckedOut = 0 or CheckedOut is null)",
-                                Center6_Par("@PassengerID", _accountID)) IsNot Nothing
+        Return center_FirstRow("select BookID from stays where PassengerID = @PassengerID and (CheckedOut = 0 or CheckedOut is null)",
+                                center_Par("@PassengerID", _accountID)) IsNot Nothing
     End Function
 
     ''' <summary>
@@ -433,8 +433,8 @@ Partial Public Class Class_center
     ''' </summary>
     Public Shared Function AccountisInHotelNights(ByVal _accountID As Integer, ByRef _ratePerNight As Decimal, ByRef _enterDate As Date,
                                                   ByRef _nights As Integer, ByRef _amount As Decimal) As Boolean
-        Dim r() As Object = Center6_FirstRow("select RatePerNight, EnterDate from stays where PassengerID = @PassengerID and (CheckedOut = 0 or CheckedOut is null) order by EnterDate",
-                                             Center6_Par("@PassengerID", _accountID))
+        Dim r() As Object = center_FirstRow("select RatePerNight, EnterDate from stays where PassengerID = @PassengerID and (CheckedOut = 0 or CheckedOut is null) order by EnterDate",
+                                             center_Par("@PassengerID", _accountID))
         If r Is Nothing Then Return False
         _ratePerNight = IIf(IsDBNull(r(0)), 0, r(0))
         If Not IsDBNull(r(1)) Then _enterDate = r(1)
@@ -452,8 +452,8 @@ Partial Public Class Class_center
     Public Shared Function Booking_voucherID(ByVal _voucherID As Integer, ByRef _ratePerNight As Decimal, ByRef _enterDate As Date,
                                              ByRef _exitDate As Date, ByRef _nights As Integer, ByRef _amount As Decimal,
                                              ByRef _accountID As Integer) As Boolean
-        Dim r() As Object = Center6_FirstRow("select RatePerNight, EnterDate, ExitDate, nights, Amount, PassengerID from stays where VoucherID = @VoucherID",
-                                             Center6_Par("@VoucherID", _voucherID))
+        Dim r() As Object = center_FirstRow("select RatePerNight, EnterDate, ExitDate, nights, Amount, PassengerID from stays where VoucherID = @VoucherID",
+                                             center_Par("@VoucherID", _voucherID))
         If r Is Nothing Then Return False
         _ratePerNight = IIf(IsDBNull(r(0)), 0, r(0))
         If Not IsDBNull(r(1)) Then _enterDate = r(1)
@@ -473,12 +473,12 @@ Partial Public Class Class_center
 
     ''' <summary>True when a warehousing record with this number exists and is not deleted.</summary>
     Public Shared Function warehousingNo_Exist(ByVal _id As Integer) As Boolean
-        Return Center6_FirstRow("select id from warehouse where id = @id and deleted = 0", Center6_Par("@id", _id)) IsNot Nothing
+        Return center_FirstRow("select id from warehouse where id = @id and deleted = 0", center_Par("@id", _id)) IsNot Nothing
     End Function
 
     ''' <summary>The warehousing number whose exit was posted with this journal voucher, or 0.</summary>
     Public Shared Function warehousing_voucher2ID(ByVal _voucherID As Integer) As Integer
-        Dim r As Object = Center6_FirstValue("select id from warehouse where voucherID = @voucherID and deleted = 0", Center6_Par("@voucherID", _voucherID))
+        Dim r As Object = center_FirstValue("select id from warehouse where voucherID = @voucherID and deleted = 0", center_Par("@voucherID", _voucherID))
         Return IIf(IsDBNull(r), 0, r)
     End Function
 
@@ -499,10 +499,10 @@ Partial Public Class Class_center
                                             ByRef _qtyType As String, ByRef _otherCharges As Decimal, ByRef _otherChargesDesc As String,
                                             ByRef _voucherID As Integer, ByRef _oldID As Integer, ByRef _newID As Integer, ByRef _exited As Boolean,
                                             ByRef _totalRent As Decimal, ByRef _exitDate As Date, ByRef _transport As Decimal) As Boolean
-        Dim r() As Object = Center6_FirstRow("select cusid, container_no, location_size_sq, enter_date, rate_day, barcode, off_loading, on_loading, " _
+        Dim r() As Object = center_FirstRow("select cusid, container_no, location_size_sq, enter_date, rate_day, barcode, off_loading, on_loading, " _
                                              & "packaging, goods_size_sq, description, weight, goods_model, qtytype, othercharges, Othercharge_desc, " _
                                              & "voucherID, oldID, newID, output, total_payment, exit_date, TransportCharges " _
-                                             & "from warehouse where id = @id and deleted = 0", Center6_Par("@id", _id))
+                                             & "from warehouse where id = @id and deleted = 0", center_Par("@id", _id))
         If r Is Nothing Then Return False
         _cusid = IIf(IsDBNull(r(0)), 0, r(0))
         _containerNo = IIf(IsDBNull(r(1)), "", r(1))
@@ -546,25 +546,25 @@ Partial Public Class Class_center
                                             ByVal _contSize As Integer, ByVal _oldID As Integer, ByVal _weight As Decimal, ByVal _goodsType As String,
                                             ByVal _qtyType As String, ByVal _otherCharges As Decimal, ByVal _otherChargesDesc As String,
                                             ByVal _totalRent As Decimal) As Boolean
-        Return Center6_Execute("insert into warehouse (id, cusid, container_no, goods_size_sq, location_size_sq, enter_date, inputtime, rate_day, " _
+        Return center_Execute("insert into warehouse (id, cusid, container_no, goods_size_sq, location_size_sq, enter_date, inputtime, rate_day, " _
                                & "off_loading, on_loading, packaging, description, last_settle_date, barcode, packing_type, location, warehouseno, " _
                                & "Operator, truck_no, imageID, Days, deleted, settled, input, output, cont_size, oldID, weight, goods_model, qtytype, " _
                                & "othercharges, Othercharge_desc, total_payment) values (@id, @cusid, @container_no, @goods_size_sq, @location_size_sq, " _
                                & "@enter_date, @inputtime, @rate_day, @off_loading, @on_loading, @packaging, @description, @last_settle_date, @barcode, " _
                                & "@packing_type, @location, @warehouseno, @Operator, @truck_no, @imageID, @Days, @deleted, @settled, @input, @output, " _
                                & "@cont_size, @oldID, @weight, @goods_model, @qtytype, @othercharges, @Othercharge_desc, @total_payment)",
-                               Center6_Par("@id", _id), Center6_Par("@cusid", _cusid), Center6_Par("@container_no", If(_containerNo, "")),
-                               Center6_Par("@goods_size_sq", _qty), Center6_Par("@location_size_sq", _sizeSqft), Center6_Par("@enter_date", _enterDate.Date),
-                               Center6_Par("@inputtime", _inputTime), Center6_Par("@rate_day", _rateDay), Center6_Par("@off_loading", _offLoading),
-                               Center6_Par("@on_loading", _onLoading), Center6_Par("@packaging", _packaging), Center6_Par("@description", If(_description, "")),
-                               Center6_Par("@last_settle_date", _lastSettleDate.Date), Center6_Par("@barcode", If(_barcode, "")),
-                               Center6_Par("@packing_type", _packingType), Center6_Par("@location", If(_location, "")), Center6_Par("@warehouseno", _warehouseno),
-                               Center6_Par("@Operator", If(_operator, "")), Center6_Par("@truck_no", If(_truckNo, "")), Center6_Par("@imageID", _imageID),
-                               Center6_Par("@Days", _days), Center6_Par("@deleted", _deleted), Center6_Par("@settled", _settled), Center6_Par("@input", _input),
-                               Center6_Par("@output", _output), Center6_Par("@cont_size", _contSize), Center6_Par("@oldID", _oldID), Center6_Par("@weight", _weight),
-                               Center6_Par("@goods_model", If(_goodsType, "")), Center6_Par("@qtytype", If(_qtyType, "")),
-                               Center6_Par("@othercharges", _otherCharges), Center6_Par("@Othercharge_desc", If(_otherChargesDesc, "")),
-                               Center6_Par("@total_payment", _totalRent))
+                               center_Par("@id", _id), center_Par("@cusid", _cusid), center_Par("@container_no", If(_containerNo, "")),
+                               center_Par("@goods_size_sq", _qty), center_Par("@location_size_sq", _sizeSqft), center_Par("@enter_date", _enterDate.Date),
+                               center_Par("@inputtime", _inputTime), center_Par("@rate_day", _rateDay), center_Par("@off_loading", _offLoading),
+                               center_Par("@on_loading", _onLoading), center_Par("@packaging", _packaging), center_Par("@description", If(_description, "")),
+                               center_Par("@last_settle_date", _lastSettleDate.Date), center_Par("@barcode", If(_barcode, "")),
+                               center_Par("@packing_type", _packingType), center_Par("@location", If(_location, "")), center_Par("@warehouseno", _warehouseno),
+                               center_Par("@Operator", If(_operator, "")), center_Par("@truck_no", If(_truckNo, "")), center_Par("@imageID", _imageID),
+                               center_Par("@Days", _days), center_Par("@deleted", _deleted), center_Par("@settled", _settled), center_Par("@input", _input),
+                               center_Par("@output", _output), center_Par("@cont_size", _contSize), center_Par("@oldID", _oldID), center_Par("@weight", _weight),
+                               center_Par("@goods_model", If(_goodsType, "")), center_Par("@qtytype", If(_qtyType, "")),
+                               center_Par("@othercharges", _otherCharges), center_Par("@Othercharge_desc", If(_otherChargesDesc, "")),
+                               center_Par("@total_payment", _totalRent))
     End Function
 
     ''' <summary>
@@ -577,21 +577,21 @@ Partial Public Class Class_center
                                                ByVal _packaging As Decimal, ByVal _description As String, ByVal _otherCharges As Decimal,
                                                ByVal _otherChargesDesc As String, ByVal _transport As Decimal, ByVal _transportDesc As String,
                                                ByVal _totalRent As Decimal) As Boolean
-        Return Center6_Execute("update warehouse set exit_date = @exit_date, output = @output, newID = @newID, voucherID = @voucherID, " _
+        Return center_Execute("update warehouse set exit_date = @exit_date, output = @output, newID = @newID, voucherID = @voucherID, " _
                                & "off_loading = @off_loading, on_loading = @on_loading, packaging = @packaging, description = @description, " _
                                & "othercharges = @othercharges, Othercharge_desc = @Othercharge_desc, TransportCharges = @TransportCharges, " _
                                & "Transport_desc = @Transport_desc, total_payment = @total_payment where id = @id and deleted = 0",
-                               Center6_Par("@exit_date", _exitDate.Date), Center6_Par("@output", _output), Center6_Par("@newID", _newID),
-                               Center6_Par("@voucherID", _voucherID), Center6_Par("@off_loading", _offLoading), Center6_Par("@on_loading", _onLoading),
-                               Center6_Par("@packaging", _packaging), Center6_Par("@description", If(_description, "")),
-                               Center6_Par("@othercharges", _otherCharges), Center6_Par("@Othercharge_desc", If(_otherChargesDesc, "")),
-                               Center6_Par("@TransportCharges", _transport), Center6_Par("@Transport_desc", If(_transportDesc, "")),
-                               Center6_Par("@total_payment", _totalRent), Center6_Par("@id", _id))
+                               center_Par("@exit_date", _exitDate.Date), center_Par("@output", _output), center_Par("@newID", _newID),
+                               center_Par("@voucherID", _voucherID), center_Par("@off_loading", _offLoading), center_Par("@on_loading", _onLoading),
+                               center_Par("@packaging", _packaging), center_Par("@description", If(_description, "")),
+                               center_Par("@othercharges", _otherCharges), center_Par("@Othercharge_desc", If(_otherChargesDesc, "")),
+                               center_Par("@TransportCharges", _transport), center_Par("@Transport_desc", If(_transportDesc, "")),
+                               center_Par("@total_payment", _totalRent), center_Par("@id", _id))
     End Function
 
     ''' <summary>Removes the warehousing record with this number, so the number can be posted anew.</summary>
     Public Shared Function DeleteWarehousing(ByVal _id As Integer) As Boolean
-        Return Center6_Execute("delete from warehouse where id = @id", Center6_Par("@id", _id))
+        Return center_Execute("delete from warehouse where id = @id", center_Par("@id", _id))
     End Function
 #End Region
 
@@ -613,12 +613,12 @@ Partial Public Class Class_center
     Public Shared Function AddTestGold(ByVal _id As Integer, ByVal _testno As Integer, ByVal _sampleType As Integer, ByVal _clientID As Integer,
                                        ByVal _mainWeight As Decimal, ByVal _sampleWeight As Decimal, ByVal _date As Date, ByVal _fdate As Integer,
                                        ByVal _metalType As Integer, ByVal _timeIn As String) As Boolean
-        Return Center6_Execute("insert into Gold_tests (id, testno, SampleType, clientID, MainWeight, SampleWeight, date, FDate, MetalType, TimeIN) " _
+        Return center_Execute("insert into Gold_tests (id, testno, SampleType, clientID, MainWeight, SampleWeight, date, FDate, MetalType, TimeIN) " _
                                & "values (@id, @testno, @SampleType, @clientID, @MainWeight, @SampleWeight, @date, @FDate, @MetalType, @TimeIN)",
-                               Center6_Par("@id", _id), Center6_Par("@testno", _testno), Center6_Par("@SampleType", _sampleType),
-                               Center6_Par("@clientID", _clientID), Center6_Par("@MainWeight", _mainWeight), Center6_Par("@SampleWeight", _sampleWeight),
-                               Center6_Par("@date", _date.Date), Center6_Par("@FDate", _fdate.ToString), Center6_Par("@MetalType", _metalType),
-                               Center6_Par("@TimeIN", TimeSpan.Parse(_timeIn)))
+                               center_Par("@id", _id), center_Par("@testno", _testno), center_Par("@SampleType", _sampleType),
+                               center_Par("@clientID", _clientID), center_Par("@MainWeight", _mainWeight), center_Par("@SampleWeight", _sampleWeight),
+                               center_Par("@date", _date.Date), center_Par("@FDate", _fdate.ToString), center_Par("@MetalType", _metalType),
+                               center_Par("@TimeIN", TimeSpan.Parse(_timeIn)))
     End Function
 
     ''' <summary>The name of a metal code as the test form labels it: 1 gold, 2 silver, 3 platinum, 4 stone, 5 unknown; else "".</summary>
@@ -679,11 +679,7 @@ Partial Public Class Class_center
     End Sub
 #End Region
 
-#Region "helpers of this part"
-    Private Shared Function Center6_Par(ByVal _name As String, ByVal _value As Object) As SqlParameter
-        Return New SqlParameter(_name, _value)
-    End Function
-
+#Region "helpers of this part (it also uses the center_* helpers of Class_center.5.vb)"
     ''' <summary>A picture as an image parameter: its bytes, or NULL when there is no picture.</summary>
     Private Shared Function Center6_ImagePar(ByVal _name As String, ByVal _image As Image) As SqlParameter
         Dim _bytes As Object = DBNull.Value
@@ -694,44 +690,9 @@ Partial Public Class Class_center
         Return New SqlParameter(_name, SqlDbType.Image, 0, ParameterDirection.Input, 0, 0, "image", DataRowVersion.Current, False, _bytes, "", "", "")
     End Function
 
-    ''' <summary>The values of the first row the statement returns, or Nothing when it returns none.</summary>
-    Private Shared Function Center6_FirstRow(ByVal _commandtext As String, ByVal ParamArray _parameters() As SqlParameter) As Object()
-        Dim Cmd As New SqlCommand
-        Dim Dr As SqlDataReader
-        Dim Result() As Object = Nothing
-        Dim cn As New SqlConnection
-        cn.ConnectionString = ActiveDBConnection()
-        cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-            End Try
-        Loop
-        Cmd.Connection = cn
-        Cmd.CommandType = CommandType.Text
-        Cmd.CommandText = _commandtext
-        Cmd.Parameters.AddRange(_parameters)
-        Dr = Cmd.ExecuteReader
-        If Dr.HasRows = True Then
-            Dr.Read()
-            Result = New Object(Dr.FieldCount - 1) {}
-            Dr.GetValues(Result)
-        End If
-        cn.Close()
-        Return Result
-    End Function
-
-    ''' <summary>The first column of the first row, or DBNull.Value when there is no row.</summary>
-    Private Shared Function Center6_FirstValue(ByVal _commandtext As String, ByVal ParamArray _parameters() As SqlParameter) As Object
-        Dim r() As Object = Center6_FirstRow(_commandtext, _parameters)
-        If r Is Nothing Then Return DBNull.Value
-        Return r(0)
-    End Function
-
     ''' <summary>The highest value the statement returns plus 1, or 1 when the table is empty.</summary>
     Private Shared Function Center6_NextID(ByVal _commandtext As String) As Integer
-        Dim r As Object = Center6_FirstValue(_commandtext)
+        Dim r As Object = center_FirstValue(_commandtext)
         Return IIf(IsDBNull(r), 0, r) + 1
     End Function
 
@@ -763,31 +724,9 @@ Partial Public Class Class_center
         Return _list
     End Function
 
-    ''' <summary>Runs one statement; True when it changed at least one row.</summary>
-    Private Shared Function Center6_Execute(ByVal _commandtext As String, ByVal ParamArray _parameters() As SqlParameter) As Boolean
-        Dim Cmd As New SqlCommand
-        Dim Result As Boolean = False
-        Dim cn As New SqlConnection
-        cn.ConnectionString = ActiveDBConnection()
-        cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-            End Try
-        Loop
-        Cmd.Connection = cn
-        Cmd.CommandType = CommandType.Text
-        Cmd.CommandText = _commandtext
-        Cmd.Parameters.AddRange(_parameters)
-        Result = Cmd.ExecuteNonQuery <> 0
-        cn.Close()
-        Return Result
-    End Function
-
     ''' <summary>One text column of the active laboratory profile, or "" when there is none.</summary>
     Private Shared Function Center6_GoldProfile(ByVal _column As String) As String
-        Dim r As Object = Center6_FirstValue("select " & _column & " from Gold_Labratory_Profile where active = 1 order by id")
+        Dim r As Object = center_FirstValue("select " & _column & " from Gold_Labratory_Profile where active = 1 order by id")
         Return IIf(IsDBNull(r), "", r)
     End Function
 #End Region
