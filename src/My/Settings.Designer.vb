@@ -24,7 +24,8 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=.\sqlexpress;Initial Catalog=iti_bk_1;Integrated Security=True")>  _
         Public ReadOnly Property iti_bk_1ConnectionString() As String
             Get
-                Return CType(Me("iti_bk_1ConnectionString"),String)
+                ' The TableAdapters connect to the active company's database.
+                Return Global.talvovio.Class_center.ActiveDBConnection()
             End Get
         End Property
         
@@ -34,7 +35,8 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=.\sqlexpress;Initial Catalog=iti1;Integrated Security=True")>  _
         Public ReadOnly Property sqlexpress_iti1_ConnectionString1() As String
             Get
-                Return CType(Me("sqlexpress_iti1_ConnectionString1"),String)
+                ' The TableAdapters connect to the active company's database.
+                Return Global.talvovio.Class_center.ActiveDBConnection()
             End Get
         End Property
     End Class
