@@ -71,7 +71,7 @@ Public Class Form_xml
             End If
         Else
             Call Button_default_Click(e, e)
-            If Class_xml.Write_xml(enc(tx_server.Text), enc(tx_password.Text), enc(tx_user.Text), enc(tx_database.Text)) Then
+            If Class_xml.Write_xml(enc(rTx_server.Text), enc(rTx_pass.Text), enc(rTx_user.Text), enc(rTx_database.Text)) Then
                 MsgBox("Default Dataserver has been saved")
 
             End If

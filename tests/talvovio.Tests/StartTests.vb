@@ -224,4 +224,23 @@ Public Class StartTests
         ' Form_restore ends with Application.Exit, whose quit message would end the next modal loop: take it off here.
         Application.DoEvents()
     End Sub
+
+    ' The trial's "DataServer Information" saves the default server it has just filled in, not the custom boxes.
+    <Fact>
+    Public Sub Trial_DataServer_Information_saves_the_default_server_it_shows()
+        Dim settings As String = Path.GetTempFileName()
+        Forms.Form_Start.Npath = settings
+        Dim f As Form_xml = Forms.Form_xml
+        f.tx_server.Text = "typed"
+        Using d As New Dialogs()
+            f.Bt_Read_Click(f, EventArgs.Empty)
+            Assert.Contains("Default Dataserver has been saved", d.Texts)
+        End Using
+        Dim server As String = f.rTx_server.Text
+        Assert.NotEqual("", server)
+        f.read_btt()
+        File.Delete(settings)
+        Assert.Equal(server, f.rTx_server.Text)
+        Assert.Equal("-----", f.rTx_user.Text)
+    End Sub
 End Class
