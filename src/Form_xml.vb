@@ -87,15 +87,14 @@ Public Class Form_xml
     End Sub
 
     Sub Button_default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_default.Click
-        rTx_server.Text = "(localdb)\talvoviodata"
+        rTx_server.Text = If(check_default_sqlExpress_exists(), ".\sqlexpress", "(localdb)\talvoviodata")
 
         rTx_pass.Text = "-----"
         rTx_user.Text = "-----"
         rTx_database.Text = "iti_books"
     End Sub
     Function check_default_sqlExpress_exists() As Boolean
-
-
+        Return System.IO.File.Exists(System.Windows.Forms.Application.StartupPath & "\sq.txt")
     End Function
 
 
