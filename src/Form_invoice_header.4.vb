@@ -51,7 +51,7 @@ Partial Public Class Form_invoice_header
             tx_smtp.Text = r(4)
             TX_EMAILaddress.Text = r(5)
             Tx_password_smtp.Text = r(6)
-            Tx_smtp_port.Text = r(7).ToString
+            If r(7).ToString <> "" Then Tx_smtp_port.Text = r(7).ToString
             CheckBox_ssl.Checked = r(8).ToString = "True" Or r(8).ToString = "1"
             ComboBox_printer_invoices.Text = r(9)
             ComboBox_printer_label.Text = r(10)

@@ -243,4 +243,16 @@ Public Class StartTests
         Assert.Equal(server, f.rTx_server.Text)
         Assert.Equal("-----", f.rTx_user.Text)
     End Sub
+
+    ' Invoice Settings saved in a new company, whose profile has no SMTP port yet: the port keeps the form's 25.
+    <Fact>
+    Public Sub Invoice_settings_save_in_a_new_company_keeps_the_default_smtp_port()
+        TestDb.NewBook()
+        Using d As New Dialogs(), f As New Form_invoice_header()
+            f.Show()
+            f.Button2.PerformClick()
+            Assert.Contains("Setting of invoices for prints have been adjusted", d.Texts)
+        End Using
+        Assert.Equal(25, CInt(TestDb.Scalar("select port from profiles where isActive = 1")))
+    End Sub
 End Class
