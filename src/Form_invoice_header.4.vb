@@ -5,7 +5,7 @@ Partial Public Class Form_invoice_header
 
     ' Shows the saved settings of the active profile and of setting01; the printers of each paper
     ' size are read again in Activated.
-    Private Sub Form_invoice_header_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Friend Sub Form_invoice_header_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         For Each cb As ComboBox In New ComboBox() {ComboBox_printer_invoices, ComboBox_printer_label, ComboBox_printer_A4, ComboBox_printer_A5, ComboBox_printer_7cm}
             cb.Items.Clear()
             For Each sPrinter As String In Printing.PrinterSettings.InstalledPrinters

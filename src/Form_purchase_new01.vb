@@ -395,7 +395,7 @@ Partial Public Class Form_purchase_new01
         Tx_subTotal_digit.Text = Tx_subTotal.Text
         tx_taxAmount.Text = 0
         If tx_taxAmountPercent.Text = "" Then tx_taxAmountPercent.Text = 0
-        If tx_taxAmountPercent.Text = 0 Then tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT.Text)
+        If tx_taxAmountPercent.Text = 0 Then tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT_Amount.Text)
         tx_taxAmountPercent.Text = Decimal.Parse(tx_taxAmountPercent.Text)
         If tx_taxAmountPercent.Text > 0 Then tx_taxAmount.Text = tx_taxAmountPercent.Text * Tx_subTotal_digit.Text / 100
         Tx_Total.Text = 0

@@ -43,7 +43,7 @@ Partial Public Class Form_qutation
         End If
         ' A blank or zero rate falls back to the sales VAT from Form_invoice_header.
         If CDbl(tx_taxAmountPercent.Text) = 0 Then
-            tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT.Text)
+            tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT_Amount.Text)
         End If
 
         tx_taxAmountPercent.Text = Decimal.Parse(tx_taxAmountPercent.Text)

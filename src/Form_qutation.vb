@@ -47,7 +47,7 @@ Partial Public Class Form_qutation
             DateTimePicker1.Value = Today.Date
             tx_discount.Text = CDbl(0)
             tx_taxAmount.Text = CDbl(0)
-            tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT.Text)
+            tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT_Amount.Text)
             ComboBox1.Enabled = True
             Label_nochagneCurrency.Visible = False
             tx_voucherNo.Text = Class_center.LastIDforJournalEntry

@@ -76,7 +76,7 @@ Partial Public Class Form_salesRetrun
         End If
         ' An empty or zero percentage falls back to the sales VAT on Form_invoice_header.
         If Me.tx_taxAmountPercent.Text = 0 Then
-            Me.tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT.Text)
+            Me.tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT_Amount.Text)
         End If
         Me.tx_taxAmountPercent.Text = Decimal.Parse(Me.tx_taxAmountPercent.Text)
         Me.tx_taxAmountPercent.Refresh()
@@ -137,7 +137,7 @@ Partial Public Class Form_salesRetrun
             Me.tx_taxAmount.Text = 0
         End If
         If Me.tx_taxAmountPercent.Text = "" Then
-            Me.tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT.Text)
+            Me.tx_taxAmountPercent.Text = Decimal.Parse(Form_invoice_header.TextBox_sales_VAT_Amount.Text)
         End If
         If Me.tx_taxAmount.Text = 0 Then
             Me.tx_taxAmount.Text = (Me.tx_taxAmountPercent.Text / 100) * Me.Tx_subTotal_digit.Text

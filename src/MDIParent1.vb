@@ -43,6 +43,8 @@ Partial Public Class MDIParent1
         ToolStripStatusLabel2.Text = "Database: " & Class_center.ActiveDataBase()
         showUser()
         showProfile()
+        ' The invoice, purchase, quotation and return forms read the saved invoice options from Form_invoice_header's boxes.
+        Form_invoice_header.Form_invoice_header_Load(Me, e)
     End Sub
 
     ''' <summary>Fills the home currency box (ComboBox1) with the currencies, the home one selected.</summary>

@@ -255,4 +255,25 @@ Public Class StartTests
         End Using
         Assert.Equal(25, CInt(TestDb.Scalar("select port from profiles where isActive = 1")))
     End Sub
+
+    ' The saved invoice options reach the forms that read them from Form_invoice_header's boxes once the main window
+    ' opens, without Invoice Settings being opened: the purchase's IMEI column and a quotation's VAT.
+    <Fact>
+    Public Sub Saved_invoice_options_are_read_when_the_main_window_opens()
+        TestDb.NewBook()
+        Class_center.Save_options_To_ActiveProfile(False, True, False, False, False)
+        Class_center.Save_SalesTax_To_ActiveProfile(7)
+        Try
+            Using d As New Dialogs(), m As New MDIParent1(), q As New Form_qutation(), p As New Form_purchase_new01()
+                m.Show()
+                q.Show()
+                Assert.Equal(7D, CDec(q.tx_taxAmountPercent.Text))
+                p.Show()
+                Assert.True(p.imei_Column_main.Visible)
+            End Using
+        Finally
+            Forms.Form_invoice_header.CheckBox_IMEI_purchase_option.Checked = False
+            Forms.Form_invoice_header.TextBox_sales_VAT_Amount.Text = "0"
+        End Try
+    End Sub
 End Class
