@@ -114,7 +114,7 @@ Partial Public Class MDIParent1
         If Form_login.CheckBox1.Checked Then
             showUser()
         Else
-            Application.Exit()
+            exitt()
         End If
     End Sub
 End Class
