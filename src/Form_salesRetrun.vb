@@ -37,6 +37,9 @@ Partial Public Class Form_salesRetrun
         calculate_total()
     End Sub
 
+    Private Sub DataGridView1_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentDoubleClick
+    End Sub
+
     Private Sub DataGridView1_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyDown
         ' Enter moves across the line as Tab does; Delete removes the line and renumbers the rest.
         If e.KeyCode = Keys.Enter Then

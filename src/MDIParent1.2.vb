@@ -106,6 +106,14 @@ Partial Public Class MDIParent1
         Form_passenger.ShowDialog()
     End Sub
 
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        passengers_list.ShowDialog()
+    End Sub
+
+    Private Sub Label_registered_Version_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_registered_Version.Click, LinkLabel1.Click, LinkLabel2.Click
+        Form_buy.ShowDialog()
+    End Sub
+
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         Form_salespersons.ShowDialog()
     End Sub
@@ -281,7 +289,7 @@ Partial Public Class MDIParent1
 
     End Sub
 
-    Private Sub MenuStrip_fa_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub MenuStrip_fa_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MenuStrip.ItemClicked
 
     End Sub
 

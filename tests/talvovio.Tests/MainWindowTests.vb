@@ -90,4 +90,24 @@ Public Class MainWindowTests
         End Using
         Assert.NotNull(TestDb.Scalar("select lupda from profiles where isActive = 1"))
     End Sub
+
+    ' AIR "PASSPORTS" lists the passengers with their passport numbers; a trial link opens Form_buy.
+    <Fact>
+    Public Sub PASSPORTS_lists_the_passengers_and_a_trial_link_opens_Form_buy()
+        TestDb.NewBook()
+        Class_center.Addpassenger(1, "Doe", "Jane", #1/2/1990#, 1, "", "", "", 1, "P1234567")
+        Dim shown As New List(Of Form), passports As New List(Of String)
+        Using d As New Dialogs(Sub(w)
+                                   shown.Add(w)
+                                   If TypeOf w Is passengers_list Then passports.AddRange(DirectCast(w, passengers_list).DataSet_visa.Tables("passengers").Rows.Cast(Of DataRow).Select(Function(r) r("passportno").ToString))
+                                   w.Close()
+                               End Sub), f As New MDIParent1()
+            For Each c As Control In New Control() {f.Button22, f.Label_registered_Version}
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+            Next
+        End Using
+        Assert.IsType(Of passengers_list)(shown(0))
+        Assert.Equal({"P1234567"}, passports)
+        Assert.IsType(Of Form_buy)(shown(1))
+    End Sub
 End Class
