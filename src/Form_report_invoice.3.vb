@@ -47,7 +47,7 @@ Partial Public Class Form_report_invoice
     Sub txtfiller()
         Dim r() As Object = ReadRow("select invno, date, fdate, clientID, clientName, deliveryAddress, BillingAddress, SalesPersonID, description, " _
                                     & "TaxAmount, DiscountAmount, ExtraAmount, CurrencyID, CashAmountt, CheckAmountt, ATMAmountt, customer_name " _
-                                    & "from Invoice_header where id = @id and type = @type", New SqlParameter("@id", Val(Tx_invoiceID.Text)), New SqlParameter("@type", _invtype))
+                                    & "from Invoice_header where id = @id and type = @type and deleted = 0", New SqlParameter("@id", Val(Tx_invoiceID.Text)), New SqlParameter("@type", _invtype))
         If r Is Nothing Then Exit Sub
         For i As Integer = 0 To r.Length - 1
             If IsDBNull(r(i)) Then r(i) = IIf(i >= 9 And i <= 15, 0, "")
@@ -58,6 +58,8 @@ Partial Public Class Form_report_invoice
         Tx_FDate.Text = r(2).ToString.Trim
         tx_buyerID.Text = r(3).ToString
         Tx_BuyerName.Text = IIf(r(4).ToString.Trim.Length > 0, r(4).ToString.Trim, r(16).ToString.Trim)
+        ' The sales forms store no name with the invoice: the buyer's account names it then.
+        If Tx_BuyerName.Text.Length = 0 Then Tx_BuyerName.Text = Class_center.IDtoaccName(Val(tx_buyerID.Text))
         Tx_deliveryAddress.Text = r(5).ToString.Trim
         Tx_Buyer_address.Text = r(6).ToString.Trim
         If Val(tx_buyerID.Text) > 0 Then

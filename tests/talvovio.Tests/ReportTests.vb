@@ -257,4 +257,21 @@ Public Class ReportTests
             End Using
         End Using
     End Sub
+
+    <Fact>
+    Public Sub An_edited_invoice_prints_its_new_tax_and_the_buyer_s_account_name()
+        TestDb.NewBook()
+        Dim customer As Integer = NewCustomer("Acme Trading")
+        For Each tax As Decimal In {4.5D, 5D}      ' saved, then edited and saved again as Form_sales saves: no name stored
+            Class_invoices.DeleteInvoice_header(9, Class_vouchers.VoucherType_invoice, 0)
+            Assert.True(Class_invoices.PostNewInvoice(9, "", 1, Class_vouchers.VoucherType_invoice, Today, "", "INV-9", "", "", customer, "", 1, "", "", tax, 0, 0, "", 0, 0, 0, "", "", 0, 0, "", "", "", 0, 100))
+        Next
+        Dim f As New Form_report_invoice()
+        f.Tx_invoiceID.Text = 9
+        f.TextBox_voucherTypre.Text = Class_vouchers.VoucherType_invoice
+        f.Show()
+        Assert.Equal(5D, CDec(f.tx_taxAmount.Text))
+        Assert.Equal("Acme Trading", f.Tx_BuyerName.Text)
+        f.Close()
+    End Sub
 End Class
