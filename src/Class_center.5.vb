@@ -475,11 +475,24 @@ Partial Public Class Class_center
 
     ''' <summary>
     ''' Undoes DeleteInvoice_header: the header of this id and type that was marked deleted with
-    ''' this token (tokenIDinSave) is live again.
+    ''' this token (tokenIDinSave) on its last deleting day is live again, and so are the lines and
+    ''' voucher rows deleted that day where the invoice has none live (deleting the invoice took them).
     ''' </summary>
     Public Shared Function Recover_Invoice_header(ByVal _invid As Integer, ByVal _type As Integer, ByVal _token As Integer) As Boolean
-        Return center_Execute("update Invoice_header set deleted = 0 where id = @id and type = @type and tokenIDinSave = @token and deleted = 1",
-                               center_Par("@id", _invid), center_Par("@type", _type), center_Par("@token", _token))
+        Dim _deldate As Object = center_FirstValue("select max(deldate) from Invoice_header where id = @id and type = @type and tokenIDinSave = @token and deleted = 1",
+                                                   center_Par("@id", _invid), center_Par("@type", _type), center_Par("@token", _token))
+        If Not center_Execute("update Invoice_header set deleted = 0 where id = @id and type = @type and tokenIDinSave = @token and deleted = 1 and deldate = @deldate",
+                               center_Par("@id", _invid), center_Par("@type", _type), center_Par("@token", _token), center_Par("@deldate", _deldate)) Then Return False
+        If center_FirstValue("select count(*) from invoice_details where invoiceID = @id and vtype = @type and deleted = 0", center_Par("@id", _invid), center_Par("@type", _type)) = 0 Then
+            center_Execute("update invoice_details set deleted = 0 where invoiceID = @id and vtype = @type and deleted = 1 and deldate = @deldate",
+                           center_Par("@id", _invid), center_Par("@type", _type), center_Par("@deldate", _deldate))
+        End If
+        If center_FirstValue("select count(*) from voucher_dtls where voucherid = @id and vouchertype = @type and deleted = 0", center_Par("@id", _invid), center_Par("@type", _type)) = 0 Then
+            center_Execute("update voucher_hdr set deleted = 0 where voucherid = @id and VoucherType = @type and deleted = 1 and deldate = @deldate; " _
+                           & "update voucher_dtls set deleted = 0 where voucherid = @id and vouchertype = @type and deleted = 1 and deldate = @deldate",
+                           center_Par("@id", _invid), center_Par("@type", _type), center_Par("@deldate", _deldate))
+        End If
+        Return True
     End Function
 #End Region
 
