@@ -22,7 +22,7 @@ Partial Public Class Form_warehouse_report
     End Sub
 
     ' Days, rent and running total of every listed cargo row up to the date of DateTimePicker1,
-    ' as Form_warehouse_change works them out (size x daily rate x days).
+    ' as Form_warehouse_change works them out (size x daily rate x days, both end days counted).
     Sub calculate_rows()
         Dim total As Decimal = 0
         Tx_rent_total2.Text = 0
@@ -34,7 +34,7 @@ Partial Public Class Form_warehouse_report
                 Dim dt1 As Date = .Cells(_Column_Enterdate.Index).Value
                 Dim dt2 As Date = DateTimePicker1.Value.Date
                 If Not IsDBNull(.Cells(column_exit_date.Index).Value) AndAlso .Cells(_column_output.Index).Value = True Then dt2 = .Cells(column_exit_date.Index).Value
-                .Cells(Column_Days.Index).Value = IIf(dt2 > dt1, dt2.Subtract(dt1).Days, 0)
+                .Cells(Column_Days.Index).Value = IIf(dt2 >= dt1, dt2.Subtract(dt1).Days + 1, 0)
                 Dim amount As Decimal = Val(.Cells(Column_Locationsizesq.Index).Value.ToString) * Val(.Cells(_Column_Rateday.Index).Value.ToString) * .Cells(Column_Days.Index).Value
                 .Cells(Column_amount.Index).Value = amount
                 .Cells(_Column_balance.Index).Value = IIf(.Cells(_column_settled.Index).Value = True, 0, amount)

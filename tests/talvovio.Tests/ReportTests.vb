@@ -201,12 +201,12 @@ Public Class ReportTests
             f.ComboBox_buyers.SelectedItem = "Acme Trading"
             Assert.Equal(customer.ToString, f.tx_buyerID.Text)
             Assert.Equal(2, f.DataGridView1.Rows.Count)
-            Assert.Equal(120D, CDec(f.Tx_rent_total2.Text))             ' 2 rows x 10 sqft x 2 a day x 3 days
+            Assert.Equal(160D, CDec(f.Tx_rent_total2.Text))             ' 2 rows x 10 sqft x 2 a day x 4 days (both end days, as the exit)
             Click(f.DataGridView1, f.Column_prepayment, 0)
             Dim settled As String = f._gTx_recno.Text
             f.CheckBox_IsSettled.Checked = True
             f.Button6.PerformClick()
-            Assert.Equal(60D, CDec(f.Tx_rent_total2.Text))
+            Assert.Equal(80D, CDec(f.Tx_rent_total2.Text))
             f.CheckBox_NotSettled.Checked = True
             Assert.Equal(1, f.DataGridView1.Rows.Count)
             Assert.True(CBool(TestDb.Scalar("select settled from warehouse where id = @i", "@i", CInt(settled))))
