@@ -14,7 +14,10 @@ Public Class Form_wr_report01
             ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter("report_title", "Warehouse Receipt - Entry", True))
         End If
         For Each field As Control In Panel_fields.Controls
-            If Not field Is CheckBox_type_report Then
+            ' A date picker in the hidden panel has no text of its own on Mono: its date goes as text.
+            If TypeOf field Is DateTimePicker Then
+                ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter(field.Name, CType(field, DateTimePicker).Value.ToLongDateString(), True))
+            ElseIf Not field Is CheckBox_type_report Then
                 ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter(field.Name, field.Text, True))
             End If
         Next

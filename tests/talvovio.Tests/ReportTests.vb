@@ -274,4 +274,19 @@ Public Class ReportTests
         Assert.Equal("Acme Trading", f.Tx_BuyerName.Text)
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub A_warehouse_receipt_prints_its_dates()
+        TestDb.NewBook()
+        Dim receipt As String = ""
+        Using d As New Dialogs(Sub(dlg)
+                                   receipt = ReportText(DirectCast(dlg, Form_wr_report01).ReportViewer1)
+                                   dlg.Close()
+                               End Sub), f As New Form_warehouse_input()
+            f.Show()
+            f.DateTimePicker1.Value = New Date(2026, 3, 4)
+            f.Bt_print.PerformClick()
+        End Using
+        Assert.Contains("DateTimePicker1 = " & New Date(2026, 3, 4).ToLongDateString(), receipt)
+    End Sub
 End Class
