@@ -93,14 +93,23 @@ Namespace Microsoft.Reporting.WinForms
             LocalReport.Viewer = Me
         End Sub
 
-        ' Builds the lines from the data as it is now and raises RenderingComplete once the control can take it.
+        ' Builds the lines from the data as it is now and raises RenderingComplete from the message loop: once the
+        ' control has its handle, or on the loop's next turn for a viewer that is not shown.
         Public Sub RefreshReport()
             ShowReport()
             If IsHandleCreated Then
                 BeginInvoke(New MethodInvoker(AddressOf RaiseComplete))
             Else
                 _pendingComplete = True
+                Threading.SynchronizationContext.Current?.Post(AddressOf RaisePending, Nothing)
             End If
+        End Sub
+
+        ' Raises the RenderingComplete still owed, once.
+        Private Sub RaisePending(state As Object)
+            If Not _pendingComplete Then Return
+            _pendingComplete = False
+            RaiseComplete()
         End Sub
 
         Friend Sub ShowReport()
@@ -122,10 +131,7 @@ Namespace Microsoft.Reporting.WinForms
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
-            If _pendingComplete Then
-                _pendingComplete = False
-                BeginInvoke(New MethodInvoker(AddressOf RaiseComplete))
-            End If
+            If _pendingComplete Then BeginInvoke(New MethodInvoker(Sub() RaisePending(Nothing)))
         End Sub
 
         ' Pixels per point at the current zoom.

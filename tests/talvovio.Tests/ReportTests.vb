@@ -289,4 +289,28 @@ Public Class ReportTests
         End Using
         Assert.Contains("DateTimePicker1 = " & New Date(2026, 3, 4).ToLongDateString(), receipt)
     End Sub
+
+    <Fact>
+    Public Sub A_gold_sample_s_packet_print_reaches_the_print_dialog()
+        TestDb.NewBook()
+        Dim shown As New List(Of String)
+        Using d As New Dialogs(Sub(dlg)
+                                   shown.Add(dlg.Text)
+                                   dlg.Close()
+                               End Sub), f As New Form_Test()
+            f.Show()
+            f.Bt_new.PerformClick()
+            f.Tx_Customer.Text = "Cash Customer"
+            f.tx_customer_id.Text = "72001"
+            f.Tx_MainWeight.Text = "12.5"
+            f.Tx_SampleWeight.Text = "0.4"
+            f.Bt_post.PerformClick()
+            Click(f.DataGridView1, f.print_column, 0)
+            Dim until As Date = Now.AddSeconds(5)
+            While shown.Count = 0 AndAlso Now < until
+                Application.DoEvents()
+            End While
+        End Using
+        Assert.Equal({"Print"}, shown)
+    End Sub
 End Class
