@@ -347,6 +347,8 @@ Public Class DataSet_Stay
 
         Private columndiscountnights As Global.System.Data.DataColumn
 
+        Private columnBookID As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
         Public Sub New()
@@ -642,6 +644,7 @@ Public Class DataSet_Stay
             Me.columnPassengerName = MyBase.Columns("PassengerName")
             Me.columnLastBalance = MyBase.Columns("LastBalance")
             Me.columndiscountnights = MyBase.Columns("discountnights")
+            Me.columnBookID = MyBase.Columns("BookID")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
@@ -691,6 +694,8 @@ Public Class DataSet_Stay
             MyBase.Columns.Add(Me.columnLastBalance)
             Me.columndiscountnights = New Global.System.Data.DataColumn("discountnights", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndiscountnights)
+            Me.columnBookID = New Global.System.Data.DataColumn("BookID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBookID)
             Me.columnPassengerID.AllowDBNull = False
             Me.columnRoomID.AllowDBNull = False
             Me.columnExitDate.AllowDBNull = False

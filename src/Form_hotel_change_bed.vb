@@ -37,7 +37,6 @@ Public Class Form_hotel_change_bed
 
     Private Sub DataGridView_stays_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_stays.CellContentClick
         If e.RowIndex >= 0 AndAlso e.ColumnIndex = Select_stay_Column.Index Then
-            ' DataSet_Stay's stays table has no BookID column of its own; the fill adds it, after the grid has bound its columns.
             tx_bookID.Text = CType(DataGridView_stays.Rows(e.RowIndex).DataBoundItem, DataRowView)("BookID")
             tx_oldBedID.Text = IIf(IsDBNull(DataGridView_stays.Rows(e.RowIndex).Cells(BedID_Column.Index).Value), 0, DataGridView_stays.Rows(e.RowIndex).Cells(BedID_Column.Index).Value)
             Label_passenger.Text = DataGridView_stays.Rows(e.RowIndex).Cells(PassengerName_Column.Index).Value
