@@ -68,9 +68,18 @@ Public Class Dialogs
                 f.DialogResult = Answer
             ElseIf f.Modal AndAlso Not _seen.Contains(f) Then
                 _seen.Add(f)
+                AddHandler f.VisibleChanged, AddressOf Hidden
                 If OnDialog IsNot Nothing Then OnDialog(f) Else f.Close()
             End If
         Next
+    End Sub
+
+    ' A dialog hidden between two ticks and shown again (a default instance) is a new dialog as well.
+    Private Sub Hidden(sender As Object, e As EventArgs)
+        Dim f As Form = sender
+        If f.Visible Then Exit Sub
+        RemoveHandler f.VisibleChanged, AddressOf Hidden
+        _seen.Remove(f)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
