@@ -201,12 +201,12 @@ Public Class ReportTests
             f.ComboBox_buyers.SelectedItem = "Acme Trading"
             Assert.Equal(customer.ToString, f.tx_buyerID.Text)
             Assert.Equal(2, f.DataGridView1.Rows.Count)
-            Assert.Equal(120D, CDec(f.Tx_rent_total2.Text))             ' 2 rows x 10 sqft x 2 a day x 3 days
+            Assert.Equal(160D, CDec(f.Tx_rent_total2.Text))             ' 2 rows x 10 sqft x 2 a day x 4 days (both end days, as the exit)
             Click(f.DataGridView1, f.Column_prepayment, 0)
             Dim settled As String = f._gTx_recno.Text
             f.CheckBox_IsSettled.Checked = True
             f.Button6.PerformClick()
-            Assert.Equal(60D, CDec(f.Tx_rent_total2.Text))
+            Assert.Equal(80D, CDec(f.Tx_rent_total2.Text))
             f.CheckBox_NotSettled.Checked = True
             Assert.Equal(1, f.DataGridView1.Rows.Count)
             Assert.True(CBool(TestDb.Scalar("select settled from warehouse where id = @i", "@i", CInt(settled))))
@@ -256,5 +256,61 @@ Public Class ReportTests
                 Assert.Equal(g.Rows.Count + 1, sheet.LastRowUsed().RowNumber())
             End Using
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub An_edited_invoice_prints_its_new_tax_and_the_buyer_s_account_name()
+        TestDb.NewBook()
+        Dim customer As Integer = NewCustomer("Acme Trading")
+        For Each tax As Decimal In {4.5D, 5D}      ' saved, then edited and saved again as Form_sales saves: no name stored
+            Class_invoices.DeleteInvoice_header(9, Class_vouchers.VoucherType_invoice, 0)
+            Assert.True(Class_invoices.PostNewInvoice(9, "", 1, Class_vouchers.VoucherType_invoice, Today, "", "INV-9", "", "", customer, "", 1, "", "", tax, 0, 0, "", 0, 0, 0, "", "", 0, 0, "", "", "", 0, 100))
+        Next
+        Dim f As New Form_report_invoice()
+        f.Tx_invoiceID.Text = 9
+        f.TextBox_voucherTypre.Text = Class_vouchers.VoucherType_invoice
+        f.Show()
+        Assert.Equal(5D, CDec(f.tx_taxAmount.Text))
+        Assert.Equal("Acme Trading", f.Tx_BuyerName.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_warehouse_receipt_prints_its_dates()
+        TestDb.NewBook()
+        Dim receipt As String = ""
+        Using d As New Dialogs(Sub(dlg)
+                                   receipt = ReportText(DirectCast(dlg, Form_wr_report01).ReportViewer1)
+                                   dlg.Close()
+                               End Sub), f As New Form_warehouse_input()
+            f.Show()
+            f.DateTimePicker1.Value = New Date(2026, 3, 4)
+            f.Bt_print.PerformClick()
+        End Using
+        Assert.Contains("DateTimePicker1 = " & New Date(2026, 3, 4).ToLongDateString(), receipt)
+    End Sub
+
+    <Fact>
+    Public Sub A_gold_sample_s_packet_print_reaches_the_print_dialog()
+        TestDb.NewBook()
+        Dim shown As New List(Of String)
+        Using d As New Dialogs(Sub(dlg)
+                                   shown.Add(dlg.Text)
+                                   dlg.Close()
+                               End Sub), f As New Form_Test()
+            f.Show()
+            f.Bt_new.PerformClick()
+            f.Tx_Customer.Text = "Cash Customer"
+            f.tx_customer_id.Text = "72001"
+            f.Tx_MainWeight.Text = "12.5"
+            f.Tx_SampleWeight.Text = "0.4"
+            f.Bt_post.PerformClick()
+            Click(f.DataGridView1, f.print_column, 0)
+            Dim until As Date = Now.AddSeconds(5)
+            While shown.Count = 0 AndAlso Now < until
+                Application.DoEvents()
+            End While
+        End Using
+        Assert.Equal({"Print"}, shown)
     End Sub
 End Class
