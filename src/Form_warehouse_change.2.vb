@@ -400,7 +400,7 @@ Partial Public Class Form_warehouse_change
     End Sub
 
     Private Sub Button94_Click(sender As Object, e As EventArgs) Handles Button94.Click
-        Form_cash_receipt.Show()
+        Form_cash_receipt.ShowDialog()
     End Sub
 
     Private Sub tx_days_rented_TextChanged(sender As Object, e As EventArgs) Handles tx_days_rented.TextChanged

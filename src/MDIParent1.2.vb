@@ -357,9 +357,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub Button_PrintBarcodes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_PrintBarcodes.Click
-        ' Opened with Show rather than ShowDialog, so this window stays usable while the labels
-        ' form is open.
-        Form_labels_priceCodes.Show()
+        Form_labels_priceCodes.ShowDialog()
     End Sub
 
     Private Sub LogoutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoutToolStripMenuItem.Click
@@ -461,8 +459,7 @@ Partial Public Class MDIParent1
 
 
     Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button68.Click
-        ' Modeless, like Button84_Click, so the main window stays usable meanwhile.
-        Form_cash_receipt.Show()
+        Form_cash_receipt.ShowDialog()
 
     End Sub
 
@@ -517,7 +514,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button84.Click
-        Form_cash_receipt.Show()
+        Form_cash_receipt.ShowDialog()
     End Sub
 
     Private Sub Button80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button80.Click

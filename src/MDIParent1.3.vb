@@ -34,7 +34,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub BT_pricelabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_pricelabels.Click, PrintLabelsOfPriceCodesToolStripMenuItem.Click
-        Form_labels_priceCodes.Show()
+        Form_labels_priceCodes.ShowDialog()
     End Sub
 
     Private Sub BT_Begining_inventory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click, BeginningInventoryToolStripMenuItem.Click
@@ -42,7 +42,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub BT_cashReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_cashReceipt.Click
-        Form_cash_receipt.Show()
+        Form_cash_receipt.ShowDialog()
     End Sub
 
     Private Sub Bt_CashPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_CashPayment.Click

@@ -90,4 +90,44 @@ Public Class MainWindowTests
         End Using
         Assert.NotNull(TestDb.Scalar("select lupda from profiles where isActive = 1"))
     End Sub
+
+    ''' <summary>Clicks a button of a window that is not shown.</summary>
+    Private Shared Sub Click(b As Button)
+        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub Cash_receipt_and_labels_open_from_the_main_window_as_dialogs_and_open_again_later()
+        TestDb.NewBook()
+        Dim shown As New List(Of String), saved As New List(Of String)
+        ' Saves a cash receipt, closes any other window; a new Dialogs for each opening, so a window shown again is seen.
+        Dim answer As Action(Of Form) =
+            Sub(dlg)
+                shown.Add(dlg.Name)
+                dlg.BeginInvoke(Sub()
+                                    If TypeOf dlg Is Form_cash_receipt Then
+                                        Dim r = DirectCast(dlg, Form_cash_receipt)
+                                        r.tx_accountID.Text = "72001"
+                                        r.Tx_amount.Text = "20"
+                                        r.BT_post.PerformClick()
+                                    End If
+                                    dlg.Close()
+                                End Sub)
+            End Sub
+        Using m As New MDIParent1(), p As New Form_ExistingPassengers()
+            Using d As New Dialogs(answer)
+                m.PrintLabelsOfPriceCodesToolStripMenuItem.PerformClick()
+                Click(m.Button68)
+                saved.AddRange(d.Texts)
+            End Using
+            Assert.False(talvovio.My.MyProject.Forms.Form_labels_priceCodes.Visible)    ' so a purchase with price labels can show it
+            p.Show()
+            Using d As New Dialogs(answer)
+                p.Button68.PerformClick()
+                saved.AddRange(d.Texts)
+            End Using
+        End Using
+        Assert.Equal({"Form_labels_priceCodes", "Form_cash_receipt", "Form_cash_receipt"}, shown)
+        Assert.Equal(2, saved.Where(Function(t) t.StartsWith("Cash Receipt CR-")).Count)
+    End Sub
 End Class
