@@ -1554,6 +1554,7 @@ Partial Class MDIParent1
         Me.GroupBox1.TabIndex = 16
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Preparing Dataserver......."
+        Me.GroupBox1.Visible = False
         '
         'ProgressBar11
         '

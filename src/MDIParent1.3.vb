@@ -270,8 +270,11 @@ Partial Public Class MDIParent1
     ''' <summary>Brings the tables of the active company up to the latest structure, as the start does.</summary>
     Private Sub UpdateTablesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateTablesToolStripMenuItem.Click, Button_prepareDataServer.Click
         Me.Cursor = Cursors.WaitCursor
+        GroupBox1.Visible = True
+        GroupBox1.Refresh()
         ' Both run: Or does not short-circuit.
         Dim _updated As Boolean = Class_alters.Update_tables() Or Class_alters.Update_tables01()
+        GroupBox1.Visible = False
         Me.Cursor = Cursors.Default
         If _updated Then
             MsgBox("Data Structures have been updated to the latest version")
