@@ -141,7 +141,7 @@ Partial Class Form_Rooms
         'RoomsBindingSource
         '
         Me.RoomsBindingSource.DataMember = "rooms"
-        Me.RoomsBindingSource.DataSource = Me.DataSetroomsBindingSource
+        Me.RoomsBindingSource.DataSource = Me.DataSet_rooms
         '
         'DataSetroomsBindingSource
         '

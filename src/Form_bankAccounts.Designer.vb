@@ -62,6 +62,7 @@ Partial Class Form_bankAccounts
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdDataGridViewTextBoxColumn, Me.AccnameDataGridViewTextBoxColumn, Me.DescriptionDataGridViewTextBoxColumn, Me.ParentDataGridViewTextBoxColumn, Me.AcclevelDataGridViewTextBoxColumn, Me.AccTypeDataGridViewTextBoxColumn, Me.SelectableDataGridViewCheckBoxColumn, Me.IsBankDataGridViewCheckBoxColumn})

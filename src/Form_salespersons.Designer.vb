@@ -59,6 +59,7 @@ Partial Class Form_salespersons
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Id_Column, Me.Name_Column, Me.family_Column, Me.Nationality_Column, Me.Mobile_Column, Me.Email_Column, Me.Percentage_Column, Me.AccountID_column})
