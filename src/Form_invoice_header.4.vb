@@ -213,6 +213,14 @@ Partial Public Class Form_invoice_header
         dragging = False
     End Sub
 
+    ' The header box and its tools are shown when the Design of Header tab is opened.
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab Is TabPage_design Then
+            GroupBox1.Visible = True
+            GroupBox4.Visible = True
+        End If
+    End Sub
+
     Private Sub Label_header_title_DragDrop(sender As Object, e As DragEventArgs) Handles Label_header_title.DragDrop
         If e.Data.GetDataPresent(DataFormats.Text) Then Label_header_title.Text = e.Data.GetData(DataFormats.Text).ToString
     End Sub
@@ -242,7 +250,10 @@ Partial Public Class Form_invoice_header
         Dim bmp As New Bitmap(GroupBox1.Width, GroupBox1.Height)
         Button_right.Visible = False
         Button_bottom.Visible = False
-        GroupBox1.DrawToBitmap(bmp, New Rectangle(0, 0, GroupBox1.Width, GroupBox1.Height))
+        Using g As Graphics = Graphics.FromImage(bmp)
+            g.Clear(Color.White)
+            Class_center.DrawChildren(g, GroupBox1, Point.Empty)
+        End Using
         Button_right.Visible = True
         Button_bottom.Visible = True
         PictureBox_Invoice_Header.BackgroundImageLayout = ImageLayout.Zoom

@@ -63,14 +63,20 @@ Public Class Form_ticket
         BT_NEW_TICKET_Click(sender, e)
     End Sub
 
-    ''' <summary>Prints the ticket voucher as the form shows it, with a preview first.</summary>
+    ''' <summary>The page of PRINT TICKET; its printer is the default one.</summary>
+    Friend WithEvents PrintDocument_ticket As New Printing.PrintDocument()
+
+    ''' <summary>Prints the ticket voucher as the form shows it, its fields and the passport picture.</summary>
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
-        Dim bmp As New Bitmap(Me.Width, Me.Height)
-        Me.DrawToBitmap(bmp, New Rectangle(0, 0, Me.Width, Me.Height))
-        Dim printDoc As New Printing.PrintDocument()
-        AddHandler printDoc.PrintPage, Sub(s As Object, ev As Printing.PrintPageEventArgs) ev.Graphics.DrawImage(bmp, ev.MarginBounds.Location)
-        Dim preview As New PrintPreviewDialog With {.Document = printDoc}
-        preview.ShowDialog(Me)
+        PrintDocument_ticket.Print()
+    End Sub
+
+    ''' <summary>The form is drawn within the margins, made smaller when it is wider than them.</summary>
+    Private Sub PrintDocument_ticket_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument_ticket.PrintPage
+        Dim scale As Single = Math.Min(1.0F, e.MarginBounds.Width / Me.ClientSize.Width)
+        e.Graphics.TranslateTransform(e.MarginBounds.Left, e.MarginBounds.Top)
+        e.Graphics.ScaleTransform(scale, scale)
+        Class_center.DrawChildren(e.Graphics, Me, Point.Empty)
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
