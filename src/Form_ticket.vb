@@ -68,6 +68,11 @@ Public Class Form_ticket
 
     ''' <summary>Prints the ticket voucher as the form shows it, its fields and the passport picture.</summary>
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        ' As the invoices' print, which finds no printer otherwise.
+        If Printing.PrinterSettings.InstalledPrinters.Count = 0 Then
+            MessageBox.Show("There is no pritner is ready or installed!")
+            Exit Sub
+        End If
         PrintDocument_ticket.Print()
     End Sub
 
