@@ -34,7 +34,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub BT_pricelabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_pricelabels.Click, PrintLabelsOfPriceCodesToolStripMenuItem.Click
-        Form_labels_priceCodes.Show()
+        Form_labels_priceCodes.ShowDialog()
     End Sub
 
     Private Sub BT_Begining_inventory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click, BeginningInventoryToolStripMenuItem.Click
@@ -42,7 +42,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub BT_cashReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_cashReceipt.Click
-        Form_cash_receipt.Show()
+        Form_cash_receipt.ShowDialog()
     End Sub
 
     Private Sub Bt_CashPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_CashPayment.Click
@@ -270,8 +270,11 @@ Partial Public Class MDIParent1
     ''' <summary>Brings the tables of the active company up to the latest structure, as the start does.</summary>
     Private Sub UpdateTablesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateTablesToolStripMenuItem.Click, Button_prepareDataServer.Click
         Me.Cursor = Cursors.WaitCursor
+        GroupBox1.Visible = True
+        GroupBox1.Refresh()
         ' Both run: Or does not short-circuit.
         Dim _updated As Boolean = Class_alters.Update_tables() Or Class_alters.Update_tables01()
+        GroupBox1.Visible = False
         Me.Cursor = Cursors.Default
         If _updated Then
             MsgBox("Data Structures have been updated to the latest version")
