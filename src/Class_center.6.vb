@@ -64,6 +64,11 @@ Partial Public Class Class_center
                                center_Par("@id", _id))
     End Function
 
+    ''' <summary>Marks the item deleted (with today's date), so the lists and pickers, which read deleted = 0, leave it out.</summary>
+    Public Shared Function DeleteItem(ByVal _id As Integer) As Boolean
+        Return center_Execute("update items set deleted = 1, deldate = @deldate where id = @id and deleted = 0", center_Par("@deldate", Today), center_Par("@id", _id))
+    End Function
+
     ''' <summary>True when an item that is not deleted has this barcode.</summary>
     Public Shared Function ItemBarcode_exists(ByVal _barcode As String) As Boolean
         Return center_FirstRow("select id from items where barcode1 = @barcode1 and deleted = 0", center_Par("@barcode1", If(_barcode, ""))) IsNot Nothing

@@ -66,9 +66,16 @@ Partial Public Class Form_goods
         TX_Name.Focus()
     End Sub
 
-    ' Edit cell of the list: loads the item, its serials and its history.
+    ' Edit cell of the list: loads the item, its serials and its history. The X cell deletes the item.
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         If e.RowIndex < 0 Then Exit Sub
+        If e.ColumnIndex = Column_delete.Index Then
+            If MessageBox.Show("Are you sure to delete item: " & DataGridView1.Rows(e.RowIndex).Cells(Name_Column.Index).Value.ToString, "Deleting item", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+                Class_center.DeleteItem(DataGridView1.Rows(e.RowIndex).Cells(IdData_Column.Index).Value)
+                ItemsTableAdapter.Fill(DataSet_items.items)
+            End If
+            Exit Sub
+        End If
         If e.ColumnIndex <> Column_select.Index And e.ColumnIndex <> Column_Edit.Index Then Exit Sub
         Dim r As DataSet_items.itemsRow = DirectCast(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
         preparQuicklist()
@@ -212,6 +219,18 @@ Partial Public Class Form_goods
         Form_items_barcodes_print.ShowDialog()
     End Sub
 
+    Private Sub Bt_printList_Click(sender As Object, e As EventArgs) Handles Bt_printList.Click
+        Form_items_print.ShowDialog()
+    End Sub
+
+    ' Ra: a random barcode that no item holds.
+    Private Sub Button_random_Click(sender As Object, e As EventArgs) Handles Button_random.Click
+        Dim rnd As New Random
+        Do
+            TX_Barcode1.Text = rnd.Next(10000000, 100000000).ToString
+        Loop While Class_center.ItemBarcode_exists(TX_Barcode1.Text)
+    End Sub
+
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Label_serials.Text = "List of Serial numbers for item: " & TX_Name.Text
         Button_saveSerials.Visible = Bt_update.Visible
@@ -238,7 +257,7 @@ Partial Public Class Form_goods
         r.Item("exist") = True
         r.Item("pprice") = Val(Tx_serials_purchasePrice.Text)
         r.Item("sprice") = Val(Tx_Serials_SalesPrice.Text)
-        TextBox_serials_total.Text = DataSet_serials.serials.Rows.Count
+        TextBox_serials_total.Text = SerialsBindingSource.Count
         Tx_serialNo.Text = ""
         TX_imei.Text = ""
         TX_imei02.Text = ""
@@ -270,8 +289,8 @@ Partial Public Class Form_goods
         With DataGridView_serials.Rows(e.RowIndex)
             Class_center.Delete_SerialNoforItemID(.Cells(Serial_Serialno_Column.Index).Value.ToString, .Cells(imei_column.Index).Value.ToString, TX_itemID.Text)
         End With
-        DataGridView_serials.Rows.RemoveAt(e.RowIndex)
-        TextBox_serials_total.Text = DataSet_serials.serials.Rows.Count
+        SerialsBindingSource.RemoveAt(e.RowIndex)
+        TextBox_serials_total.Text = SerialsBindingSource.Count
     End Sub
 
     Private Sub DataGridView_itemHistory_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_itemHistory.CellClick

@@ -354,4 +354,35 @@ Public Class JobTests
             Assert.Equal("Rechnungsnr.:", f.Label1.Text)
         End Using
     End Sub
+
+    ' The items list: X deletes the item (it leaves the list), Print list opens the items print, Ra fills a barcode
+    ' no item holds, and deleting a serial lowers the serial total.
+    <Fact>
+    Public Sub Items_list_deletes_prints_fills_a_random_barcode_and_counts_serials_left()
+        TestDb.NewBook()
+        Dim cover As Integer = NewItem("Cover", 5), phone As Integer = NewItem("Phone", 100)
+        Assert.True(Class_center.Save_SerialNoforItemID(phone, "SN1", 1, "356938035643809", "", "", "", phone, True, 120D, 0, 0))
+        Assert.True(Class_center.Save_SerialNoforItemID(phone, "SN2", 2, "356938035643817", "", "", "", phone, True, 120D, 0, 0))
+        Dim printing As Form = Nothing
+        Using d As New Dialogs(Sub(w)                              ' closed once shown, after its Load's message
+                                   If printing Is Nothing Then AddHandler w.Shown, Sub() w.Close()
+                                   printing = w
+                               End Sub) With {.Answer = DialogResult.Yes}, f As New Form_goods()
+            f.Show()
+            Click(f.DataGridView1, f.Column_delete, Cells(f.DataGridView1, f.IdData_Column).FindIndex(Function(v) CInt(v) = cover))
+            Assert.Equal({phone}, Cells(f.DataGridView1, f.IdData_Column).Select(Function(v) CInt(v)).ToArray())
+            Assert.False(Class_center.ItemID_exists(cover))
+            f.Bt_printList.PerformClick()
+            Assert.IsType(Of Form_items_print)(printing)
+            f.Bt_New.PerformClick()
+            f.Button_random.PerformClick()
+            Assert.Matches("^[0-9]{8}$", f.TX_Barcode1.Text)
+            Assert.False(Class_center.ItemBarcode_exists(f.TX_Barcode1.Text))
+            Click(f.DataGridView1, f.Column_Edit, 0)
+            Assert.Equal("2", f.TextBox_serials_total.Text)
+            f.Button6.PerformClick()
+            Click(f.DataGridView_serials, f.Serial_delete_column, 0)
+            Assert.Equal("1", f.TextBox_serials_total.Text)
+        End Using
+    End Sub
 End Class
