@@ -18,8 +18,8 @@ Partial Public Class Class_center
     ''' <summary>
     ''' Adds one item. The code goes to barcode2, the comments to description, the last purchase
     ''' price also to beginningPrice (the third price the form passes). deleted is written as 0 so
-    ''' the item shows in the lists, which read only rows with deleted = 0. No picture is stored as
-    ''' NULL.
+    ''' the item shows in the lists, which read only rows with deleted = 0, and beginningInventory as 0
+    ''' so the profit batch (ItemID_to_Profit) adds no NULL. No picture is stored as NULL.
     ''' </summary>
     Public Shared Function SaveNewItems(ByVal _id As Integer, ByVal _itemCode As String, ByVal _name As String, ByVal _model As String,
                                         ByVal _brand As String, ByVal _barcode1 As String, ByVal _partno As String, ByVal _image As Image,
@@ -27,9 +27,9 @@ Partial Public Class Class_center
                                         ByVal _description As String, ByVal _service As Boolean, ByVal _lastPurchasePrice As Decimal,
                                         ByVal _lastSalesPrice As Decimal, ByVal _beginningPrice As Decimal) As Boolean
         Return center_Execute("insert into items (id, barcode2, name, model, brand, barcode1, partno, image, country, TRAno, color, fixedprc, " _
-                               & "description, Service, LastPurchasePrice, LastSalesPrice, beginningPrice, deleted) values (@id, @barcode2, " _
+                               & "description, Service, LastPurchasePrice, LastSalesPrice, beginningPrice, beginningInventory, deleted) values (@id, @barcode2, " _
                                & "@name, @model, @brand, @barcode1, @partno, @image, @country, @TRAno, @color, @fixedprc, @description, " _
-                               & "@Service, @LastPurchasePrice, @LastSalesPrice, @beginningPrice, 0)",
+                               & "@Service, @LastPurchasePrice, @LastSalesPrice, @beginningPrice, 0, 0)",
                                center_Par("@id", _id), center_Par("@barcode2", If(_itemCode, "").Trim), center_Par("@name", If(_name, "").Trim),
                                center_Par("@model", If(_model, "").Trim), center_Par("@brand", If(_brand, "").Trim),
                                center_Par("@barcode1", If(_barcode1, "").Trim), center_Par("@partno", If(_partno, "").Trim),
