@@ -192,7 +192,7 @@ Partial Class Form_purchasedItems
         'InvoicedetailsBindingSource
         '
         Me.InvoicedetailsBindingSource.DataMember = "invoice_details"
-        Me.InvoicedetailsBindingSource.DataSource = Me.DataSetinvoiceBindingSource
+        Me.InvoicedetailsBindingSource.DataSource = Me.DataSet_invoice
         '
         'DataSetinvoiceBindingSource
         '

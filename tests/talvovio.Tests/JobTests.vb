@@ -385,4 +385,31 @@ Public Class JobTests
             Assert.Equal("1", f.TextBox_serials_total.Text)
         End Using
     End Sub
+
+    ' The purchased units (opened from the sales invoice) list a purchase line with its uid; the one picked comes into
+    ' the invoice line, which is saved with the unit's uid.
+    <Fact>
+    Public Sub Purchased_unit_is_listed_picked_into_the_sales_invoice_and_sold()
+        TestDb.NewBook()
+        Dim widget As Integer = NewItem("Widget", 80)
+        Assert.True(Class_invoices.PostNewInvoice_rows(Today, 1, Class_vouchers.VoucherType_purchase, 1, 0, widget, 3, 50D, "Widget", "", 0, 1, "", "", 0, False, 0, Today, Today, 0, 1, Nothing))
+        Using d As New Dialogs(Sub(w)
+                                   Dim p = TryCast(w, Form_purchasedItems)
+                                   If p Is Nothing Then w.Close() : Exit Sub        ' the print after saving
+                                   p.Button1.PerformClick()                         ' Update UID, as its activation does
+                                   Click(p.DataGridView1, p.Column_select, 0)
+                               End Sub), f As New Form_sales()
+            f.Show()
+            f.RadioButton_cashInvoice.Checked = True
+            f.Button11.PerformClick()
+            Dim r As DataGridViewRow = f.DataGridView1.Rows(0)
+            Assert.Equal(widget, CInt(r.Cells(f.ItemID_Column.Index).Value))
+            Assert.Equal(3D, CDec(r.Cells(f.Qty_Column.Index).Value))
+            Assert.Equal(1, CInt(r.Cells(f.uid_columns.Index).Value))
+            Dim vno As Integer = CInt(f.tx_voucherNo.Text)
+            f.BT_post.PerformClick()
+            Assert.Contains("Invoice has been saved", d.Texts)
+            Assert.Equal(1, CInt(TestDb.Scalar("select SoldOutNo from invoice_details where invoiceID = @v and vtype = 2", "@v", vno)))
+        End Using
+    End Sub
 End Class
