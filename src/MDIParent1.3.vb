@@ -137,14 +137,14 @@ Partial Public Class MDIParent1
         tableWindow("Stocks Turnover", _items).ShowDialog(Me)
     End Sub
 
-    ''' <summary>INVENTORY REPORT OF IMEI / SERIAL NO: each item's serial numbers in stock (Class_center.ItemID_to_serialsInventory).</summary>
+    ''' <summary>INVENTORY REPORT OF IMEI / SERIAL NO: the IMEIs / serial numbers in stock, purchased or typed on the items form (serials with exist = 1), with their item.</summary>
     Private Sub Bt_Imei_invenotory_Report_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click, INVENTORYREPORTOFIMEISERIALNOToolStripMenuItem.Click
-        Dim _items As DataTable = readTable("select id, name, brand, model from items where deleted = 0 order by name")
-        _items.Columns.Add("IMEI / Serial No in stock", GetType(Decimal))
-        For Each _row As DataRow In _items.Rows
-            _row("IMEI / Serial No in stock") = Class_center.ItemID_to_serialsInventory(_row("id"))
+        Dim _serials As New DataSet_serials.serialsDataTable
+        Call New DataSet_serialsTableAdapters.serialsTableAdapter().FillByImeiExist(_serials)
+        For Each _row As DataRow In _serials.Rows
+            _row("itemDescription") = Class_center.ItemID_to_FullNameProduct(_row("itemid"))
         Next
-        tableWindow("INVENTORY REPORT OF IMEI / SERIAL NO", _items).ShowDialog(Me)
+        tableWindow("INVENTORY REPORT OF IMEI / SERIAL NO", _serials.DefaultView.ToTable(False, "itemid", "itemDescription", "imei", "serialno", "purno", "pprice")).ShowDialog(Me)
     End Sub
 #End Region
 

@@ -227,13 +227,15 @@ Public Class JobTests
     End Sub
 
     ' IMEI trace (Form_imei_report, through its default instance as its Trace does) shows the unit's vouchers, the
-    ' item and the profit; an unknown IMEI is told. The IMEI inventory of the main window counts the units in stock.
+    ' item and the profit; an unknown IMEI is told. The IMEI inventory of the main window lists the units in stock,
+    ' typed on the items form or purchased.
     <Fact>
-    Public Sub IMEI_trace_shows_a_unit_s_vouchers_and_profit_and_the_IMEI_inventory_counts_it()
+    Public Sub IMEI_trace_shows_a_unit_s_vouchers_and_profit_and_the_IMEI_inventory_lists_the_units_in_stock()
         TestDb.NewBook()
         Dim phone As Integer = NewItem("Phone", 150)
         Assert.True(Class_center.Save_SerialNoforItemID(phone, "SN1", 1, "356938035643809", "", "", "", phone, True, 120D, 150D, 0))
         Assert.True(Class_center.Save_SerialNoforItemID(phone, "SN2", 2, "356938035643817", "", "", "", phone, True, 120D, 0, 0))
+        Assert.True(Class_center.Save_SerialNoforItemID(phone, "", 1, "356938035643825", "", "", "", phone, True, 120D, 0, 0, "", "PUR-1", 0, 1))
         Dim f As Form_imei_report = Forms.Form_imei_report
         Using d As New Dialogs()
             f.Show()
@@ -255,7 +257,7 @@ Public Class JobTests
                                End Sub), m As New MDIParent1()
             m.INVENTORYREPORTOFIMEISERIALNOToolStripMenuItem.PerformClick()
         End Using
-        Assert.Equal(2D, CDec(shown.Select("id = " & phone)(0)("IMEI / Serial No in stock")))
+        Assert.Equal({"356938035643809", "356938035643817", "356938035643825"}, shown.Select("itemid = " & phone, "imei").Select(Function(r) CStr(r("imei"))).ToArray())
     End Sub
 
     ' The inventory report lists the items with what is on hand after a sale.
