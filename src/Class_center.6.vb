@@ -184,6 +184,12 @@ Partial Public Class Class_center
         Return center_FirstRow("select itemid from serials where imei = @imei and exist = 1", center_Par("@imei", If(_imei, "").Trim)) IsNot Nothing
     End Function
 
+    ''' <summary>Marks the serial in stock with this IMEI sold (exist = 0) by the invoice, with its number, id and sales price.</summary>
+    Public Shared Function IMEI_Sold(ByVal _imei As String, ByVal _invno As String, ByVal _invid As Integer, ByVal _salesprice As Decimal) As Boolean
+        Return center_Execute("update serials set exist = 0, invno = @invno, invid = @invid, sprice = @sprice where imei = @imei and imei <> '' and exist = 1",
+                               center_Par("@invno", If(_invno, "")), center_Par("@invid", _invid), center_Par("@sprice", _salesprice), center_Par("@imei", If(_imei, "").Trim))
+    End Function
+
     ''' <summary>The sales price of the price code with this id, or 0.</summary>
     Public Shared Function PriceCodeIDtoSalesPrice(ByVal _id As Integer) As Decimal
         Dim r As Object = center_FirstValue("select salesPrice from pricecodes where id = @id", center_Par("@id", _id))

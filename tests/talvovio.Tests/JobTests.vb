@@ -414,4 +414,35 @@ Public Class JobTests
             Assert.Equal(1, CInt(TestDb.Scalar("select SoldOutNo from invoice_details where invoiceID = @v and vtype = 2", "@v", vno)))
         End Using
     End Sub
+
+    ' An IMEI bought, then sold on an invoice, is marked sold with the invoice and its price: the trace shows both
+    ' vouchers and the profit, and the IMEI can't be sold again.
+    <Fact>
+    Public Sub IMEI_sold_on_an_invoice_leaves_the_stock_and_its_trace_shows_both_vouchers()
+        TestDb.NewBook()
+        Dim phone As Integer = NewItem("Phone", 150)
+        Assert.True(Class_center.Save_SerialNoforItemID(phone, "", 1, "356938035643809", "", "", "", phone, True, 120D, 0, 0, "", "PUR-1", 0, 1))
+        Dim invno As String
+        Using d As New Dialogs(), f As New Form_sales()
+            f.Show()
+            f.RadioButton_cashInvoice.Checked = True
+            f.Button9.PerformClick()
+            Type(f.DataGridView1, f.DataGridView1.CurrentRow.Index, f.Column_imei, "356938035643809")
+            invno = f.tx_invoiceno.Text
+            f.BT_post.PerformClick()
+            Assert.Contains("Invoice has been saved", d.Texts)
+            f.Button9.PerformClick()
+            Type(f.DataGridView1, f.DataGridView1.CurrentRow.Index, f.Column_imei, "356938035643809")
+            Assert.Contains("IMEI: 356938035643809 is not exists for sales", d.Texts)
+        End Using
+        Dim t As Form_imei_report = Forms.Form_imei_report
+        Using d As New Dialogs()
+            t.Show()
+            t.TextBox1.Text = "356938035643809"
+            t.Button1.PerformClick()
+            Assert.Equal({"PUR-1", invno}, {t.DataGridView1.Rows(0).Cells(t.PurnoDataGridViewTextBoxColumn.Index).Value, t.DataGridView1.Rows(0).Cells(t.InvnoDataGridViewTextBoxColumn.Index).Value})
+            Assert.Equal(30D, CDec(t.TextBox_total_profit.Text))
+            t.Close()
+        End Using
+    End Sub
 End Class
