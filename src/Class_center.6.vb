@@ -190,6 +190,18 @@ Partial Public Class Class_center
                                center_Par("@invno", If(_invno, "")), center_Par("@invid", _invid), center_Par("@sprice", _salesprice), center_Par("@imei", If(_imei, "").Trim))
     End Function
 
+    ''' <summary>
+    ''' Gives back what the live lines of an invoice took, before they are replaced: their quantities to the items'
+    ''' stock and their serials (sold by IMEI_Sold) to the stock.
+    ''' </summary>
+    Public Shared Function Invoice_rows_BackToStock(ByVal _invoiceID As Integer, ByVal _vtype As Integer) As Boolean
+        center_Execute("update serials set exist = 1, invno = '', invid = 0 where invid = @invid and exist = 0", center_Par("@invid", _invoiceID))
+        Return center_Execute("update items set QtyOnHand = isnull(QtyOnHand, 0) + (select sum(qty) from invoice_details where itemID = items.id " _
+                               & "and invoiceID = @invoiceID and vtype = @vtype and deleted = 0) " _
+                               & "where id in (select itemID from invoice_details where invoiceID = @invoiceID and vtype = @vtype and deleted = 0)",
+                               center_Par("@invoiceID", _invoiceID), center_Par("@vtype", _vtype))
+    End Function
+
     ''' <summary>The sales price of the price code with this id, or 0.</summary>
     Public Shared Function PriceCodeIDtoSalesPrice(ByVal _id As Integer) As Decimal
         Dim r As Object = center_FirstValue("select salesPrice from pricecodes where id = @id", center_Par("@id", _id))

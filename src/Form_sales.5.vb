@@ -376,7 +376,8 @@ Partial Public Class Form_sales
     ''' <summary>
     ''' Saves the invoice on screen as saveinvoiceAuto does (header, lines, sales voucher), with its
     ''' payments: each of cash, cheque and card debits its account and credits the buyer. A cash
-    ''' invoice is paid in full by cash. Sold quantities and IMEIs leave the stock.
+    ''' invoice is paid in full by cash. Sold quantities and IMEIs leave the stock, after what the
+    ''' invoice's old lines took (when it is saved again) is given back.
     ''' </summary>
     Private Sub BT_post_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_post.Click
         BT_post.Enabled = False
@@ -407,6 +408,7 @@ Partial Public Class Form_sales
 
             Class_invoices.DeleteInvoice_header(Integer.Parse(tx_voucherNo.Text), Class_vouchers.VoucherType_invoice, 0)
             If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), "", _curr, Class_vouchers.VoucherType_invoice, DateTimePicker1.Value, "", tx_invoiceno.Text, Tx_purchaseOrderNo.Text, tx_comments.Text, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "", Decimal.Parse(tx_taxAmount.Text), Decimal.Parse(Tx_extra.Text), Decimal.Parse(tx_discount.Text), Tx_purchaseOrderNo.Text, Decimal.Parse(Tx_AmountCash.Text), Decimal.Parse(Tx_AmountPaidCheque.Text), Decimal.Parse(Tx_ATMAmount.Text), ComboBox_cardType.Text, Tx_card_name.Text, 0, Integer.Parse(tx_CashID.Text), Tx_bankOfCheque.Text, Tx_BankAccountOfCheque.Text, Tx_SNOfCheque.Text, 0, Decimal.Parse(Tx_subTotal_digit.Text)) Then
+                Class_center.Invoice_rows_BackToStock(tx_voucherNo.Text, Class_vouchers.VoucherType_invoice)
                 Class_invoices.DeleteInvoice_rows(tx_voucherNo.Text, Class_vouchers.VoucherType_invoice)
                 For i As Integer = 0 To DataGridView1.Rows.Count - 1
                     Dim r As DataGridViewRow = DataGridView1.Rows(i)

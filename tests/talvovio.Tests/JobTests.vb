@@ -445,4 +445,23 @@ Public Class JobTests
             t.Close()
         End Using
     End Sub
+
+    ' A sales invoice loaded from the list, its quantity changed from 2 to 1 and saved again, leaves the stock at -1:
+    ' what its old line took is given back first.
+    <Fact>
+    Public Sub Sales_invoice_edited_and_saved_again_takes_its_stock_once()
+        TestDb.NewBook()
+        Dim widget As Integer = NewItem("Widget", 80)
+        Dim vno As Integer = Sale(72001, "Cash customer", 1, widget, 2, 80D, 0, 160D)
+        Using d As New Dialogs(), f As New Form_sales()
+            f.Show()
+            f.BT_list.PerformClick()
+            Dim row As Integer = Cells(f.DataGridView2, f.Id_Column_invoice_lists).FindIndex(Function(v) CInt(v) = vno)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView2, {New DataGridViewCellEventArgs(f.SalesLoad_Column.Index, row)})
+            Type(f.DataGridView1, 0, f.Qty_Column, 1D)
+            f.BT_post.PerformClick()
+            Assert.Contains("Invoice has been saved", d.Texts)
+        End Using
+        Assert.Equal(-1D, Class_center.ItemID_to_QtyOnHand(widget))
+    End Sub
 End Class
