@@ -18,8 +18,8 @@ Partial Public Class Class_center
     ''' <summary>
     ''' Adds one item. The code goes to barcode2, the comments to description, the last purchase
     ''' price also to beginningPrice (the third price the form passes). deleted is written as 0 so
-    ''' the item shows in the lists, which read only rows with deleted = 0. No picture is stored as
-    ''' NULL.
+    ''' the item shows in the lists, which read only rows with deleted = 0, and beginningInventory as 0
+    ''' so the profit batch (ItemID_to_Profit) adds no NULL. No picture is stored as NULL.
     ''' </summary>
     Public Shared Function SaveNewItems(ByVal _id As Integer, ByVal _itemCode As String, ByVal _name As String, ByVal _model As String,
                                         ByVal _brand As String, ByVal _barcode1 As String, ByVal _partno As String, ByVal _image As Image,
@@ -27,9 +27,9 @@ Partial Public Class Class_center
                                         ByVal _description As String, ByVal _service As Boolean, ByVal _lastPurchasePrice As Decimal,
                                         ByVal _lastSalesPrice As Decimal, ByVal _beginningPrice As Decimal) As Boolean
         Return center_Execute("insert into items (id, barcode2, name, model, brand, barcode1, partno, image, country, TRAno, color, fixedprc, " _
-                               & "description, Service, LastPurchasePrice, LastSalesPrice, beginningPrice, deleted) values (@id, @barcode2, " _
+                               & "description, Service, LastPurchasePrice, LastSalesPrice, beginningPrice, beginningInventory, deleted) values (@id, @barcode2, " _
                                & "@name, @model, @brand, @barcode1, @partno, @image, @country, @TRAno, @color, @fixedprc, @description, " _
-                               & "@Service, @LastPurchasePrice, @LastSalesPrice, @beginningPrice, 0)",
+                               & "@Service, @LastPurchasePrice, @LastSalesPrice, @beginningPrice, 0, 0)",
                                center_Par("@id", _id), center_Par("@barcode2", If(_itemCode, "").Trim), center_Par("@name", If(_name, "").Trim),
                                center_Par("@model", If(_model, "").Trim), center_Par("@brand", If(_brand, "").Trim),
                                center_Par("@barcode1", If(_barcode1, "").Trim), center_Par("@partno", If(_partno, "").Trim),
@@ -62,6 +62,11 @@ Partial Public Class Class_center
                                center_Par("@Service", _service), center_Par("@LastPurchasePrice", _lastPurchasePrice),
                                center_Par("@LastSalesPrice", _lastSalesPrice), center_Par("@beginningPrice", _beginningPrice),
                                center_Par("@id", _id))
+    End Function
+
+    ''' <summary>Marks the item deleted (with today's date), so the lists and pickers, which read deleted = 0, leave it out.</summary>
+    Public Shared Function DeleteItem(ByVal _id As Integer) As Boolean
+        Return center_Execute("update items set deleted = 1, deldate = @deldate where id = @id and deleted = 0", center_Par("@deldate", Today), center_Par("@id", _id))
     End Function
 
     ''' <summary>True when an item that is not deleted has this barcode.</summary>
@@ -177,6 +182,24 @@ Partial Public Class Class_center
     ''' <summary>True when a serial with this IMEI is still in stock (exist = 1), so it can be sold.</summary>
     Public Shared Function IMEI2QtyExist(ByVal _imei As String) As Boolean
         Return center_FirstRow("select itemid from serials where imei = @imei and exist = 1", center_Par("@imei", If(_imei, "").Trim)) IsNot Nothing
+    End Function
+
+    ''' <summary>Marks the serial in stock with this IMEI sold (exist = 0) by the invoice, with its number, id and sales price.</summary>
+    Public Shared Function IMEI_Sold(ByVal _imei As String, ByVal _invno As String, ByVal _invid As Integer, ByVal _salesprice As Decimal) As Boolean
+        Return center_Execute("update serials set exist = 0, invno = @invno, invid = @invid, sprice = @sprice where imei = @imei and imei <> '' and exist = 1",
+                               center_Par("@invno", If(_invno, "")), center_Par("@invid", _invid), center_Par("@sprice", _salesprice), center_Par("@imei", If(_imei, "").Trim))
+    End Function
+
+    ''' <summary>
+    ''' Gives back what the live lines of an invoice took, before they are replaced: their quantities to the items'
+    ''' stock and their serials (sold by IMEI_Sold) to the stock.
+    ''' </summary>
+    Public Shared Function Invoice_rows_BackToStock(ByVal _invoiceID As Integer, ByVal _vtype As Integer) As Boolean
+        center_Execute("update serials set exist = 1, invno = '', invid = 0 where invid = @invid and exist = 0", center_Par("@invid", _invoiceID))
+        Return center_Execute("update items set QtyOnHand = isnull(QtyOnHand, 0) + (select sum(qty) from invoice_details where itemID = items.id " _
+                               & "and invoiceID = @invoiceID and vtype = @vtype and deleted = 0) " _
+                               & "where id in (select itemID from invoice_details where invoiceID = @invoiceID and vtype = @vtype and deleted = 0)",
+                               center_Par("@invoiceID", _invoiceID), center_Par("@vtype", _vtype))
     End Function
 
     ''' <summary>The sales price of the price code with this id, or 0.</summary>

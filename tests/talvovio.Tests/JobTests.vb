@@ -227,13 +227,15 @@ Public Class JobTests
     End Sub
 
     ' IMEI trace (Form_imei_report, through its default instance as its Trace does) shows the unit's vouchers, the
-    ' item and the profit; an unknown IMEI is told. The IMEI inventory of the main window counts the units in stock.
+    ' item and the profit; an unknown IMEI is told. The IMEI inventory of the main window lists the units in stock,
+    ' typed on the items form or purchased.
     <Fact>
-    Public Sub IMEI_trace_shows_a_unit_s_vouchers_and_profit_and_the_IMEI_inventory_counts_it()
+    Public Sub IMEI_trace_shows_a_unit_s_vouchers_and_profit_and_the_IMEI_inventory_lists_the_units_in_stock()
         TestDb.NewBook()
         Dim phone As Integer = NewItem("Phone", 150)
         Assert.True(Class_center.Save_SerialNoforItemID(phone, "SN1", 1, "356938035643809", "", "", "", phone, True, 120D, 150D, 0))
         Assert.True(Class_center.Save_SerialNoforItemID(phone, "SN2", 2, "356938035643817", "", "", "", phone, True, 120D, 0, 0))
+        Assert.True(Class_center.Save_SerialNoforItemID(phone, "", 1, "356938035643825", "", "", "", phone, True, 120D, 0, 0, "", "PUR-1", 0, 1))
         Dim f As Form_imei_report = Forms.Form_imei_report
         Using d As New Dialogs()
             f.Show()
@@ -255,7 +257,7 @@ Public Class JobTests
                                End Sub), m As New MDIParent1()
             m.INVENTORYREPORTOFIMEISERIALNOToolStripMenuItem.PerformClick()
         End Using
-        Assert.Equal(2D, CDec(shown.Select("id = " & phone)(0)("IMEI / Serial No in stock")))
+        Assert.Equal({"356938035643809", "356938035643817", "356938035643825"}, shown.Select("itemid = " & phone, "imei").Select(Function(r) CStr(r("imei"))).ToArray())
     End Sub
 
     ' The inventory report lists the items with what is on hand after a sale.
@@ -353,5 +355,113 @@ Public Class JobTests
             f.Show()
             Assert.Equal("Rechnungsnr.:", f.Label1.Text)
         End Using
+    End Sub
+
+    ' The items list: X deletes the item (it leaves the list), Print list opens the items print, Ra fills a barcode
+    ' no item holds, and deleting a serial lowers the serial total.
+    <Fact>
+    Public Sub Items_list_deletes_prints_fills_a_random_barcode_and_counts_serials_left()
+        TestDb.NewBook()
+        Dim cover As Integer = NewItem("Cover", 5), phone As Integer = NewItem("Phone", 100)
+        Assert.True(Class_center.Save_SerialNoforItemID(phone, "SN1", 1, "356938035643809", "", "", "", phone, True, 120D, 0, 0))
+        Assert.True(Class_center.Save_SerialNoforItemID(phone, "SN2", 2, "356938035643817", "", "", "", phone, True, 120D, 0, 0))
+        Dim printing As Form = Nothing
+        Using d As New Dialogs(Sub(w)                              ' closed once shown, after its Load's message
+                                   If printing Is Nothing Then AddHandler w.Shown, Sub() w.Close()
+                                   printing = w
+                               End Sub) With {.Answer = DialogResult.Yes}, f As New Form_goods()
+            f.Show()
+            Click(f.DataGridView1, f.Column_delete, Cells(f.DataGridView1, f.IdData_Column).FindIndex(Function(v) CInt(v) = cover))
+            Assert.Equal({phone}, Cells(f.DataGridView1, f.IdData_Column).Select(Function(v) CInt(v)).ToArray())
+            Assert.False(Class_center.ItemID_exists(cover))
+            f.Bt_printList.PerformClick()
+            Assert.IsType(Of Form_items_print)(printing)
+            f.Bt_New.PerformClick()
+            f.Button_random.PerformClick()
+            Assert.Matches("^[0-9]{8}$", f.TX_Barcode1.Text)
+            Assert.False(Class_center.ItemBarcode_exists(f.TX_Barcode1.Text))
+            Click(f.DataGridView1, f.Column_Edit, 0)
+            Assert.Equal("2", f.TextBox_serials_total.Text)
+            f.Button6.PerformClick()
+            Click(f.DataGridView_serials, f.Serial_delete_column, 0)
+            Assert.Equal("1", f.TextBox_serials_total.Text)
+        End Using
+    End Sub
+
+    ' The purchased units (opened from the sales invoice) list a purchase line with its uid; the one picked comes into
+    ' the invoice line, which is saved with the unit's uid.
+    <Fact>
+    Public Sub Purchased_unit_is_listed_picked_into_the_sales_invoice_and_sold()
+        TestDb.NewBook()
+        Dim widget As Integer = NewItem("Widget", 80)
+        Assert.True(Class_invoices.PostNewInvoice_rows(Today, 1, Class_vouchers.VoucherType_purchase, 1, 0, widget, 3, 50D, "Widget", "", 0, 1, "", "", 0, False, 0, Today, Today, 0, 1, Nothing))
+        Using d As New Dialogs(Sub(w)
+                                   Dim p = TryCast(w, Form_purchasedItems)
+                                   If p Is Nothing Then w.Close() : Exit Sub        ' the print after saving
+                                   p.Button1.PerformClick()                         ' Update UID, as its activation does
+                                   Click(p.DataGridView1, p.Column_select, 0)
+                               End Sub), f As New Form_sales()
+            f.Show()
+            f.RadioButton_cashInvoice.Checked = True
+            f.Button11.PerformClick()
+            Dim r As DataGridViewRow = f.DataGridView1.Rows(0)
+            Assert.Equal(widget, CInt(r.Cells(f.ItemID_Column.Index).Value))
+            Assert.Equal(3D, CDec(r.Cells(f.Qty_Column.Index).Value))
+            Assert.Equal(1, CInt(r.Cells(f.uid_columns.Index).Value))
+            Dim vno As Integer = CInt(f.tx_voucherNo.Text)
+            f.BT_post.PerformClick()
+            Assert.Contains("Invoice has been saved", d.Texts)
+            Assert.Equal(1, CInt(TestDb.Scalar("select SoldOutNo from invoice_details where invoiceID = @v and vtype = 2", "@v", vno)))
+        End Using
+    End Sub
+
+    ' An IMEI bought, then sold on an invoice, is marked sold with the invoice and its price: the trace shows both
+    ' vouchers and the profit, and the IMEI can't be sold again.
+    <Fact>
+    Public Sub IMEI_sold_on_an_invoice_leaves_the_stock_and_its_trace_shows_both_vouchers()
+        TestDb.NewBook()
+        Dim phone As Integer = NewItem("Phone", 150)
+        Assert.True(Class_center.Save_SerialNoforItemID(phone, "", 1, "356938035643809", "", "", "", phone, True, 120D, 0, 0, "", "PUR-1", 0, 1))
+        Dim invno As String
+        Using d As New Dialogs(), f As New Form_sales()
+            f.Show()
+            f.RadioButton_cashInvoice.Checked = True
+            f.Button9.PerformClick()
+            Type(f.DataGridView1, f.DataGridView1.CurrentRow.Index, f.Column_imei, "356938035643809")
+            invno = f.tx_invoiceno.Text
+            f.BT_post.PerformClick()
+            Assert.Contains("Invoice has been saved", d.Texts)
+            f.Button9.PerformClick()
+            Type(f.DataGridView1, f.DataGridView1.CurrentRow.Index, f.Column_imei, "356938035643809")
+            Assert.Contains("IMEI: 356938035643809 is not exists for sales", d.Texts)
+        End Using
+        Dim t As Form_imei_report = Forms.Form_imei_report
+        Using d As New Dialogs()
+            t.Show()
+            t.TextBox1.Text = "356938035643809"
+            t.Button1.PerformClick()
+            Assert.Equal({"PUR-1", invno}, {t.DataGridView1.Rows(0).Cells(t.PurnoDataGridViewTextBoxColumn.Index).Value, t.DataGridView1.Rows(0).Cells(t.InvnoDataGridViewTextBoxColumn.Index).Value})
+            Assert.Equal(30D, CDec(t.TextBox_total_profit.Text))
+            t.Close()
+        End Using
+    End Sub
+
+    ' A sales invoice loaded from the list, its quantity changed from 2 to 1 and saved again, leaves the stock at -1:
+    ' what its old line took is given back first.
+    <Fact>
+    Public Sub Sales_invoice_edited_and_saved_again_takes_its_stock_once()
+        TestDb.NewBook()
+        Dim widget As Integer = NewItem("Widget", 80)
+        Dim vno As Integer = Sale(72001, "Cash customer", 1, widget, 2, 80D, 0, 160D)
+        Using d As New Dialogs(), f As New Form_sales()
+            f.Show()
+            f.BT_list.PerformClick()
+            Dim row As Integer = Cells(f.DataGridView2, f.Id_Column_invoice_lists).FindIndex(Function(v) CInt(v) = vno)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView2, {New DataGridViewCellEventArgs(f.SalesLoad_Column.Index, row)})
+            Type(f.DataGridView1, 0, f.Qty_Column, 1D)
+            f.BT_post.PerformClick()
+            Assert.Contains("Invoice has been saved", d.Texts)
+        End Using
+        Assert.Equal(-1D, Class_center.ItemID_to_QtyOnHand(widget))
     End Sub
 End Class
