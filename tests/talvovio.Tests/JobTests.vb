@@ -12,10 +12,6 @@ Public Class JobTests
         GetType(DataGridView).GetMethod("OnCellEndEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(column.Index, row)})
     End Sub
 
-    Private Shared Sub Click(g As DataGridView, column As DataGridViewColumn, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(column.Index, row)})
-    End Sub
-
     ''' <summary>Enters one journal line: account, name, and the debit or the credit.</summary>
     Private Shared Sub JournalLine(f As Form_journal, row As Integer, account As Integer, debit As Decimal, credit As Decimal)
         Dim g As DataGridView = f.DataGridView1
@@ -72,23 +68,6 @@ Public Class JobTests
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ch)})
     End Sub
 
-    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
-        For Each x As Control In c.Controls
-            Yield x
-            For Each y In AllControls(x)
-                Yield y
-            Next
-        Next
-    End Function
-
-    ''' <summary>Answers an Open dialog with the file name path.</summary>
-    Private Shared Function OpenFile(path As String) As Action(Of Form)
-        Return Sub(f As Form)
-                   Dim box = AllControls(f).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                   box.Text = path
-                   AllControls(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-               End Sub
-    End Function
 
     ' The program's default form instances (My.Forms), which Form_imei_report's Trace uses.
     Private Shared ReadOnly Property Forms As Global.talvovio.My.MyProject.MyForms
@@ -304,7 +283,7 @@ Public Class JobTests
         Using b As New Drawing.Bitmap(800, 600)
             b.Save(file, Drawing.Imaging.ImageFormat.Png)
         End Using
-        Using d As New Dialogs(OpenFile(file)) With {.Answer = DialogResult.Yes}, f As New Form_images()
+        Using d As New Dialogs(FileDialog(file, "Open")) With {.Answer = DialogResult.Yes}, f As New Form_images()
             f.TextBox_vtype.Text = "2"
             f.TextBox_invoiceID.Text = "7"
             f.Show()

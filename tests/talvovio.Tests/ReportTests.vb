@@ -31,27 +31,6 @@ Public Class ReportTests
         Return id
     End Function
 
-    Private Shared Sub Click(g As DataGridView, column As DataGridViewColumn, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(column.Index, row)})
-    End Sub
-
-    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
-        For Each x As Control In c.Controls
-            Yield x
-            For Each y In AllControls(x)
-                Yield y
-            Next
-        Next
-    End Function
-
-    ''' <summary>Answers a Save dialog with the file name path.</summary>
-    Private Shared Function SaveAs(path As String) As Action(Of Form)
-        Return Sub(f As Form)
-                   Dim box = AllControls(f).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                   box.Text = path
-                   AllControls(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
-               End Sub
-    End Function
 
     ''' <summary>The text of a PDF's pages (pdftotext).</summary>
     Private Shared Function PdfText(file As String) As String
@@ -148,7 +127,7 @@ Public Class ReportTests
         Dim phone As Integer = NewItem("Phone", 100), cover As Integer = NewItem("Cover", 7.5D)
         Dim id As Integer = PostVoucher(Class_vouchers.VoucherType_invoice, customer, "Acme Trading", phone, 2, 100, cover, 4, 7.5D)
         Dim file As String = TempFile("invoice.pdf")
-        Using d As New Dialogs(SaveAs(file))
+        Using d As New Dialogs(FileDialog(file, "Save"))
             Dim f As New Form_report_invoice()
             f.Tx_invoiceID.Text = id
             f.TextBox_voucherTypre.Text = Class_vouchers.VoucherType_invoice
@@ -221,7 +200,7 @@ Public Class ReportTests
         Assert.True(Class_vouchers.insertvouchersdetails(1, 1, customer, "Acme Trading", "Invoice 7", 115D, 0, 1, 1, 1, "", vno, Today, 0, "", Class_vouchers.VoucherType_invoice, 115D, 0))
         Assert.True(Class_vouchers.insertvouchersdetails(1, 2, customer, "Acme Trading", "Paid in cash", 0, 40D, 1, 1, 1, "", vno + 1, Today, 0, "", Class_vouchers.VoucherType_Cash_Receive, 0, 40D))
         Dim file As String = TempFile("soa.pdf")
-        Using d As New Dialogs(SaveAs(file)), f As New Form_acounts_statement()
+        Using d As New Dialogs(FileDialog(file, "Save")), f As New Form_acounts_statement()
             f.Show()
             f.ComboBox_buyers.SelectedItem = "Acme Trading"
             Assert.Equal(2, f.DataGridView1.Rows.Count)
@@ -241,7 +220,7 @@ Public Class ReportTests
         TestDb.NewBook()
         Assert.True(Class_center.AddTranslate("Invoice", "Rechnung", "Facture", "faktor", "fatura", "chalan", "fapiao"))
         Dim file As String = TempFile("translations.xlsx")
-        Using d As New Dialogs(SaveAs(file)), f As New Form_translates()
+        Using d As New Dialogs(FileDialog(file, "Save")), f As New Form_translates()
             f.Show()
             Dim g = f.DataGridView1
             Dim row As Integer = Enumerable.Range(0, g.Rows.Count).First(Function(r) CStr(g.Rows(r).Cells(f.Orgtexteng_Column.Index).Value).Trim = "Invoice")

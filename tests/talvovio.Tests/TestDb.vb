@@ -37,6 +37,29 @@ Public Module TestDb
             Return cmd.ExecuteScalar()
         End Using
     End Function
+
+    ''' <summary>Clicks the content of a grid's cell.</summary>
+    Public Sub Click(g As DataGridView, column As DataGridViewColumn, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(column.Index, row)})
+    End Sub
+
+    Public Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+        For Each x As Control In c.Controls
+            Yield x
+            For Each y In AllControls(x)
+                Yield y
+            Next
+        Next
+    End Function
+
+    ''' <summary>Answers an Open or Save dialog with the file name path and its button.</summary>
+    Public Function FileDialog(path As String, button As String) As Action(Of Form)
+        Return Sub(f As Form)
+                   Dim box = AllControls(f).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                   box.Text = path
+                   AllControls(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+               End Sub
+    End Function
 End Module
 
 ''' <summary>While it lives, closes each message box the program shows (recording its text, answering with Answer)
