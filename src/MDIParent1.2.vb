@@ -293,6 +293,10 @@ Partial Public Class MDIParent1
 
     End Sub
 
+    Private Sub ToolStrip_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ToolStrip.ItemClicked
+
+    End Sub
+
     Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
         Form_supplier_list2.ShowDialog()
     End Sub
