@@ -272,10 +272,12 @@ Partial Public Class Form_goods
         For i As Integer = 0 To DataGridView_serials.Rows.Count - 1
             With DataGridView_serials.Rows(i)
                 If .IsNewRow Then Continue For
+                Dim r As DataRowView = .DataBoundItem
                 Class_center.Save_SerialNoforItemID(TX_itemID.Text, .Cells(Serial_Serialno_Column.Index).Value.ToString, i + 1, _
                     .Cells(imei_column.Index).Value.ToString, .Cells(imei02_column.Index).Value.ToString, .Cells(imei03_column.Index).Value.ToString, _
                     .Cells(imei04_column.Index).Value.ToString, TX_itemID.Text, IIf(IsDBNull(.Cells(Serial_Exist_Column.Index).Value), True, .Cells(Serial_Exist_Column.Index).Value), _
-                    Val(.Cells(Serial_pprice_column.Index).Value.ToString), Val(.Cells(Serial_sprice_column.Index).Value.ToString), 0)
+                    Val(.Cells(Serial_pprice_column.Index).Value.ToString), Val(.Cells(Serial_sprice_column.Index).Value.ToString), 0, _
+                    r("invno").ToString, r("purno").ToString, Val(r("InvID").ToString), Val(r("purID").ToString))
             End With
         Next
         SerialsTableAdapter.FillByItemID(DataSet_serials.serials, TX_itemID.Text)

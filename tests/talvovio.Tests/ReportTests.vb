@@ -60,6 +60,8 @@ Public Class ReportTests
         TestDb.NewBook()
         NewItem("Cover", 7.5D)
         Dim phone As Integer = NewItem("Phone", 100)
+        ' A purchased unit sold on an invoice, stored as the purchase saves it.
+        Class_center.Save_SerialNoforItemID(phone, "", 1, "350000000000009", "", "", "", phone, False, 90, 0, 0, "INV-4", "PUR-7", 4, 7)
         Using d As New Dialogs(), f As New Form_goods()
             f.Show()
             f.TextBox_filter_name.Text = "pho"
@@ -80,7 +82,8 @@ Public Class ReportTests
         Assert.Equal("Phone X", TestDb.Scalar("select name from items where id = @i", "@i", phone).ToString.Trim)
         Assert.Equal(120D, CDec(TestDb.Scalar("select LastSalesPrice from items where id = @i", "@i", phone)))
         Assert.Equal("350000000000001", TestDb.Scalar("select imei from serials where itemid = @i and serialno = 'SN-1'", "@i", phone).ToString.Trim)
-        Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from serials where itemid = @i", "@i", phone)))
+        Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from serials where itemid = @i", "@i", phone)))
+        Assert.Equal("INV-4 PUR-7 4 7", TestDb.Scalar("select concat(rtrim(invno), ' ', rtrim(purno), ' ', InvID, ' ', purID) from serials where imei = '350000000000009'").ToString)
     End Sub
 
     <Fact>
