@@ -365,7 +365,9 @@ Partial Public Class MDIParent1
             MsgBox("Only Administrators can recover invoices")
             Exit Sub
         End If
-        Dim _sql As String = "select id, invno, [date], clientName, description, deldate from Invoice_header where type = 2 and deleted = 1 order by id"
+        ' The sales forms store no name with the invoice: the buyer's account names it then, as the invoice print does.
+        Dim _sql As String = "select id, invno, [date], coalesce(nullif(clientName, ''), nullif(customer_name, ''), (select accname from accounts where accounts.id = clientID)) as clientName, " _
+                             & "description, deldate from Invoice_header where type = 2 and deleted = 1 order by id"
         Dim _window As Form = tableWindow("Deleted Invoices", readTable(_sql))
         Dim _grid As DataGridView = _window.Controls(0)
         Dim _recover As New Button With {.Text = "Recover", .Dock = DockStyle.Bottom}

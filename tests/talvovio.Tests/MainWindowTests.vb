@@ -55,10 +55,14 @@ Public Class MainWindowTests
     <Fact>
     Public Sub Deleted_invoice_is_recovered_unless_a_live_invoice_has_its_number()
         TestDb.NewBook()
-        TestDb.Scalar("insert into Invoice_header (id, type, deleted, invno) values (7, 2, 0, 'INV-7'), (8, 2, 0, 'INV-8')")
+        Dim customer As Integer = Class_center.LastIDforAccounts()
+        Assert.True(Class_center.AddAccounts(customer, "Acme Trading", 11000, 2, 1, "", Class_vouchers.Type_details_account_customer, False))
+        ' saved as Form_sales saves: no name stored, only the buyer's account
+        TestDb.Scalar("insert into Invoice_header (id, type, deleted, invno, clientID, clientName) values (7, 2, 0, 'INV-7', @c, ''), (8, 2, 0, 'INV-8', @c, '')", "@c", customer)
         Class_invoices.DeleteInvoice_header(7, Class_vouchers.VoucherType_invoice, 0)
         Class_invoices.DeleteInvoice_header(8, Class_vouchers.VoucherType_invoice, 0)
         TestDb.Scalar("insert into Invoice_header (id, type, deleted, invno) values (8, 2, 0, 'INV-8')")
+        Dim names As New List(Of String)      ' the buyers listed once Recover was clicked
         Dim recoverRow As Action(Of Integer) =
             Sub(id)
                 Using f As New MDIParent1(), d As New Dialogs()
@@ -67,6 +71,7 @@ Public Class MainWindowTests
                                      grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("id").Value = id).Cells(0)
                                      w.BeginInvoke(Sub()
                                                        w.Controls.OfType(Of Button)().First(Function(b) b.Text = "Recover").PerformClick()
+                                                       names.AddRange(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("clientName").Value.ToString))
                                                        w.Close()
                                                    End Sub)
                                  End Sub
@@ -78,6 +83,7 @@ Public Class MainWindowTests
         Assert.True(Class_center.invID2Exits(7))
         recoverRow(8)
         Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from Invoice_header where id = 8 and deleted = 0")))
+        Assert.Equal({"Acme Trading", "Acme Trading"}, names)
     End Sub
 
     <Fact>
