@@ -190,12 +190,19 @@ Partial Public Class Class_center
                                center_Par("@invno", If(_invno, "")), center_Par("@invid", _invid), center_Par("@sprice", _salesprice), center_Par("@imei", If(_imei, "").Trim))
     End Function
 
+    ''' <summary>Marks the purchase line with this uid sold, so the purchased units list no longer offers it.</summary>
+    Public Shared Function UID_Sold(ByVal _uid As Integer) As Boolean
+        Return center_Execute("update invoice_details set sold = 1 where uid = @uid and vtype = 1", center_Par("@uid", _uid))
+    End Function
+
     ''' <summary>
     ''' Gives back what the live lines of an invoice took, before they are replaced: their quantities to the items'
-    ''' stock and their serials (sold by IMEI_Sold) to the stock.
+    ''' stock, their serials (sold by IMEI_Sold) to the stock and their purchased units (sold by UID_Sold) to the list.
     ''' </summary>
     Public Shared Function Invoice_rows_BackToStock(ByVal _invoiceID As Integer, ByVal _vtype As Integer) As Boolean
         center_Execute("update serials set exist = 1, invno = '', invid = 0 where invid = @invid and exist = 0", center_Par("@invid", _invoiceID))
+        center_Execute("update invoice_details set sold = 0 where vtype = 1 and uid in (select SoldOutNo from invoice_details " _
+                       & "where invoiceID = @invoiceID and vtype = @vtype and deleted = 0)", center_Par("@invoiceID", _invoiceID), center_Par("@vtype", _vtype))
         Return center_Execute("update items set QtyOnHand = isnull(QtyOnHand, 0) + (select sum(qty) from invoice_details where itemID = items.id " _
                                & "and invoiceID = @invoiceID and vtype = @vtype and deleted = 0) " _
                                & "where id in (select itemID from invoice_details where invoiceID = @invoiceID and vtype = @vtype and deleted = 0)",

@@ -376,8 +376,8 @@ Partial Public Class Form_sales
     ''' <summary>
     ''' Saves the invoice on screen as saveinvoiceAuto does (header, lines, sales voucher), with its
     ''' payments: each of cash, cheque and card debits its account and credits the buyer. A cash
-    ''' invoice is paid in full by cash. Sold quantities and IMEIs leave the stock, after what the
-    ''' invoice's old lines took (when it is saved again) is given back.
+    ''' invoice is paid in full by cash. Sold quantities, IMEIs and purchased units leave the stock,
+    ''' after what the invoice's old lines took (when it is saved again) is given back.
     ''' </summary>
     Private Sub BT_post_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_post.Click
         BT_post.Enabled = False
@@ -423,6 +423,7 @@ Partial Public Class Form_sales
                         IIf(IsDBNull(r.Cells(SFromDate.Name).Value), Now, r.Cells(SFromDate.Name).Value), IIf(IsDBNull(r.Cells(SToDate.Name).Value), Now, r.Cells(SToDate.Name).Value), _
                         Val(Convert.ToString(r.Cells(uid_columns.Name).Value)), r.Cells(StoreID_Column.Index).Value, Nothing)
                     Class_center.IMEI_Sold(Convert.ToString(r.Cells(Column_imei.Index).Value), tx_invoiceno.Text, tx_voucherNo.Text, row_price)
+                    Class_center.UID_Sold(Val(Convert.ToString(r.Cells(uid_columns.Name).Value)))
                     Class_invoices.LastSalesofItem(Pro_id, row_price)
                     Class_center.ItemID_UpdateQtyOnHand(Pro_id, Class_center.ItemID_to_QtyOnHand(Pro_id) - row_qty)
                 Next

@@ -368,12 +368,21 @@ Public Class JobTests
     End Sub
 
     ' The purchased units (opened from the sales invoice) list a purchase line with its uid; the one picked comes into
-    ' the invoice line, which is saved with the unit's uid.
+    ' the invoice line, which is saved with the unit's uid and leaves the list. The invoice edited, the other unit
+    ' picked into its line and saved again, the first unit is offered again.
     <Fact>
     Public Sub Purchased_unit_is_listed_picked_into_the_sales_invoice_and_sold()
         TestDb.NewBook()
         Dim widget As Integer = NewItem("Widget", 80)
-        Assert.True(Class_invoices.PostNewInvoice_rows(Today, 1, Class_vouchers.VoucherType_purchase, 1, 0, widget, 3, 50D, "Widget", "", 0, 1, "", "", 0, False, 0, Today, Today, 0, 1, Nothing))
+        For i As Integer = 0 To 1
+            Assert.True(Class_invoices.PostNewInvoice_rows(Today, 1, Class_vouchers.VoucherType_purchase, 1, i, widget, 3, 50D, "Widget", "", 0, 1, "", "", 0, False, 0, Today, Today, 0, 1, Nothing))
+        Next
+        Dim ds As New DataSet_invoice(), ta As New DataSet_invoiceTableAdapters.invoice_detailsTableAdapter()
+        ta.Connection.ConnectionString = Class_center.ActiveDBConnection()
+        Dim offered = Function()
+                          ta.FillByNotSold(ds.invoice_details)
+                          Return ds.Tables("invoice_details").Rows.Cast(Of DataRow).Select(Function(l) CInt(l("uid"))).ToArray()
+                      End Function
         Using d As New Dialogs(Sub(w)
                                    Dim p = TryCast(w, Form_purchasedItems)
                                    If p Is Nothing Then w.Close() : Exit Sub        ' the print after saving
@@ -391,7 +400,14 @@ Public Class JobTests
             f.BT_post.PerformClick()
             Assert.Contains("Invoice has been saved", d.Texts)
             Assert.Equal(1, CInt(TestDb.Scalar("select SoldOutNo from invoice_details where invoiceID = @v and vtype = 2", "@v", vno)))
+            Assert.Equal({2}, offered())
+            f.BT_list.PerformClick()
+            Dim row As Integer = Cells(f.DataGridView2, f.Id_Column_invoice_lists).FindIndex(Function(v) CInt(v) = vno)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView2, {New DataGridViewCellEventArgs(f.SalesLoad_Column.Index, row)})
+            f.Button11.PerformClick()
+            f.BT_post.PerformClick()
         End Using
+        Assert.Equal({1}, offered())
     End Sub
 
     ' An IMEI bought, then sold on an invoice, is marked sold with the invoice and its price: the trace shows both
