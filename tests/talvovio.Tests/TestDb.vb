@@ -43,6 +43,11 @@ Public Module TestDb
         GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(column.Index, row)})
     End Sub
 
+    ''' <summary>The values a grid shows in a column.</summary>
+    Public Function Shown(column As DataGridViewColumn) As List(Of String)
+        Return column.DataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(column.Index).Value)).ToList()
+    End Function
+
     Public Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         For Each x As Control In c.Controls
             Yield x
