@@ -378,9 +378,9 @@ Partial Public Class Class_center
 #End Region
 
 #Region "invoices"
-    ''' <summary>The number shown after "INV-": the count of live sales invoices (type 2) plus 1.</summary>
+    ''' <summary>The number shown after "INV-": the highest number any sales invoice (type 2) has held, deleted ones included, plus 1.</summary>
     Public Shared Function LastIDforinvoice() As Integer
-        Dim r As Object = center_FirstValue("select count(id) from Invoice_header where type = 2 and deleted = 0")
+        Dim r As Object = center_FirstValue("select max(cast(substring(invno, 5, 20) as int)) from Invoice_header where type = 2 and invno like 'INV-%'")
         Return IIf(IsDBNull(r), 0, r) + 1
     End Function
 
