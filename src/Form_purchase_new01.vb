@@ -174,6 +174,8 @@ Partial Public Class Form_purchase_new01
         Me.Refresh()
     End Sub
     Private Sub DataGridView1_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
+        ' As in CellLeave: nothing while a line is being removed.
+        If DataGridView1.Rows.Count <> InvoicedetailsBindingSource.Count Then Exit Sub
         If e.ColumnIndex = ItemID_Column.Index Then
             ' A missing or DBNull item id is set to 0 so the later comparisons with 0 do not fail.
             If IsNothing(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Name).Value) Then
@@ -364,8 +366,9 @@ Partial Public Class Form_purchase_new01
     End Sub
 
     Private Sub DataGridView1_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
-        ' Mono leaves the cell while the table is being cleared, when its rows have no line behind them.
-        If DataGridView1.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
+        ' Mono leaves and enters cells while a line is being removed or the table cleared, after the list has dropped
+        ' the line and before the grid drops its row; the rows then do not match the lines, so nothing is done.
+        If DataGridView1.Rows.Count <> InvoicedetailsBindingSource.Count Then Exit Sub
         ' Leaving the item cell shows the item's full name; every cell left recomputes the totals.
         If e.ColumnIndex = ItemID_Column.Index Then
             Dim itemID As Integer = IIf(IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value), 0, DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value)
@@ -448,12 +451,13 @@ Partial Public Class Form_purchase_new01
         End If
     End Sub
 
-    ''' <summary>Drops the lines whose item, price or quantity is 0 (walking backwards so RemoveAt shifts nothing unchecked).</summary>
+    ''' <summary>Drops the lines whose item, price or quantity is 0 (walking backwards so RemoveAt shifts nothing unchecked),
+    ''' through the binding source: Mono's Rows.RemoveAt on the bound grid drops the row alone and leaves its line.</summary>
     Sub RemoveBadRows()
         Try
             For i = DataGridView1.Rows.Count - 1 To 0 Step -1
                 If DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value = 0 Or IsDBNull(DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value) Or DataGridView1.Rows(i).Cells(Price_Column.Index).Value = 0 Or DataGridView1.Rows(i).Cells(Qty_Column.Index).Value = 0 Then
-                    DataGridView1.Rows.RemoveAt(i)
+                    InvoicedetailsBindingSource.RemoveAt(i)
                 End If
             Next
         Catch ex As Exception
