@@ -267,8 +267,8 @@ Partial Public Class Form_qutation
     End Sub
 
     Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
-        ' Mono leaves the cell while the table is being cleared, when its rows have no line behind them.
-        If DataGridView1.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
+        ' Mono leaves the cell while a line is being removed or the table cleared, when the grid still has rows the list has dropped.
+        If DataGridView1.Rows.Count <> InvoicedetailsBindingSource.Count Then Exit Sub
         If e.ColumnIndex = ItemID_Column.Index Then
             ' Leaving the ItemID cell with a null or 0 value opens the goods list before the
             ' checks below.

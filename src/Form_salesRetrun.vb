@@ -28,8 +28,8 @@ Partial Public Class Form_salesRetrun
     End Sub
 
     Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
-        ' Mono leaves the cell while the table is being cleared, when its rows have no line behind them.
-        If DataGridView1.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
+        ' Mono leaves the cell while a line is being removed or the table cleared, when the grid still has rows the list has dropped.
+        If DataGridView1.Rows.Count <> InvoicedetailsBindingSource.Count Then Exit Sub
         ' Leaving the item cell shows the item's full name; every cell left recomputes the totals.
         If e.ColumnIndex = ItemID_Column.Index Then
             DataGridView1.Rows(e.RowIndex).Cells(ItemDescrption_Column.Index).Value = ItemID_to_FullNameProduct(Val(Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value)))
@@ -220,7 +220,7 @@ Partial Public Class Form_salesRetrun
                     ' still to be checked. The uncommitted new row is skipped. A line is removed
                     ' when its item ID, price or quantity is 0, or its item ID is null.
                     If Not Me.DataGridView1.Rows(i).IsNewRow AndAlso (Me.DataGridView1.Rows(i).Cells(Me.ItemID_Column.Index).Value = 0 Or IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.ItemID_Column.Index).Value) Or Me.DataGridView1.Rows(i).Cells(Me.Price_Column.Index).Value = 0 Or Me.DataGridView1.Rows(i).Cells(Me.Qty_Column.Index).Value = 0) Then
-                        Me.DataGridView1.Rows.RemoveAt(i)
+                        Me.InvoicedetailsBindingSource.RemoveAt(i)
                     End If
                 Next
             End If
