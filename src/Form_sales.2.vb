@@ -456,13 +456,9 @@ Partial Public Class Form_sales
                 ' The default button is No, so a stray Enter does not delete the row.
                 If MessageBox.Show("Are you sure to delete this row?", "", MessageBoxButtons.YesNo, _
                 MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                    ' The cell is left before its row goes: Mono would move it while removing the row, when the
-                    ' grid still holds the row and the list no longer does. It comes back on the line in its place.
-                    Me.DataGridView1.CurrentCell = Nothing
                     Me.InvoicedetailsBindingSource.RemoveCurrent()
                     ' After a row is removed, sortRow is called on the remaining rows.
                     sortRow()
-                    If Me.DataGridView1.Rows.Count > 0 Then Me.DataGridView1.CurrentCell = Me.DataGridView1.Rows(Me.InvoicedetailsBindingSource.Position).Cells(Me.itemIDtxt_Column.Index)
                 End If
             End If
         End If

@@ -168,8 +168,9 @@ Partial Public Class Form_sales
     End Function
 
     Private Sub DataGridView1_CellLeave(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
-        ' Mono leaves the cell while the table is being cleared, when its rows have no line behind them.
-        If DataGridView1.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
+        ' Mono leaves and enters cells while a line is being removed or the table cleared, after the list has dropped
+        ' the line and before the grid drops its row; the rows then do not match the lines, so nothing is done.
+        If DataGridView1.Rows.Count <> InvoicedetailsBindingSource.Count Then Exit Sub
         If e.ColumnIndex = Me.ItemID_Column.Index Then
             ' An empty item id is looked up as 0.
             Dim itemID As Integer = IIf(IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(Me.ItemID_Column.Name).Value), 0, DataGridView1.Rows(e.RowIndex).Cells(Me.ItemID_Column.Index).Value)

@@ -16,10 +16,7 @@ Partial Public Class Form_sales
                 DataGridView1.Rows(cntrRemove).Cells(Price_Column.Index).Value = 0 Or
                 DataGridView1.Rows(cntrRemove).Cells(Qty_Column.Index).Value = 0) Then
                     ' Mono's grid drops only its own row and leaves the line behind it, so the line goes through the
-                    ' binding source. At the first position and with no current cell the grid moves no cell while it
-                    ' still shows the gone line's row; moving one runs CellLeave's totals over a row with no line.
-                    InvoicedetailsBindingSource.MoveFirst()
-                    DataGridView1.CurrentCell = Nothing
+                    ' binding source.
                     InvoicedetailsBindingSource.RemoveAt(cntrRemove)
                 End If
             Next

@@ -9,6 +9,8 @@ Partial Public Class Form_sales
     End Sub
 
     Private Sub DataGridView1_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.RowEnter
+        ' As in CellLeave: nothing while a line is being removed.
+        If DataGridView1.Rows.Count <> InvoicedetailsBindingSource.Count Then Exit Sub
         If DataGridView1.RowCount > 0 Then
             ' Rows without an item ID return early and keep whatever Price read-only state the
             ' previous row left.
