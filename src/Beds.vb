@@ -7,10 +7,43 @@ Public Class Beds
         Me.BedsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection
         Me.BedsTableAdapter.Connection.Open()
         Me.BedsTableAdapter.Fill(Me.DataSet_Beds.beds)
+        Me.BedsTableAdapter.Connection.Close()
 
+        Dim roomList As IList
+        MarkBeds()
+
+        Me.ComboBox1.Items.Clear()
+        roomList = Class_center.listofRoomID
+        For Each i In roomList
+            ComboBox1.Items.Add(i)
+        Next
+        If ComboBox1.Items.Count > 0 Then ComboBox1.SelectedIndex = 0
+    End Sub
+
+    Private Sub Bt_new_Click(sender As Object, e As EventArgs) Handles Bt_new.Click
+        TextBox_id.Text = Class_center.LastIDforbeds
+        ' Setting the name raises TextChanged, which enables Save.
+        TextBox_name.Text = TextBox_id.Text.ToString
+        TextBox_name.Focus()
+    End Sub
+
+    Private Sub BT_post_Click(sender As Object, e As EventArgs) Handles BT_poster.Click
+        Class_center.AddNewBeds(Me.TextBox_id.Text, Me.TextBox_name.Text, Me.ComboBox1.Text)
+        Me.BedsTableAdapter.ClearBeforeFill = True
+        Me.BedsTableAdapter.Fill(Me.DataSet_Beds.beds)
+        MarkBeds()
+        ' Loads the next ID, so the form is ready for another bed.
+        Bt_new_Click(sender, e)
+        Me.DataGridView1.Refresh()
+    End Sub
+
+    Private Sub TextBox_name_TextChanged(sender As Object, e As EventArgs) Handles TextBox_name.TextChanged
+        Me.BT_poster.Enabled = True
+    End Sub
+
+    Private Sub MarkBeds()
         Dim occupantID As Integer = 0
         Dim bedID As Integer = 0
-        Dim roomList As IList
         Dim rowIndex As Integer
         'mark each bed as full or free and show who occupies it
         For rowIndex = 0 To Me.DataGridView1.RowCount - 1
@@ -27,32 +60,5 @@ Public Class Beds
                 Me.DataGridView1.Rows(rowIndex).Cells(Me._Column_passenger.Index).Style.BackColor = Color.BlueViolet
             End If
         Next
-
-        Me.ComboBox1.Items.Clear()
-        roomList = Class_center.listofRoomID
-        For Each i In roomList
-            ComboBox1.Items.Add(i)
-        Next
-        ComboBox1.SelectedItem = 0
-    End Sub
-
-    Private Sub Bt_new_Click(sender As Object, e As EventArgs) Handles Bt_new.Click
-        TextBox_id.Text = Class_center.LastIDforbeds
-        ' Setting the name raises TextChanged, which enables Save.
-        TextBox_name.Text = TextBox_id.Text.ToString
-        TextBox_name.Focus()
-    End Sub
-
-    Private Sub BT_post_Click(sender As Object, e As EventArgs) Handles BT_poster.Click
-        Class_center.AddNewBeds(Me.TextBox_id.Text, Me.TextBox_name.Text, Me.ComboBox1.Text)
-        Me.BedsTableAdapter.ClearBeforeFill = True
-        Me.BedsTableAdapter.Fill(Me.DataSet_Beds.beds)
-        ' Loads the next ID, so the form is ready for another bed.
-        Bt_new_Click(sender, e)
-        Me.DataGridView1.Refresh()
-    End Sub
-
-    Private Sub TextBox_name_TextChanged(sender As Object, e As EventArgs) Handles TextBox_name.TextChanged
-        Me.BT_poster.Enabled = True
     End Sub
 End Class
