@@ -68,14 +68,14 @@ Public Class Class_alters
         ' runs at least once.
         connected1.Close()
 
-        ' Retries Open until the state leaves Closed. Each failure is swallowed and retried at
-        ' once, so while the server cannot be reached this loop does not end.
+        ' Opens the connection. If Open fails, the call returns False without running any
+        ' statement.
         While connected1.State = ConnectionState.Closed
 
             Try
                 connected1.Open()
             Catch ex As Exception
-
+                Return False
             End Try
 
         End While
@@ -179,17 +179,17 @@ Public Class Class_alters
         connected1 = New SqlClient.SqlConnection
         connected1.ConnectionString = Class_center.ActiveDBConnection
         comm1.Connection = connected1
-        ' This Close only guarantees the Closed state that the retry loop tests.
+        ' This Close only guarantees the Closed state that the loop below tests.
         connected1.Close()
 
-        ' Blocks until Open succeeds and swallows every failure. With no reachable server this
-        ' call does not return.
+        ' Opens the connection. If Open fails, the call returns False without running any
+        ' statement.
         While connected1.State = ConnectionState.Closed
 
             Try
                 connected1.Open()
             Catch ex As Exception
-
+                Return False
             End Try
 
         End While
