@@ -384,6 +384,7 @@ Partial Public Class Class_center
             Return Result
 
         Else
+            cn.Close()
             Return Result
         End If
 
@@ -422,6 +423,7 @@ Partial Public Class Class_center
             Return Result
 
         Else
+            cn.Close()
             Return Result
         End If
 
@@ -568,8 +570,11 @@ Partial Public Class Class_center
         Cmd.Parameters.AddWithValue("@purid", _purid)
         ' ExecuteNonQuery returns a row count, which is stored as a Boolean: 1 inserted row gives
         ' True and 0 gives False. A rejected insert throws rather than returning False.
-        Result = Cmd.ExecuteNonQuery
-        cn.Close()
+        Try
+            Result = Cmd.ExecuteNonQuery
+        Finally
+            cn.Close()
+        End Try
         Return Result
     End Function
     ''' <summary>
