@@ -24,8 +24,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -43,7 +45,9 @@ Partial Public Class Class_center
             ' active, all of them receive the picture and the result is still just True.
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
     ''' <summary>
