@@ -146,7 +146,7 @@ Public Class Class_initial_accounts
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Building Improvements', 15600, 15,2,1) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Land', 15900, 15,2,1) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Accumulated Depreciation', 17, 1,1,1) " &
-        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Cash Customer', 72001, 11000,2,2) " &
+        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Cash Customer', 72001, 11000,2,1) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Accum. Depreciation-Furniture', 17000, 17,2,1) " &
         " insert into clients ([id], [AccountID],[name],[ParentID]) values(1, 72001,'Cash Customer',11000) "
         ' The returned text ends with the clients row, which ties client 1, named Cash Customer,
@@ -188,11 +188,10 @@ Public Class Class_initial_accounts
         ' A newly created SqlConnection is already closed, so this call changes nothing. It leaves
         ' the state Closed, which is what lets the loop below run at least once.
         clsConn.Close()
-        ' Open is retried with no count and no delay until the state is no longer Closed. Every
-        ' exception from Open is discarded, so as long as Open keeps failing, the loop keeps
-        ' running and no error is raised from here.
+        ' Open is called until the state is no longer Closed. An exception from Open is passed
+        ' on to the caller, so a failed open ends the loop instead of repeating it.
         While clsConn.State = ConnectionState.Closed
-            Try : clsConn.Open() : Catch ex As Exception : End Try
+            Try : clsConn.Open() : Catch ex As Exception : Throw : End Try
         End While
 
 
@@ -214,9 +213,12 @@ Public Class Class_initial_accounts
         qq.CommandText = sql
         ' All seven inserts run as one batch in a single round trip. The row count that
         ' ExecuteNonQuery returns is not used.
-        qq.ExecuteNonQuery()
-        ' qq.Connection is the same object as clsConn, so this closes the connection opened above.
-        qq.Connection.Close()
+        Try
+            qq.ExecuteNonQuery()
+        Finally
+            ' qq.Connection is the same object as clsConn, so this closes the connection opened above.
+            qq.Connection.Close()
+        End Try
         Return True
     End Function
 
@@ -500,7 +502,7 @@ Public Class Class_initial_accounts
                "  [DeliveryEmail] [nvarchar](50) NULL," & _
                "  [image] [image] NULL," & _
                "  [ParentID] [int] NULL," & _
-               "  [[balance01] [numeric](18, 3) NULL," & _
+               "  [balance01] [numeric](18, 3) NULL," & _
                "  [imageAlbum] [int] NULL" & _
                ")"
             ' cardno is nvarchar(16), so a card number of more than 16 characters, counting any
@@ -1336,8 +1338,8 @@ Public Class Class_initial_accounts
                 "  [imageAlbum] [int] NULL" & _
                 ")"
             ' debit, credit and balance are numeric(18, 2), and the OrgCurency columns hold a
-            ' second set of the same three figures. CurrencyRate is numeric(18, 0), so it stores
-            ' whole numbers only.
+            ' second set of the same three figures. CurrencyRate is numeric(18, 10), the same as
+            ' rate in the currency table.
             Case 38 ' voucher_dtls
                 sql = "CREATE TABLE [voucher_dtls](" & _
                 "  [ID] [int] NULL," & _
@@ -1368,7 +1370,7 @@ Public Class Class_initial_accounts
                 "  [StoreID] [int] NULL," & _
                 "  [ClientID] [int] NULL," & _
                 "  [CurrencyID] [int] NULL," & _
-                "  [CurrencyRate] [numeric](18, 0) NULL," & _
+                "  [CurrencyRate] [numeric](18, 10) NULL," & _
                 "  [CurrencyName] [nvarchar](50) NULL," & _
                 "  [ReverseAccountID] [int] NULL," & _
                 "  [ReverseAccountName] [nvarchar](150) NULL," & _
@@ -1387,7 +1389,7 @@ Public Class Class_initial_accounts
                 "  [voucherid] [int] NULL" & _
                 ") "
 
-            ' id is the only Not NULL column. CurrencyRate is numeric(18, 0) here as well, so it
+            ' id is the only Not NULL column. CurrencyRate is numeric(18, 0) here, so it
             ' stores whole numbers only.
             Case 39 ' voucher_hdr
                 sql = "CREATE TABLE [voucher_hdr](" & _
