@@ -251,7 +251,7 @@ Namespace DataSet_warehouse_reportTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT        warehouse.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            warehouse"
+            Me._commandCollection(1).CommandText = "SELECT        warehouse.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            warehouse"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (warehouse.deleted = 0) OR (warehouse.deleted IS NULL)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
