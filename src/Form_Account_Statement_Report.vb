@@ -9,9 +9,18 @@ Public Class Form_Account_Statement_Report
 
     End Sub
 
+    Private Sub Form_Account_Statement_Report_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        voucher_dtlsTableAdapter.Connection.Close()
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' ClearBeforeFill is set, so each click replaces the previous account's rows.
-        Me.voucher_dtlsTableAdapter.FillByAccountID(Me.DataSet_journal.voucher_dtls, TextBox1.Text)
+        Dim accountId As Integer
+        If Not Integer.TryParse(TextBox1.Text, accountId) Then
+            MessageBox.Show("Please enter a numeric account id.")
+            Return
+        End If
+        Me.voucher_dtlsTableAdapter.FillByAccountID(Me.DataSet_journal.voucher_dtls, accountId)
         Me.ReportViewer1.RefreshReport()
 
     End Sub
