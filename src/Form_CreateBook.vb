@@ -29,11 +29,13 @@ Public Class Form_CreateBook
             ProgressBar1.Value = 1
             ProgressBar1.Visible = True
             Label_percent.Visible = True
+            ProgressBar1_CursorChanged(ProgressBar1, EventArgs.Empty)
             If Class_center.createBook(CInt(Tx_DbCode.Text), Tx_dbname.Text.ToString, Tx_business.Text.ToString, Tx_phone.Text.ToString, Tx_fax.Text.ToString, Tx_EcoCode.Text.ToString, Tx_TaxCode.Text.ToString, Tx_Address.Text.ToString, Tx_City.Text.ToString) Then
                 ProgressBar1.Value = 10
                 ' Repaint now, because the whole creation runs on the UI thread and the form would
                 ' not redraw until this handler returns.
                 ProgressBar1.Refresh()
+                ProgressBar1_CursorChanged(ProgressBar1, EventArgs.Empty)
                 If Class_center.addTables() Then
                     MessageBox.Show("New company has been created", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
                     ProgressBar1.Value = 0
@@ -44,8 +46,15 @@ Public Class Form_CreateBook
                     ' the form shuts.
                     CheckBox_created.Checked = True
                     Me.Close()
+                    Return
                 End If
             End If
+            ' Reached only when creation did not complete (createBook or addTables has said why);
+            ' restore the controls so the user can retry.
+            ProgressBar1.Value = 0
+            ProgressBar1.Visible = False
+            Label_percent.Visible = False
+            Bt_Create.Enabled = True
 
         End If
 
@@ -54,16 +63,17 @@ Public Class Form_CreateBook
 
     Public Sub createbook()
         Dim comm As New SqlCommand
-        Dim dtr As SqlDataReader
+        Dim dtr As SqlDataReader = Nothing
         Dim cn As New SqlConnection
         cn.ConnectionString = Class_center.baseServerDBConnection()
         cn.Open()
+        Try
         comm.Connection = cn
         comm.CommandType = CommandType.Text
         Dim path As String = Application.StartupPath
-        comm.CommandText = "create select id from books order by id desc;"
+        comm.CommandText = "select id from books order by id desc;"
         dtr = comm.ExecuteReader()
-        If dtr.HasRows = True Then
+        If dtr.Read() Then
             Tx_DbCode.Text = dtr(0)
         Else
             Tx_DbCode.Text = 1
@@ -71,7 +81,10 @@ Public Class Form_CreateBook
             Tx_dbname.Text = "Iti_bk_" & Tx_DbCode.Text.ToString
         End If
         Tx_dbname.Text = "Iti_bk_" & Tx_DbCode.Text.ToString
-        cn.Close()
+        Finally
+            If dtr IsNot Nothing Then dtr.Close()
+            cn.Close()
+        End Try
     End Sub
 
     Private Sub ProgressBar1_Click(sender As Object, e As EventArgs) Handles ProgressBar1.Click
