@@ -207,7 +207,7 @@ Partial Class Form_ExistingPassengers
         '
         'Column_EnterTime
         '
-        Me.Column_EnterTime.DataPropertyName = "PassengerID"
+        Me.Column_EnterTime.DataPropertyName = "TimeOfEnterance"
         Me.Column_EnterTime.HeaderText = "Time"
         Me.Column_EnterTime.Name = "Column_EnterTime"
         '
