@@ -10,6 +10,10 @@ Public Class Form_ExistingPassengers
 
     End Sub
 
+    Private Sub Form_ExistingPassengers_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        StaysTableAdapter.Connection.Close()
+    End Sub
+
     Private Sub Button64_Click(sender As Object, e As EventArgs) Handles Button64.Click
         Form_bookBed.ShowDialog()
     End Sub
@@ -48,9 +52,9 @@ Public Class Form_ExistingPassengers
             temp_EnterT = DataGridView1.Rows(i).Cells(EnterDate_Column.Index).Value
 
 
-            ' TimeSpan.Days counts only whole 24-hour periods, so an arrival at 20:00 read at
-            ' 10:00 next day gives 0 nights.
-            Temp_nights = (Now_now - temp_EnterT).Days
+            ' Nights are counted by calendar date, so an arrival at 20:00 read at
+            ' 10:00 next day gives 1 night.
+            Temp_nights = (Now_now.Date - temp_EnterT.Date).Days
             DataGridView1.Rows(i).Cells(Nights_Column.Index).Value = Temp_nights
             ' For example, 3 nights at rate 50 gives 150.
             DataGridView1.Rows(i).Cells(Amount_Column.Index).Value = (Temp_nights * temp_price)
