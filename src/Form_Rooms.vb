@@ -7,6 +7,7 @@ Public Class Form_Rooms
         Me.RoomsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection
         Me.RoomsTableAdapter.Connection.Open()
         Me.RoomsTableAdapter.Fill(Me.DataSet_rooms.rooms)
+        Me.RoomsTableAdapter.Connection.Close()
     End Sub
 
     Private Sub Bt_new_Click(sender As Object, e As EventArgs) Handles Bt_new.Click
