@@ -3,13 +3,13 @@ Imports talvovio.Class_farsi
 
 Public Class Form_Test
     Private Sub checkDigitkeypress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Tx_MainWeight.KeyPress, Tx_SampleWeight.KeyPress
-        ' Enter or Tab moves to the next control. Any other key outside digits and the point is
-        ' swallowed.
+        ' Enter or Tab moves to the next control. Any other key outside digits, the point and
+        ' Backspace is swallowed.
         If e.KeyChar() = Chr(13) Or e.KeyChar() = Chr(9) Then
             Me.SelectNextControl(sender, True, True, True, True)
         Else
             Dim strListChars As String = "0123456789."
-            If strListChars.IndexOf(e.KeyChar()) = -1 Then
+            If strListChars.IndexOf(e.KeyChar()) = -1 And e.KeyChar() <> Chr(8) Then
                 e.Handled = True
             End If
         End If
@@ -21,7 +21,7 @@ Public Class Form_Test
             Me.SelectNextControl(sender, True, True, True, True)
         Else
             Dim strListChars As String = "0123456789"
-            If strListChars.IndexOf(e.KeyChar()) = -1 Then
+            If strListChars.IndexOf(e.KeyChar()) = -1 And e.KeyChar() <> Chr(8) Then
                 e.Handled = True
             End If
         End If
@@ -80,6 +80,7 @@ Public Class Form_Test
     ''' Bt_post_Click reads them.
     ''' </summary>
     Private Sub RB_Gold_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Gold.CheckedChanged
+        If Not RB_Gold.Checked Then Return
         RB_Jewelery.Checked = False
         RB_Pelatinuim.Checked = False
         RB_Silver.Checked = False
@@ -88,6 +89,7 @@ Public Class Form_Test
 
 
     Private Sub RB_Silver_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Silver.CheckedChanged
+        If Not RB_Silver.Checked Then Return
         RB_Gold.Checked = False
         RB_Jewelery.Checked = False
         RB_Pelatinuim.Checked = False
@@ -95,6 +97,7 @@ Public Class Form_Test
     End Sub
 
     Private Sub RB_Pelatinuim_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Pelatinuim.CheckedChanged
+        If Not RB_Pelatinuim.Checked Then Return
         RB_Gold.Checked = False
         RB_Jewelery.Checked = False
         RB_Silver.Checked = False
@@ -102,6 +105,7 @@ Public Class Form_Test
     End Sub
 
     Private Sub RB_Jewelery_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Jewelery.CheckedChanged
+        If Not RB_Jewelery.Checked Then Return
         RB_Gold.Checked = False
         RB_Pelatinuim.Checked = False
         RB_Silver.Checked = False
@@ -109,6 +113,7 @@ Public Class Form_Test
     End Sub
 
     Private Sub RB_Unkonwen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Unkonwen.CheckedChanged
+        If Not RB_Unkonwen.Checked Then Return
         RB_Gold.Checked = False
         RB_Jewelery.Checked = False
         RB_Pelatinuim.Checked = False
@@ -153,15 +158,18 @@ Public Class Form_Test
 
 
     Private Sub Bt_post_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_post.Click
-        ' Each of these texts is converted to a number for the comparison, so every field must
-        ' hold digits. And does not short-circuit, so all seven are converted even when an earlier
+        ' Each of these texts is read with Val for the comparison, so an empty field counts as
+        ' zero. And does not short-circuit, so all seven are converted even when an earlier
         ' one fails.
-        If Tx_MainWeight.Text > 0 And Tx_SampleWeight.Text > 0 And Tx_Customer.Text.Length > 0 And Tx_pakatno.Text > 0 And Tx_Date_day.Text > 0 And Tx_Date_month.Text > 0 And Tx_Date_year.Text > 0 Then
+        If Val(Tx_MainWeight.Text) > 0 And Val(Tx_SampleWeight.Text) > 0 And Tx_Customer.Text.Length > 0 And Val(Tx_pakatno.Text) > 0 And Val(Tx_Date_day.Text) > 0 And Val(Tx_Date_month.Text) > 0 And Val(Tx_Date_year.Text) > 0 Then
+            If tx_customer_id.Text.Length = 0 Then
+                Tx_Customer_KeyPress(Tx_Customer, New KeyPressEventArgs(Chr(13)))
+            End If
             Dim date_int As Integer
             ' The date is stored as one integer built from two-digit year, month and day, e.g.
             ' "95", "07", "15" gives 950715. The receipt and the list split it back by taking two
-            ' characters at a time.
-            date_int = Val(Tx_Date_year.Text.ToString & Tx_Date_month.Text.ToString & Tx_Date_day.Text.ToString)
+            ' characters at a time, after putting back the leading zero that a year 00 to 09 loses.
+            date_int = Val(Microsoft.VisualBasic.Strings.Right(Tx_Date_year.Text.PadLeft(2, "0"c), 2) & Tx_Date_month.Text.PadLeft(2, "0"c) & Tx_Date_day.Text.PadLeft(2, "0"c))
 
             ' Metal codes are 1 gold, 2 silver, 3 RB_Pelatinuim, 4 RB_Jewelery, 5 unknown. 0 stays
             ' only if no button is checked. The first checked button in this order wins.
@@ -189,10 +197,10 @@ Public Class Form_Test
             Me.Gold_testsTableAdapter.Fill(Me.DataSet_Gold.Gold_tests)
         Else
             ' Only the two weight fields get a prompt here.
-            If Tx_MainWeight.Text = 0 Then
+            If Val(Tx_MainWeight.Text) = 0 Then
                 MessageBox.Show("وزن نمونه اصلی را وارد کنید")
                 Tx_MainWeight.Focus()
-            ElseIf Tx_SampleWeight.Text = 0 Then
+            ElseIf Val(Tx_SampleWeight.Text) = 0 Then
                 MessageBox.Show("وزن نمونه را وارد کنید")
                 Tx_SampleWeight.Focus()
             End If
@@ -210,8 +218,8 @@ Public Class Form_Test
             Dim LAddress As String = talvovio.Class_center.Gold_L_Address
             Dim LPhone As String = talvovio.Class_center.Gold_L_Phone1
             Dim Ltext1 As String = talvovio.Class_center.Gold_Text1
-            Dim FDate As String = DataGridView1.Rows(e.RowIndex).Cells(FDate_Column.Index).Value.ToString
-            ' FDate must hold six digits, e.g. 950715 prints as 95/07/15.
+            Dim FDate As String = DataGridView1.Rows(e.RowIndex).Cells(FDate_Column.Index).Value.ToString.Trim.PadLeft(6, "0"c)
+            ' FDate holds six digits, e.g. 950715 prints as 95/07/15.
             FDate = FDate.Substring(0, 2) & "/" & FDate.Substring(2, 2) & "/" & FDate.Substring(4, 2)
             Dim Weight As String = FormatNumber(DataGridView1.Rows(e.RowIndex).Cells(MainWeight_column.Index).Value)
             Dim SampleWeight As String = FormatNumber(DataGridView1.Rows(e.RowIndex).Cells(SampleWeight_column.Index).Value)
@@ -265,6 +273,7 @@ Public Class Form_Test
     End Sub
 
     Private Sub Tx_Customer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx_Customer.TextChanged
+        tx_customer_id.Text = ""
 
     End Sub
 
@@ -281,9 +290,11 @@ Public Class Form_Test
         ' clientID and MetalType each time the tab is selected.
         For i As Integer = 0 To DataGridView1.Rows.Count - 1
             DataGridView1.Rows(i).Cells(Me.ClientName_Column.Name).Value = talvovio.Class_center.IDtoaccName(DataGridView1.Rows(i).Cells(Me.clientID_column.Name).Value)
-            Dim FDate As String = DataGridView1.Rows(i).Cells(Me.FDate_Column.Name).Value
-            FDate = FDate.Substring(0, 2) & "/" & FDate.Substring(2, 2) & "/" & FDate.Substring(4, 2)
-            DataGridView1.Rows(i).Cells(Me.FDate_Column.Name).Value = FDate
+            Dim FDate As String = DataGridView1.Rows(i).Cells(Me.FDate_Column.Name).Value.ToString.Trim.PadLeft(6, "0"c)
+            If Not FDate.Contains("/") Then
+                FDate = FDate.Substring(0, 2) & "/" & FDate.Substring(2, 2) & "/" & FDate.Substring(4, 2)
+                DataGridView1.Rows(i).Cells(Me.FDate_Column.Name).Value = FDate
+            End If
             DataGridView1.Rows(i).Cells(Me.MetalName_Column.Name).Value = talvovio.Class_center.ID2MetalName(DataGridView1.Rows(i).Cells(Me.MetalType_Column.Name).Value)
 
         Next
