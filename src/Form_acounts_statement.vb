@@ -63,7 +63,7 @@ Public Class Form_acounts_statement
 
     End Sub
     Private Sub tx_CashID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tx_CashID.KeyPress
-        If e.KeyChar = Chr(13) And CDbl(tx_CashID.Text) = 0 Then
+        If e.KeyChar = Chr(13) AndAlso CDbl(tx_CashID.Text) = 0 Then
         End If
 
     End Sub
@@ -192,6 +192,7 @@ Public Class Form_acounts_statement
             ' gives balances of 150 and 120.
             Dim sum_balance As Decimal = firstBalance
             Dim current_curency_rate As Decimal = 0.0
+            Dim conversion_failed As Boolean = False
 
             Dim totals2 As Integer = DataGridView1.Rows.Count
             If IsDBNull(DataGridView1.Rows(0).Cells(_column_balance.Index).Value) Then DataGridView1.Rows(0).Cells(_column_balance.Index).Value = 0
@@ -233,12 +234,15 @@ Public Class Form_acounts_statement
                 End If
                 Try
                     ' Converted amounts are the original amounts divided by the rate. A zero rate
-                    ' makes Decimal division throw; the empty Catch then leaves Debit and Credit
-                    ' with whatever they held before.
+                    ' makes Decimal division throw; the Catch then sets Debit and Credit to 0
+                    ' and the user is warned once after the loop.
                     DataGridView1.Rows(i).Cells(_column_Debit.Name).Value = Decimal.Parse(DataGridView1.Rows(i).Cells(_Column_OrgCurency_debit.Name).Value) / current_curency_rate
                     DataGridView1.Rows(i).Cells(_column_Credit.Name).Value = Decimal.Parse(DataGridView1.Rows(i).Cells(_Column_OrgCurency_credit.Name).Value) / current_curency_rate
 
                 Catch ex As Exception
+                    DataGridView1.Rows(i).Cells(_column_Debit.Name).Value = 0
+                    DataGridView1.Rows(i).Cells(_column_Credit.Name).Value = 0
+                    conversion_failed = True
                 End Try
 
                 '==================================== add up
@@ -386,19 +390,20 @@ Public Class Form_acounts_statement
             ' sum_balance already includes firstBalance, so this is the closing balance, rounded
             ' to two decimals. It replaces the text assigned on the line above.
             TextBox_lastbalance.Text = FormatNumber(sum_balance, 2)
+            If conversion_failed Then MsgBox("Some amounts could not be converted to " + ComboBox1.Text + " and were counted as 0.")
             DataGridView1.Refresh()
 
 
             Me.CheckBox_loaded.Checked = True
         Else
             If Me.Visible Then
-                If CheckBox_loaded.Checked Then MsgBox(Tx_CashAccountName.Text + " has no transaction or vouccher !")
+                MsgBox(Tx_CashAccountName.Text + " has no transaction or vouccher !")
             End If
         End If
 
-        ' The report title is built from the buyer combo text and the picker dates as they stand
-        ' after narrowing.
-        Dim ReportParameter_accountName As New Microsoft.Reporting.WinForms.ReportParameter("ReportParameter_accountName", "Statement of: " + ComboBox_buyers.Text + " From:" + DateTimePicker_from.Value.ToShortDateString + " To:" + DateTimePicker_to.Value.ToShortDateString, True)
+        ' The report title is built from the loaded account's name and the picker dates as they
+        ' stand after narrowing.
+        Dim ReportParameter_accountName As New Microsoft.Reporting.WinForms.ReportParameter("ReportParameter_accountName", "Statement of: " + Class_center.AccountID2Name(accountid2) + " From:" + DateTimePicker_from.Value.ToShortDateString + " To:" + DateTimePicker_to.Value.ToShortDateString, True)
         Me.ReportViewer1.LocalReport.SetParameters(ReportParameter_accountName)
         Me.ReportViewer1.RefreshReport()
 
@@ -529,9 +534,8 @@ Public Class Form_acounts_statement
                 If MessageBox.Show("Are you sure to delete voucher No:" + voucher2delete.ToString, "Delete Vocuher !!", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                     If Class_vouchers.Delete_vouchers(voucher2delete) Then
                         MsgBox("Voucher No:" + voucher2delete.ToString + " has been deleted")
-                        ' The account ID is worked out again from the name in ComboBox_buyers
-                        ' before the statement is reloaded without the deleted voucher.
-                        tx_CashID.Text = Class_center.NameToIDAccounts(ComboBox_buyers.Text.Trim)
+                        ' The statement of the current account is reloaded without the deleted
+                        ' voucher.
                         If Convert.ToDouble(tx_CashID.Text) > 0 Then Call showstatement()
                     End If
                 End If
@@ -624,13 +628,14 @@ Public Class Form_acounts_statement
             myExtension = renderingExtensions(3)
 
             If myExtension IsNot Nothing Then
-                SaveFileDialog1.FileName = "SOA Of " + ComboBox_buyers.Text + ".pdf"
-                SaveFileDialog1.ShowDialog()
-                Dim fileName As String = SaveFileDialog1.FileName
-                Dim result As DialogResult = ReportViewer1.ExportDialog(myExtension, "", fileName)
+                SaveFileDialog1.FileName = "SOA Of " + Class_center.AccountID2Name(CInt(tx_CashID.Text)) + ".pdf"
+                If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Dim fileName As String = SaveFileDialog1.FileName
+                    Dim result As DialogResult = ReportViewer1.ExportDialog(myExtension, "", fileName)
 
-                Dim printDone As Boolean = True
-                MessageBox.Show("Done!")
+                    Dim printDone As Boolean = True
+                    If result = Windows.Forms.DialogResult.OK Then MessageBox.Show("Done!")
+                End If
 
             End If
         Catch ex As Exception
@@ -655,13 +660,14 @@ Public Class Form_acounts_statement
             myExtension = renderingExtensions(1)
 
             If myExtension IsNot Nothing Then
-                SaveFileDialog1.FileName = "SOA Of " + ComboBox_buyers.Text + ".xls"
-                SaveFileDialog1.ShowDialog()
-                Dim fileName As String = SaveFileDialog1.FileName
-                Dim result As DialogResult = ReportViewer1.ExportDialog(myExtension, "", fileName)
+                SaveFileDialog1.FileName = "SOA Of " + Class_center.AccountID2Name(CInt(tx_CashID.Text)) + ".xls"
+                If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Dim fileName As String = SaveFileDialog1.FileName
+                    Dim result As DialogResult = ReportViewer1.ExportDialog(myExtension, "", fileName)
 
-                Dim printDone As Boolean = True
-                MessageBox.Show("Done!")
+                    Dim printDone As Boolean = True
+                    If result = Windows.Forms.DialogResult.OK Then MessageBox.Show("Done!")
+                End If
 
             End If
         Catch ex As Exception
