@@ -1,4 +1,7 @@
 Public Class Form_ap_ac
+    ' Set while the fill fails, so the error is shown once and not again on each re-activation.
+    Private fillFailed As Boolean
+
     'When form comes active
     Private Sub Form_ap_ac_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         'Fill data to Datagrid
@@ -6,7 +9,11 @@ Public Class Form_ap_ac
         Try
             Me.ClientsTableAdapter.Fill(Me.DataSet_Clients_new.clients)
         Catch ex As Exception
+            If Not fillFailed Then MessageBox.Show(ex.Message)
+            fillFailed = True
+            Exit Sub
         End Try
+        fillFailed = False
 
         'Calculate balance
         balanceCal()
@@ -42,6 +49,10 @@ Public Class Form_ap_ac
         Me.ClientsTableAdapter.Connection.Close()
         Me.ClientsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.ClientsTableAdapter.Connection.Open()
+    End Sub
+
+    Private Sub Form_ap_ac_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Me.ClientsTableAdapter.Connection.Close()
     End Sub
 
 End Class
