@@ -7,9 +7,9 @@ Public Class Form_attach
         Me.TextBox1.Text = Me.OpenFileDialog1.FileName
         ' Log path is the data path with ".mdf" swapped, e.g. C:\d\acc.mdf gives C:\d\acc_log.ldf;
         ' every ".mdf" in the path is replaced.
-        Dim yy As String = Me.TextBox1.Text.Replace(".mdf", "_log.ldf")
+        Dim yy As String = Strings.Replace(Me.TextBox1.Text, ".mdf", "_log.ldf", 1, -1, CompareMethod.Text)
         ' Database name is the file name without ".mdf", e.g. acc.
-        Dim xx As String = System.IO.Path.GetFileName(Me.OpenFileDialog1.FileName).Replace(".mdf", "")
+        Dim xx As String = Strings.Replace(System.IO.Path.GetFileName(Me.OpenFileDialog1.FileName), ".mdf", "", 1, -1, CompareMethod.Text)
         If attachDB("دفتر بازیابی", xx, Me.TextBox1.Text, yy) Then
             MsgBox("بازیابی انجام شد")
         End If
