@@ -7,6 +7,7 @@ Public Class Form_bankAccounts
         Me.AccountsTableAdapter.Connection.Open()
 
         Me.AccountsTableAdapter.FillByParentID(Me.DataSet_accounts.accounts, Tx_bank_account_debit_pos.Text)
+        Me.AccountsTableAdapter.Connection.Close()
 
     End Sub
 
