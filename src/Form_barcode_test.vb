@@ -12,6 +12,7 @@ Public Class Form_barcode_test
     Private Sub Form_barcode_test_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Label1.Text = Class_barcode.StringToBarcode(TextBox1.Text)
         Me.TextBox2.Text = Class_barcode.StringToBarcode(TextBox1.Text)
+        Me.TextBox5.Text = "*" & TextBox1.Text & "*"
         Me.Label1.Refresh()
     End Sub
 End Class
