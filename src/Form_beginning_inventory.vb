@@ -23,12 +23,12 @@ Public Class Form_beginning_inventory
         Dim long1 As Integer
         Dim x As Integer
 
-        ' With no space, the raw box text becomes the single search term, so an empty box adds ""
+        ' With no space, the normalized text becomes the single search term, so an empty box adds ""
         ' and the filter below becomes like '%%'.
         long1 = txt.IndexOf(" ")
         If long1 = -1 Then
             ' there is no "space" 
-            ListBox1.Items.Add(Me.TextBox_filter_name.Text)
+            ListBox1.Items.Add(txt)
             filter()
         Else
             Dim aya1 As String
@@ -233,11 +233,11 @@ Public Class Form_beginning_inventory
                 ItemId = 0
                 ' The label count queued is the row's current Inventory value.
                 ItemId = Me.DataGridView1.Rows(e.RowIndex).Cells(Me.Id_Column.Name).Value
-                nbofprints = Me.DataGridView1.Rows(e.RowIndex).Cells(Me.beginningInventory_column.Name).Value
+                nbofprints = If(IsDBNull(Me.DataGridView1.Rows(e.RowIndex).Cells(Me.beginningInventory_column.Name).Value), 0, Me.DataGridView1.Rows(e.RowIndex).Cells(Me.beginningInventory_column.Name).Value)
                 Dim BPrice, LastSalesPrice As Decimal
-                BPrice = Me.DataGridView1.Rows(e.RowIndex).Cells(Me.column_beginningPrice.Name).Value
+                BPrice = If(IsDBNull(Me.DataGridView1.Rows(e.RowIndex).Cells(Me.column_beginningPrice.Name).Value), 0D, Me.DataGridView1.Rows(e.RowIndex).Cells(Me.column_beginningPrice.Name).Value)
 
-                LastSalesPrice = Me.DataGridView1.Rows(e.RowIndex).Cells(Me.column_LastSalesPrice.Name).Value
+                LastSalesPrice = If(IsDBNull(Me.DataGridView1.Rows(e.RowIndex).Cells(Me.column_LastSalesPrice.Name).Value), 0D, Me.DataGridView1.Rows(e.RowIndex).Cells(Me.column_LastSalesPrice.Name).Value)
 
                 Dim LastID As Integer
 
@@ -256,7 +256,6 @@ Public Class Form_beginning_inventory
     Private Sub Form_beginning_inventory_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' The fill runs on Shown rather than Load, so the form is already on screen while the
         ' items load.
-        Me.ItemsTableAdapter.Fill(Me.DataSet_items.items)
         ' The hidden checkbox is a flag that makes Stp_Updateitems_beginningPrice run at most once
         ' for this form instance.
         If Me.CheckBox_loaded.Checked = True Then
@@ -265,6 +264,7 @@ Public Class Form_beginning_inventory
             Class_center.Stp_Updateitems_beginningPrice()
             Me.CheckBox_loaded.Checked = True
         End If
+        Me.ItemsTableAdapter.Fill(Me.DataSet_items.items)
         Me.tx_voucherNo.Text = "BSI-1"
         Me.TextBox_filter_name.Focus()
     End Sub
