@@ -7,6 +7,7 @@ Public Class Form_branch
         Me.BranchTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.BranchTableAdapter.Connection.Open()
         Me.BranchTableAdapter.Fill(Me.DataSet_branches.branch)
+        Me.BranchTableAdapter.Connection.Close()
 
     End Sub
 
