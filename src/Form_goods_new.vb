@@ -150,7 +150,9 @@ Public Class Form_goods_new
                 Try
                     PictureBox_main.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
 
-                    PictureBox_main.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    Dim oldImage As System.Drawing.Image = PictureBox_main.BackgroundImage
+                    PictureBox_main.BackgroundImage = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
@@ -162,7 +164,9 @@ Public Class Form_goods_new
     End Sub
 
     Private Sub BT_Remove_Photo_Click_1(sender As Object, e As EventArgs) Handles BT_Remove_Photo.Click
+        Dim oldImage As System.Drawing.Image = PictureBox_main.BackgroundImage
         PictureBox_main.BackgroundImage = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub BT_Save_Click(sender As Object, e As EventArgs) Handles BT_Save.Click
@@ -233,9 +237,9 @@ Public Class Form_goods_new
     End Sub
 
     Private Sub Bt_update_Click(sender As Object, e As EventArgs) Handles Bt_update.Click
-        ' Unlike save, update requires both name and model even when the item is a service.
-        If Me.TX_itemID.Text = 0 Or TX_Name.Text.Trim.Length = 0 Or TX_Model.Text.Trim.Length = 0 Then
-            MessageBox.Show("Please enter name of item", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign, False)
+        ' As in save, goods need a name and a model, and services need a name only.
+        If Me.TX_itemID.Text = 0 Or TX_Name.Text.Trim.Length = 0 Or (TX_Model.Text.Trim.Length = 0 And CheckBox_service.Checked = False) Then
+            MessageBox.Show(IIf(CheckBox_service.Checked, "Please enter Name of Service", "Please enter name and model of item"), "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign, False)
             TX_Name.Focus()
             Exit Sub
         ElseIf Not IsNumeric(Tx_PurchasePrice.Text) Then
