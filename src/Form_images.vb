@@ -33,8 +33,13 @@ Public Class Form_images
     End Sub
 
 
+    Private Sub Form_images_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ImagesTableAdapter.Connection.Close()
+    End Sub
+
+
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button_add.Click
-        If TextBox_invoiceID.Text > 0 Then
+        If IsNumeric(TextBox_invoiceID.Text) AndAlso TextBox_invoiceID.Text > 0 Then
             TextBox_id.Text = LastIDForImage()
             PictureBox_main.Image = Nothing
             Button_browse.Visible = True
@@ -46,7 +51,7 @@ Public Class Form_images
 
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If TextBox_invoiceID.Text > 0 Then
+        If IsNumeric(TextBox_invoiceID.Text) AndAlso TextBox_invoiceID.Text > 0 Then
             ImagesTableAdapter.FillByVoucherID(DataSet_image.images, CInt(TextBox_invoiceID.Text), CInt(TextBox_vtype.Text))
             DataGridView1.Refresh()
         Else
@@ -91,7 +96,9 @@ Public Class Form_images
         If result = Windows.Forms.DialogResult.OK Then
             If OpenFileDialog1.FileName IsNot Nothing Or OpenFileDialog1.FileName <> String.Empty Then
                 Try
+                    Dim previousImage As Image = PictureBox_main.BackgroundImage
                     PictureBox_main.BackgroundImage = Nothing
+                    If previousImage IsNot Nothing Then previousImage.Dispose()
                     PictureBox_main.BackgroundImageLayout = ImageLayout.Zoom
 
                     ' Image.FromFile keeps the file locked until the image is disposed.
@@ -127,7 +134,7 @@ Public Class Form_images
 
         If e.ColumnIndex = Column_select.Index Then
             Dim imagen As Image = id_voucher_to_image(id, invoiceID, sortno_id)
-            If IsDBNull(imagen) Then
+            If IsNothing(imagen) Then
                 PictureBox_main.BackgroundImage = Nothing
                 PictureBox_main.BackgroundImageLayout = ImageLayout.Zoom
             Else
@@ -150,7 +157,11 @@ Public Class Form_images
                 k = MessageBox.Show("Are you sure to delete this image?!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2)
                 If k = Windows.Forms.DialogResult.Yes Then
                     Delete_id_voucher_image(id, invoiceID, sortno_id)
-                    ImagesTableAdapter.FillByVoucherID(DataSet_image.images, CInt(TextBox_invoiceID.Text), CInt(TextBox_vtype.Text))
+                    If TextBox_invoiceID.Text = "0" Then
+                        ImagesTableAdapter.Fill(DataSet_image.images)
+                    Else
+                        ImagesTableAdapter.FillByVoucherID(DataSet_image.images, CInt(TextBox_invoiceID.Text), CInt(TextBox_vtype.Text))
+                    End If
                     DataGridView1.Refresh()
                     Button_save.Visible = False
                 End If
@@ -217,9 +228,9 @@ Public Class Form_images
 
     Private Sub Panel1_MouseWheel(sender As Object, e As MouseEventArgs) Handles Panel1.MouseWheel
         If e.Delta > 0 Then
-            Button_ZoomIn_main_Click(sender, e)
+            Button_ZoomIn_main_Click_1(sender, e)
         Else
-            Button_ZoomOut_main_Click(sender, e)
+            Button_ZoomOut_main_Click_1(sender, e)
         End If
     End Sub
 
@@ -251,7 +262,8 @@ Public Class Form_images
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' RotateFlip turns the displayed bitmap in place, so Refresh is needed to repaint it and
         ' thumber must run again to rebuild the thumbnail. With no image loaded, BackgroundImage
-        ' is Nothing and this line throws.
+        ' is Nothing and there is nothing to rotate.
+        If IsNothing(PictureBox_main.BackgroundImage) Then Exit Sub
         PictureBox_main.BackgroundImage.RotateFlip(RotateFlipType.Rotate90FlipNone)
         PictureBox_main.Refresh()
         thumber()
@@ -262,7 +274,7 @@ Public Class Form_images
     ''' Builds a 100 px wide thumbnail of the main image. x is the width in hundreds of pixels and h
     ''' is the height scaled by it. For example, 1600x1200 gives x = 16 and h = 75. CInt rounds, so
     ''' the aspect ratio is approximate: 250x200 gives x = 2, h = 100. Images 50 px wide or less
-    ''' make x zero, and the division then overflows in CInt.
+    ''' make x zero, so their height is scaled from the width directly.
     ''' </summary>
     Sub thumber()
         Dim h As Integer
@@ -270,7 +282,11 @@ Public Class Form_images
 
         x = CInt(PictureBox_main.BackgroundImage.Width / 100)
 
-        h = CInt(PictureBox_main.BackgroundImage.Height / x)
+        If x = 0 Then
+            h = CInt(PictureBox_main.BackgroundImage.Height * 100 / PictureBox_main.BackgroundImage.Width)
+        Else
+            h = CInt(PictureBox_main.BackgroundImage.Height / x)
+        End If
 
         Dim pbtr As System.Drawing.Image.GetThumbnailImageAbort
         Dim prt As System.IntPtr
@@ -391,7 +407,7 @@ Public Class Form_images
 
         ' The list is refilled each time the form is activated, so changes made in other windows
         ' appear on return.
-        If TextBox_invoiceID.Text > 0 Then
+        If IsNumeric(TextBox_invoiceID.Text) AndAlso TextBox_invoiceID.Text > 0 Then
             Button_add.Enabled = True
             Me.Text = "List of Images & Documents of Voucher ID:" + TextBox_invoiceID.Text.ToString
             Button_add.Text = "+ Add new image to Voucher ID:" + TextBox_invoiceID.Text.ToString
@@ -409,7 +425,7 @@ Public Class Form_images
             Else
                 Me.SaveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyPictures
                 SaveFileDialog1.DefaultExt = "jpg"
-                Me.SaveFileDialog1.ShowDialog()
+                If Me.SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
                 Dim k As DialogResult
 
                 k = MessageBox.Show("Are you sure to save this image as :" + SaveFileDialog1.FileName, "", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
