@@ -6,5 +6,6 @@ Public Class Form_inspector
         Invoice_detailsTableAdapter.Connection.Open()
         ' ClearBeforeFill makes this replace rows rather than append them.
         Invoice_detailsTableAdapter.Fill(DataSet_invoice.invoice_details)
+        Invoice_detailsTableAdapter.Connection.Close()
     End Sub
 End Class
