@@ -2,6 +2,15 @@ Partial Public Class Form_invoice_header
     Inherits System.Windows.Forms.Form
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim salesTax As Decimal
+        Dim smtpPort As Integer
+        Try
+            salesTax = Decimal.Parse(TextBox_sales_VAT_Amount.Text)
+            smtpPort = CInt(Tx_smtp_port.Text)
+        Catch ex As Exception
+            MessageBox.Show("Please enter a valid VAT rate and SMTP port.")
+            Return
+        End Try
         Class_center.Save_watermark_image_To_active(PictureBox_watermark.BackgroundImage)
         Class_center.Save_header_image_To_active(PictureBox_Invoice_Header.BackgroundImage)
         Class_center.Save_invoice_footer_image_To_active(PictureBox_footerImage.BackgroundImage)
@@ -14,17 +23,17 @@ Partial Public Class Form_invoice_header
         Class_center.Save_InvoiceFooter_ar_To_ActiveProfile(RichTx_invoiceFooter_ar.Text.Trim)
         Class_center.Save_VATNO_To_ActiveProfile(TextBox_sales_VATNo.Text.Trim)
         ' Decimal.Parse reads the rate with the current culture and throws on empty or non-numeric
-        ' text. Every save above this line has then already run, the ones below have not, and the
-        ' form stays open.
-        Class_center.Save_SalesTax_To_ActiveProfile(Decimal.Parse(TextBox_sales_VAT_Amount.Text))
+        ' text. The rate is read before any save runs, so nothing is saved and the form stays
+        ' open.
+        Class_center.Save_SalesTax_To_ActiveProfile(salesTax)
 
         Class_center.Save_SalesTax_To_ActiveProfile1(CheckBox_focus_barcode_sales.Checked)
         Class_center.Save_options_To_ActiveProfile(CheckBox_IMEI_option.Checked, CheckBox_IMEI_purchase_option.Checked, CheckBox_option_purchase_year.Checked, CheckBox_year_option.Checked, CheckBox_activePriceCode.Checked)
         Class_center.Save_DefaultPrinter_options_To_ActiveProfile(ComboBox_printer_invoices.Text, ComboBox_printer_label.Text, ComboBox_printer_default_paper_size.Text)
-        ' CInt throws on an empty or non-numeric port. A decimal port is rounded to even, so
-        ' "24.5" becomes 24 and "25.5" becomes 26. Unlike the footers, these SMTP fields are
-        ' passed without trimming.
-        Class_center.Save_SMTP_To_ActiveProfile(tx_smtp.Text, TX_EMAILaddress.Text, Tx_password_smtp.Text, CInt(Tx_smtp_port.Text), CheckBox_ssl.Checked)
+        ' CInt throws on an empty or non-numeric port; the port is read before any save runs. A
+        ' decimal port is rounded to even, so "24.5" becomes 24 and "25.5" becomes 26. Unlike the
+        ' footers, these SMTP fields are passed without trimming.
+        Class_center.Save_SMTP_To_ActiveProfile(tx_smtp.Text, TX_EMAILaddress.Text, Tx_password_smtp.Text, smtpPort, CheckBox_ssl.Checked)
 
         ' CChar keeps only the first character, so "AB" in a box is stored as 'A'.
         Class_center.Save_to_seting01_secretCodes(CChar(tx_sc_0.Text), CChar(tx_sc_1.Text), CChar(tx_sc_2.Text), CChar(tx_sc_3.Text), CChar(tx_sc_4.Text), CChar(tx_sc_5.Text), CChar(tx_sc_6.Text), CChar(tx_sc_7.Text), CChar(tx_sc_8.Text), CChar(tx_sc_9.Text))
@@ -89,9 +98,9 @@ Partial Public Class Form_invoice_header
 
         ' With no sale points the combo is left without a selection.
         If ComboBox_posList.Items.Count > 0 Then
-            ' The earlier index is reused unchanged, so the refreshed list must still hold at
-            ' least that many entries.
-            If SelectedIndex > -1 Then
+            ' The earlier index is reused when the refreshed list still holds it; otherwise the
+            ' first entry is selected.
+            If SelectedIndex > -1 AndAlso SelectedIndex < ComboBox_posList.Items.Count Then
                 ComboBox_posList.SelectedIndex() = SelectedIndex
             Else
                 ComboBox_posList.SelectedIndex() = 0

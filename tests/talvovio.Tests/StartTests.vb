@@ -256,6 +256,20 @@ Public Class StartTests
         Assert.Equal(25, CInt(TestDb.Scalar("select port from profiles where isActive = 1")))
     End Sub
 
+    ' Invoice Settings with an empty VAT rate: the form says what to fix and saves none of the settings.
+    <Fact>
+    Public Sub Invoice_settings_with_an_empty_vat_rate_save_nothing()
+        TestDb.NewBook()
+        Using d As New Dialogs(), f As New Form_invoice_header()
+            f.Show()
+            f.TextBox_sales_VATNo.Text = "VAT-778"
+            f.TextBox_sales_VAT_Amount.Text = ""
+            f.Button2.PerformClick()
+            Assert.Contains("Please enter a valid VAT rate and SMTP port.", d.Texts)
+        End Using
+        Assert.Equal(0, CInt(TestDb.Scalar("select count(*) from profiles where vatno = 'VAT-778'")))
+    End Sub
+
     ' The saved invoice options reach the forms that read them from Form_invoice_header's boxes once the main window
     ' opens, without Invoice Settings being opened: the purchase's IMEI column and a quotation's VAT.
     <Fact>
