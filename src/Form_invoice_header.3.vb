@@ -388,7 +388,9 @@ Partial Public Class Form_invoice_header
                     ' Image.FromFile keeps the source file open for as long as the image is in
                     ' use. A file that is missing or not a readable image throws here, and the
                     ' catch below shows the message and keeps the previous watermark.
+                    Dim oldImage As Image = PictureBox_watermark.BackgroundImage
                     PictureBox_watermark.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                     ' The label is hidden only once an image has loaded.
                     Label34.Visible = False
                 Catch ex As System.Exception
@@ -402,7 +404,9 @@ Partial Public Class Form_invoice_header
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         ' Only the picture is cleared. Label34 keeps whatever visibility it had, and it is not
         ' shown again here.
+        Dim oldImage As Image = PictureBox_watermark.BackgroundImage
         PictureBox_watermark.BackgroundImage = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub Form_invoice_header_GiveFeedback(ByVal sender As Object, ByVal e As System.Windows.Forms.GiveFeedbackEventArgs) Handles Me.GiveFeedback
