@@ -44,6 +44,14 @@ Public Class Form_items_barcodes_print
         Dim ReportParameter_currency As New ReportParameter("ReportParameter_currency", base_currency, True)
         Dim ReportParameter_buttom_text As New ReportParameter("ReportParameter_buttom_text", bottom_text, True)
         Dim ReportParameter_bottom_text_02 As New ReportParameter("ReportParameter_bottom_text_02", bottom_text_02, True)
+        ' The definition comes first: a new one drops the parameters and page settings set before it.
+        If (ComboBox2.SelectedIndex = 0) Then
+            ' Only the first paper type uses this report; both other types use the A4 report, so
+            ' reordering ComboBox2 changes the mapping.
+            Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "talvovio.print_invoice_7cm.rdlc"
+        Else
+            Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "talvovio.print_invoice_a4.rdlc"
+        End If
         ReportViewer1.LocalReport.SetParameters(ReportParameter_currency)
         ReportViewer1.LocalReport.SetParameters(ReportParameter_buttom_text)
         ReportViewer1.LocalReport.SetParameters(ReportParameter_bottom_text_02)
@@ -59,7 +67,6 @@ Public Class Form_items_barcodes_print
         End If
 
         'paper size 
-        Const CentimetersPerInch As Double = 2.53
         Dim paperwidth As Decimal = 2
         Dim paperheight As Decimal = 1
         ' Margins are hundredths of an inch; empty or non-numeric text makes Decimal.Parse throw.
@@ -69,8 +76,8 @@ Public Class Form_items_barcodes_print
         psett.Margins.Bottom = CInt(Decimal.Parse(Tx_margin_bottom.Text))
 
 
-        psett.PaperSize = New PaperSize(ComboBox2.Text, CInt(((paperwidth * 100) / CentimetersPerInch)), CInt(((paperheight * 100) / CentimetersPerInch)))
-        psett.PaperSize = New PaperSize("Label", Convert.ToInt32(paperwidth), Convert.ToInt32(paperheight))
+        ' The label is 2in x 1in; PaperSize takes hundredths of an inch.
+        psett.PaperSize = New PaperSize(ComboBox2.Text, CInt(paperwidth * 100), CInt(paperheight * 100))
 
 
         'printerName 
@@ -86,14 +93,6 @@ Public Class Form_items_barcodes_print
         Me.ReportViewer1.SetPageSettings(psett)
 
         Me.ReportViewer1.PrinterSettings = psett.PrinterSettings
-
-        If (ComboBox2.SelectedIndex = 0) Then
-            ' Only the first paper type uses this report; both other types use the A4 report, so
-            ' reordering ComboBox2 changes the mapping.
-            Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "talvovio.print_invoice_7cm.rdlc"
-        Else
-            Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "talvovio.print_invoice_a4.rdlc"
-        End If
 
         Me.ReportViewer1.RefreshReport()
     End Sub

@@ -86,6 +86,17 @@ Public Class ReportTests
         Assert.Equal("INV-4 PUR-7 4 7", TestDb.Scalar("select concat(rtrim(invno), ' ', rtrim(purno), ' ', InvID, ' ', purID) from serials where imei = '350000000000009'").ToString)
     End Sub
 
+    ' The item labels come out on their 2in x 1in paper (144 x 72 points).
+    <Fact>
+    Public Sub Item_labels_print_on_their_2in_by_1in_paper()
+        TestDb.NewBook()
+        NewItem("Phone", 100)
+        Using d As New Dialogs(), f As New Form_items_barcodes_print()
+            f.Show()
+            Assert.Contains("/MediaBox [0 0 144 72]", Text.Encoding.ASCII.GetString(f.ReportViewer1.LocalReport.Render("PDF", Nothing)))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Invoice_settings_show_again_and_change_the_printed_invoice()
         TestDb.NewBook()
