@@ -7,6 +7,7 @@ Public Class Form_items_print
         Me.itemsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.itemsTableAdapter.Connection.Open()
         Me.itemsTableAdapter.Fill(Me.DataSet_items.items)
+        Me.itemsTableAdapter.Connection.Close()
         ReportViewer1.LocalReport.EnableExternalImages = True
         ''search the imagepath and pass it to the reportpaths
         Dim img As Image = Nothing
