@@ -120,7 +120,7 @@ Public Class Form_list_goods
     End Sub
 
     Private Sub TextBox_filter_name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_filter_name.KeyPress
-        If e.KeyChar = Chr(13) Or e.KeyChar = Chr(38) Then
+        If e.KeyChar = Chr(13) Then
             DataGridView1.Focus()
         End If
     End Sub
