@@ -1,6 +1,7 @@
 Imports System.Drawing.Printing
 
 Public Class Form_print_pakat
+    Private autoPrintDialogShown As Boolean = False
     Public Sub Form_print_pakat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The connection string may only be changed while the connection is closed.
         Gold_testsTableAdapter.Connection.Close()
@@ -12,6 +13,7 @@ Public Class Form_print_pakat
         ' The test number must be in TextBox1 before the form loads; non-numeric text makes CInt
         ' throw.
         Gold_testsTableAdapter.FillByTestNo(Me.DataSet_Gold.Gold_tests, CInt(TextBox1.Text))
+        Gold_testsTableAdapter.Connection.Close()
 
         Me.ReportViewer1.ResetPageSettings()
         Dim Pagesetup = New Drawing.Printing.PageSettings()
@@ -32,7 +34,9 @@ Public Class Form_print_pakat
         Me.ReportViewer1.SetPageSettings(Pagesetup)
         Me.ReportViewer1.PrinterSettings = printer
 
-        ' Finishing this render raises RenderingComplete, which opens the print dialog again.
+        ' Finishing this render raises RenderingComplete, which opens the print dialog once for each load, unless Shown
+        ' already opened it.
+        autoPrintDialogShown = False
         Me.ReportViewer1.RefreshReport()
     End Sub
 
@@ -40,11 +44,14 @@ Public Class Form_print_pakat
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim printer = New Drawing.Printing.PrinterSettings()
         printer.Copies = 2
+        Me.ReportViewer1.PrinterSettings = printer
         Me.ReportViewer1.PrintDialog()
     End Sub
 
     ' After load print dialog
     Private Sub Form_print_pakat_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        If autoPrintDialogShown Then Return
+        autoPrintDialogShown = True
         Button1_Click(sender, e)
     End Sub
 
@@ -54,8 +61,11 @@ Public Class Form_print_pakat
 
     ' when report complete
     Private Sub ReportViewer1_RenderingComplete(sender As Object, e As Microsoft.Reporting.WinForms.RenderingCompleteEventArgs) Handles ReportViewer1.RenderingComplete
+        If autoPrintDialogShown Then Return
+        autoPrintDialogShown = True
         Dim printer = New Drawing.Printing.PrinterSettings()
         printer.Copies = 2
+        Me.ReportViewer1.PrinterSettings = printer
         Me.ReportViewer1.PrintDialog()
 
     End Sub
