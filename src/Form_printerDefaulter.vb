@@ -23,7 +23,9 @@ Public Class Form_printerDefaulter
         Dim ss As String
 
         ss = ComboBox_printerList.SelectedItem
-        SetDefaultPrinter(ss)
+        If ss Is Nothing OrElse Not SetDefaultPrinter(ss) Then
+            MessageBox.Show("The default printer could not be changed.")
+        End If
     End Sub
 
 End Class
