@@ -89,7 +89,10 @@ Public Class Form_profile
                     Me.PictureBox_logo.BackgroundImageLayout = ImageLayout.Zoom
                     ' A file that is not a readable image raises here; the message is shown and
                     ' the previous logo stays.
-                    Me.PictureBox_logo.BackgroundImage = System.Drawing.Image.FromFile(Me.OpenFileDialog1.FileName)
+                    Dim newLogo As System.Drawing.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Me.OpenFileDialog1.FileName)))
+                    Dim oldLogo As System.Drawing.Image = Me.PictureBox_logo.BackgroundImage
+                    Me.PictureBox_logo.BackgroundImage = newLogo
+                    If oldLogo IsNot Nothing Then oldLogo.Dispose()
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
