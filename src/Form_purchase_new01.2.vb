@@ -5,7 +5,7 @@ Partial Public Class Form_purchase_new01
 
     Private Sub BT_post_Click(sender As Object, e As EventArgs) Handles BT_post.Click
 
-        If IsDBNull(tx_cash_payment.Text) Then
+        If String.IsNullOrWhiteSpace(tx_cash_payment.Text) Then
             tx_cash_payment.Text = 0
         End If
         ' The button stays disabled during the whole post so a second click cannot start another
