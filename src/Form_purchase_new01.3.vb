@@ -75,6 +75,7 @@ Partial Class Form_purchase_new01
                     Else
                         MessageBox.Show("Please select a client", "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign, False)
                         ComboBox_buyers.Focus()
+                        Exit Sub
                     End If
                 Else
                     ' An unknown name creates a new client. The next free account id is taken
@@ -85,7 +86,8 @@ Partial Class Form_purchase_new01
                 End If
             End If
 
-            ' Focus ends here on every Enter path above, after any focus set inside them.
+            ' Focus ends here on every Enter path above but a client list closed with no choice, after
+            ' any focus set inside them.
             Tx_Buyer_phone.Focus()
         End If
 
@@ -105,7 +107,7 @@ Partial Class Form_purchase_new01
 
     Private Sub Tx_extra_TextChanged(sender As Object, e As EventArgs) Handles Tx_extra.TextChanged
         calculate_total()
-        ComboBox_buyers.Focus()
+        If Not Tx_extra.Focused Then ComboBox_buyers.Focus()
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs)
@@ -137,7 +139,7 @@ Partial Class Form_purchase_new01
         Else
             ' The text is put into the filter without quotes. Only the IsNumeric check above keeps
             ' it a valid number.
-            InvoiceheaderBindingSource.Filter = "id like " + TX_search_voucher_ID.Text.ToString
+            InvoiceheaderBindingSource.Filter = "id = " + TX_search_voucher_ID.Text.ToString
         End If
     End Sub
 
