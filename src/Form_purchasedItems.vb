@@ -8,11 +8,12 @@ Public Class Form_purchasedItems
         Invoice_detailsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Invoice_detailsTableAdapter.Connection.Open()
         Me.Invoice_detailsTableAdapter.FillByNotSold(Me.DataSet_invoice.invoice_details)
+        Invoice_detailsTableAdapter.Connection.Close()
     End Sub
     Sub uideir()
         For i As Integer = 0 To DataGridView1.Rows.Count - 1
             Dim index As Integer
-            index = Me.DataGridView1.CurrentRow.Index
+            index = i
 
             If IsDBNull(DataGridView1.Rows(index).Cells(uid_Column.Index).Value) Then
                 DataGridView1.Rows(index).Cells(uid_Column.Index).Value = Class_center.LastUIDforpurchasediTems()
@@ -31,15 +32,15 @@ Public Class Form_purchasedItems
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         Dim RowIndex = e.RowIndex
         ' Only the image column picks an item.
-        If e.ColumnIndex = Column_select.Index Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex = Column_select.Index Then
             CheckBox_purchasedItem_selected.Checked = True
             ' The textboxes are filled before Close, so the values stay on the form for the
             ' calling screen.
-            TextBox_uid.Text = DataGridView1.Rows(RowIndex).Cells(uid_Column.Index).Value
-            TextBox_itemID.Text = DataGridView1.Rows(RowIndex).Cells(ItemID_Column.Index).Value
-            TextBox_Price.Text = DataGridView1.Rows(RowIndex).Cells(Price_Column.Index).Value
-            TextBox_QTy.Text = DataGridView1.Rows(RowIndex).Cells(Qty_Column.Index).Value
-            TextBox_item_description.Text = DataGridView1.Rows(RowIndex).Cells(Item_Descrption_Column.Index).Value
+            TextBox_uid.Text = Convert.ToString(DataGridView1.Rows(RowIndex).Cells(uid_Column.Index).Value)
+            TextBox_itemID.Text = Convert.ToString(DataGridView1.Rows(RowIndex).Cells(ItemID_Column.Index).Value)
+            TextBox_Price.Text = Convert.ToString(DataGridView1.Rows(RowIndex).Cells(Price_Column.Index).Value)
+            TextBox_QTy.Text = Convert.ToString(DataGridView1.Rows(RowIndex).Cells(Qty_Column.Index).Value)
+            TextBox_item_description.Text = Convert.ToString(DataGridView1.Rows(RowIndex).Cells(Item_Descrption_Column.Index).Value)
             Me.Close()
         End If
     End Sub
