@@ -64,12 +64,12 @@ Partial Public Class Form_qutation
         ' Only a positive subtotal produces a total. Otherwise Tx_Total stays 0, and BT_post
         ' refuses to save.
         If CDbl(Tx_subTotal.Text) > 0 Then
-            ' If extra, tax or discount does not parse, the exception is swallowed and the total
-            ' stays 0.
+            ' A blank extra or discount counts as 0. If extra, tax or discount does not parse, the
+            ' exception is swallowed and the total stays 0.
             Try
 
 
-                Tx_Total.Text = Decimal.Parse(Tx_subTotal.Text) + Decimal.Parse(Tx_extra.Text) + Decimal.Parse(tx_taxAmount.Text) - Decimal.Parse(tx_discount.Text)
+                Tx_Total.Text = Decimal.Parse(Tx_subTotal.Text) + AmountOrZero(Tx_extra.Text) + Decimal.Parse(tx_taxAmount.Text) - AmountOrZero(tx_discount.Text)
             Catch ex As Exception
 
             End Try
@@ -158,7 +158,7 @@ Partial Public Class Form_qutation
         If DataGridView1.Rows.Count > 0 Then
             ' Walk backwards so RemoveAt does not shift rows that are still to be checked.
             For i As Integer = DataGridView1.Rows.Count - 1 To 0 Step -1
-                If (DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value = 0 Or IsDBNull(DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value) Or DataGridView1.Rows(i).Cells(Price_Column.Index).Value = 0 Or DataGridView1.Rows(i).Cells(Qty_Column.Index).Value = 0) Then
+                If (IsDBNull(DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value) OrElse DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value = 0 OrElse DataGridView1.Rows(i).Cells(Price_Column.Index).Value = 0 OrElse DataGridView1.Rows(i).Cells(Qty_Column.Index).Value = 0) Then
                     DataGridView1.Rows.RemoveAt(i)
                 End If
             Next
@@ -168,7 +168,8 @@ Partial Public Class Form_qutation
     End Sub
     Private Sub BT_post_Click(sender As Object, e As EventArgs) Handles BT_post.Click
 
-        ' The button is disabled against a second post and is enabled again by AddRow.
+        ' The button is disabled against a second post and is enabled again by AddRow or when the
+        ' save stops early.
         BT_post.Enabled = False
         ' Only the last row is checked here. Other rows with item 0 are skipped when the details
         ' are saved.
@@ -203,6 +204,7 @@ Partial Public Class Form_qutation
 
                 DataGridView1.Focus()
             End If
+            BT_post.Enabled = True
             Exit Sub
         End If
 
@@ -222,7 +224,7 @@ Partial Public Class Form_qutation
         ' PostNewInvoice returns False, the old header is already gone and the old rows and
         ' voucher stay in place.
         Class_invoices.DeleteInvoice_header(Integer.Parse(tx_voucherNo.Text), 3, 0)
-        If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), tx_customer_name.Text, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 3, DateTimePicker1.Value, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "", Decimal.Parse(tx_taxAmount.Text), Decimal.Parse(Tx_extra.Text), Decimal.Parse(tx_discount.Text), "", 0, 0, 0, "", "", 0, 0, "", "", "", 0, 0) Then
+        If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), tx_customer_name.Text, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 3, DateTimePicker1.Value, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "", Decimal.Parse(tx_taxAmount.Text), AmountOrZero(Tx_extra.Text), AmountOrZero(tx_discount.Text), "", 0, 0, 0, "", "", 0, 0, "", "", "", 0, 0) Then
             Class_invoices.DeleteInvoice_rows(tx_voucherNo.Text, 3)
 
             'Save details
@@ -280,6 +282,8 @@ Partial Public Class Form_qutation
 
 
             End If
+        Else
+            BT_post.Enabled = True
         End If
 
 
@@ -297,6 +301,7 @@ Partial Public Class Form_qutation
 
         Invoice_headerTableAdapter.ClearBeforeFill = True
         Invoice_headerTableAdapter.FillByQuotation(DataSet_invoice.Invoice_header)
+        Invoice_headerTableAdapter.Connection.Close()
 
         ' After sorting by date, the first and last rows give the date range shown in the search
         ' pickers.
@@ -559,7 +564,7 @@ Partial Public Class Form_qutation
 
     Private Sub Tx_extra_TextChanged(sender As Object, e As EventArgs) Handles Tx_extra.TextChanged
         calculate_total()
-        ComboBox_buyers.Focus()
+        If Not Tx_extra.Focused Then ComboBox_buyers.Focus()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs)
@@ -581,9 +586,28 @@ Partial Public Class Form_qutation
 
     Sub search_invoices()
 
-        ' Single quotes are doubled as the DataView filter syntax requires. The text matches
-        ' anywhere in the invoice number.
-        InvoiceheaderBindingSource.Filter = "invno like '%" + TX_search_invoice_no.Text.ToString.Trim.Replace("'", "''") + "%'"
+        ' Single quotes are doubled and brackets and wildcards are bracketed, as the DataView
+        ' filter syntax requires. The text matches anywhere in the invoice number.
+        InvoiceheaderBindingSource.Filter = "invno like '%" + EscapeLike(TX_search_invoice_no.Text.ToString.Trim) + "%'"
 
     End Sub
+
+    Private Function EscapeLike(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each ch As Char In value
+            If ch = "["c OrElse ch = "]"c OrElse ch = "*"c OrElse ch = "%"c Then
+                sb.Append("[").Append(ch).Append("]")
+            Else
+                sb.Append(ch)
+            End If
+        Next
+        Return sb.ToString().Replace("'", "''")
+    End Function
+
+    Private Function AmountOrZero(text As String) As Decimal
+        If text.Trim = "" Then
+            Return 0
+        End If
+        Return Decimal.Parse(text)
+    End Function
 End Class
