@@ -84,7 +84,7 @@ Partial Public Class Form_qutation
         If tx_buyerID.Text.Trim.Length = 0 Then tx_buyerID.Text = CDbl(0)
         ' CheckBox_selected is cleared before the list opens, so only a pick made in this dialog
         ' counts as a selection.
-        If e.KeyChar = ChrW(Keys.Enter) And tx_buyerID.Text = 0 Then
+        If e.KeyChar = ChrW(Keys.Enter) AndAlso IsNumeric(tx_buyerID.Text) AndAlso tx_buyerID.Text = 0 Then
             Form_buyer_list.CheckBox_selected.Checked = False
             Form_buyer_list.CheckBox_Customers.Checked = True
             Form_buyer_list.ShowDialog()
@@ -101,7 +101,7 @@ Partial Public Class Form_qutation
 
         ' This check runs on the same Enter after a pick, so a chosen customer is looked up at
         ' once.
-        If e.KeyChar = ChrW(Keys.Enter) And tx_buyerID.Text > 0 Then
+        If e.KeyChar = ChrW(Keys.Enter) AndAlso (Not IsNumeric(tx_buyerID.Text) OrElse tx_buyerID.Text > 0) Then
             If Integer.TryParse(tx_buyerID.Text, 7) Then
                 If Integer.Parse(tx_buyerID.Text) > 0 Then
                     findbuyer()
@@ -148,7 +148,7 @@ Partial Public Class Form_qutation
 
     Private Sub DataGridView1_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
         If e.ColumnIndex = ItemID_Column.Index Then
-            Dim currentitem As Integer = DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value
+            Dim currentitem As Integer = If(IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value), 0, DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value)
             If CInt(currentitem) = 0 Then
             Else
 
@@ -272,7 +272,7 @@ Partial Public Class Form_qutation
         If e.ColumnIndex = ItemID_Column.Index Then
             ' Leaving the ItemID cell with a null or 0 value opens the goods list before the
             ' checks below.
-            If IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value) Or DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value = 0 Then
+            If IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value) OrElse DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value = 0 Then
                 Form_list_goods.ShowDialog()
                 DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Name).Value = Form_list_goods.Tx_code.Text
                 DataGridView1.Rows(e.RowIndex).Cells(Qty_Column.Index).Value = 1
