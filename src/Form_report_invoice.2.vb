@@ -196,16 +196,21 @@ Partial Public Class Form_report_invoice
 
         Dim deviceInfo As String = "<DeviceInfo>" + _
         "  <OutputFormat>EMF</OutputFormat>" + _
-        "  <PageWidth>" & _w.ToString & "in</PageWidth>" + _
-        "  <PageHeight>" & _h.ToString & "in</PageHeight>" + _
-        "  <MarginTop>" & Tx_margin_top.Text.ToString & "in</MarginTop>" + _
-        "  <MarginLeft>" & Tx_margin_left.Text.ToString & "in</MarginLeft>" + _
-        "  <MarginRight>" & Tx_margin_right.Text.ToString & "in</MarginRight>" + _
-        "  <MarginBottom>" & Tx_margin_bottom.Text.ToString & "in</MarginBottom>" + _
+        "  <PageWidth>" & (_w / 100).ToString(Globalization.CultureInfo.InvariantCulture) & "in</PageWidth>" + _
+        "  <PageHeight>" & (_h / 100).ToString(Globalization.CultureInfo.InvariantCulture) & "in</PageHeight>" + _
+        "  <MarginTop>" & (_mt / 100).ToString(Globalization.CultureInfo.InvariantCulture) & "in</MarginTop>" + _
+        "  <MarginLeft>" & (_ml / 100).ToString(Globalization.CultureInfo.InvariantCulture) & "in</MarginLeft>" + _
+        "  <MarginRight>" & (_mr / 100).ToString(Globalization.CultureInfo.InvariantCulture) & "in</MarginRight>" + _
+        "  <MarginBottom>" & (_mb / 100).ToString(Globalization.CultureInfo.InvariantCulture) & "in</MarginBottom>" + _
         "</DeviceInfo>"
         Dim warnings As Warning()
         ' A fresh list for each export. CreateStream appends one stream per rendered page, in page
         ' order.
+        If m_streams IsNot Nothing Then
+            For Each oldStream As Stream In m_streams
+                oldStream.Close()
+            Next
+        End If
         m_streams = New List(Of Stream)()
         report.Render("Image", deviceInfo, AddressOf CreateStream, warnings)
         ' Rendering leaves each stream at its end, so each one is rewound before PrintPage01 reads
@@ -220,8 +225,9 @@ Partial Public Class Form_report_invoice
     ''' </summary>
     Private Sub PrintPage01(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
 
-        Dim pageImage As New Metafile(m_streams(m_currentPageIndex))
-        ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        Using pageImage As New Metafile(m_streams(m_currentPageIndex))
+            ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        End Using
 
         m_currentPageIndex += 1
 
@@ -235,6 +241,8 @@ Partial Public Class Form_report_invoice
             Return
         End If
         Dim printDoc As New Printing.PrintDocument()
+        printDoc.PrinterSettings = PrintDocument1.PrinterSettings
+        printDoc.DefaultPageSettings = PrintDocument1.DefaultPageSettings
         AddHandler printDoc.PrintPage, AddressOf PrintPage01
         If CheckBox_preview.Checked = True Then
 
@@ -245,7 +253,7 @@ Partial Public Class Form_report_invoice
             PrintPreviewDialog1.ShowDialog()
 
         Else
-            ' printDoc is a new PrintDocument and is given none of the settings applied to
+            ' printDoc is a new PrintDocument and is given the settings applied to
             ' PrintDocument1.
             printDoc.Print()
 
@@ -259,6 +267,7 @@ Partial Public Class Form_report_invoice
             Next
             m_streams = Nothing
         End If
+        MyBase.Dispose()
     End Sub
 
     ''' <summary>
@@ -333,11 +342,10 @@ Partial Public Class Form_report_invoice
             _x = PrintDocument1.DefaultPageSettings.Margins.Left
             _y = PrintDocument1.DefaultPageSettings.Margins.Top
         End With
-        e.Graphics.DrawRectangle(Pens.Blue, New Rectangle(_x, _y, _w, _h))
 
 
-        ' The swap comes after the frame is drawn, so only the image uses the swapped width and
-        ' height.
+        ' The swap comes before the frame is drawn, so the frame and the image use the same width
+        ' and height.
         If PrintDocument1.DefaultPageSettings.Landscape Then
 
             Dim _ht As Integer
@@ -346,6 +354,7 @@ Partial Public Class Form_report_invoice
             _w = _ht
 
         End If
+        e.Graphics.DrawRectangle(Pens.Blue, New Rectangle(_x, _y, _w, _h))
         e.Graphics.DrawImage(_invimage, _x, _y, _w, _h) 
 
     End Sub
@@ -669,8 +678,8 @@ Partial Public Class Form_report_invoice
 
         Class_center.seting01_printcolors(TextBox_header_forecolor.Text, TextBox_color_header.Text)
 
-        Dim temp_col_header As Color = System.Drawing.Color.FromName(TextBox_color_header.Text)
-        Dim temp_forecolor_header As Color = System.Drawing.Color.FromName(TextBox_header_forecolor.Text)
+        Dim temp_col_header As Color = System.Drawing.ColorTranslator.FromHtml(TextBox_color_header.Text)
+        Dim temp_forecolor_header As Color = System.Drawing.ColorTranslator.FromHtml(TextBox_header_forecolor.Text)
         ColorDialog1.Color = temp_col_header
         ' This replaces the value set on the line above, so the dialog ends up holding the header
         ' fore colour.
