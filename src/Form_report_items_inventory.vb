@@ -16,6 +16,7 @@ Public Class Form_report_items_inventory
         Label1.Refresh()
         Me.Refresh()
         Me.itemsTableAdapter.Fill(Me.DataSet_items.items)
+        Me.itemsTableAdapter.Connection.Close()
         '-----------------------------------------------------------------------
         Try
             ' A sort field the table lacks throws here, so the catch falls back to sorting by
