@@ -7,6 +7,10 @@ Public Class Form_report_salesperson2
         Invoice_headerTableAdapter.Connection.Open()
     End Sub
 
+    Private Sub Form_report_salesperson_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Invoice_headerTableAdapter.Connection.Close()
+    End Sub
+
     Private Sub tx_salesperson_id_TextChanged(sender As Object, e As EventArgs) Handles tx_salesperson_id.TextChanged
         If IsNumeric(tx_salesperson_id.Text) Then
             Tx_SalesPersonName.Text = ID2Salesperson(tx_salesperson_id.Text)
