@@ -28,6 +28,7 @@ Public Class Form_restore
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             Dim mcomd As New SqlCommand
@@ -37,12 +38,13 @@ Public Class Form_restore
             'open the connection
 
             mconn.Close()
-            ' Retries until the connection opens, showing each failure's text.
+            ' Opens the connection; on failure shows the error text in the label and stops.
             While mconn.State = ConnectionState.Closed
                 Try
                     mconn.Open()
                 Catch ex As Exception
                     Label_message.Text = Err.Description
+                    Exit Sub
                 End Try
             End While
             Label_message.Text = "..."
@@ -91,12 +93,16 @@ Public Class Form_restore
                 MsgBox(Err.Description)
                 ' After a failure the database is brought back ONLINE and MULTI_USER, so it is not
                 ' left offline or locked to one user.
-                mcomd.CommandText = "USE [master];  alter database " & quotedname & "  set ONLINE"
-                mcomd.ExecuteNonQuery()
-                Label_message.Text = ""
-                wait(1)
-                mcomd.CommandText = "USE [master]; alter database " & quotedname & " set MULTI_USER"
-                mcomd.ExecuteNonQuery()
+                Try
+                    mcomd.CommandText = "USE [master];  alter database " & quotedname & "  set ONLINE"
+                    mcomd.ExecuteNonQuery()
+                    Label_message.Text = ""
+                    wait(1)
+                    mcomd.CommandText = "USE [master]; alter database " & quotedname & " set MULTI_USER"
+                    mcomd.ExecuteNonQuery()
+                Catch ex2 As Exception
+                    MsgBox(ex2.Message)
+                End Try
             End Try
             mconn.Close()
         End If
@@ -115,7 +121,7 @@ Public Class Form_restore
         OpenFileDialog1.ShowDialog()
         TextBox_filebackup.Text = OpenFileDialog1.FileName
         Dim A As Integer = TextBox_filebackup.Text.IndexOf("iGreen__s_")
-        Dim b As Integer = TextBox_filebackup.Text.IndexOf("__e_")
+        Dim b As Integer = If(A = -1, -1, TextBox_filebackup.Text.IndexOf("__e_", A + 10))
         If A = -1 Or b = -1 Then
             Button2.Enabled = False
             Restore.Enabled = False
