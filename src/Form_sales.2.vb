@@ -65,7 +65,7 @@ Partial Public Class Form_sales
         ' to compare.
         If Me.tx_buyerID.Text.Trim.Length = 0 Then Me.tx_buyerID.Text = 0
         ' Enter with no customer ID opens the customer list, limited to customers.
-        If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) And tx_buyerID.Text = 0 Then
+        If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) And IsNumeric(tx_buyerID.Text) AndAlso tx_buyerID.Text = 0 Then
             Form_buyer_list.CheckBox_selected.Checked = False
             Form_buyer_list.CheckBox_Customers.Checked = True
             Form_buyer_list.ShowDialog()
@@ -84,7 +84,7 @@ Partial Public Class Form_sales
 
         ' This check runs in the same key press as the one above, so a customer just picked from
         ' the list also gets their phone and address filled in here.
-        If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) And tx_buyerID.Text > 0 Then
+        If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) And (Not IsNumeric(tx_buyerID.Text) OrElse tx_buyerID.Text > 0) Then
             ' Only whether the text parses is checked. The parsed value is discarded and the text
             ' is parsed again on the next line.
             If Integer.TryParse(Me.tx_buyerID.Text, 7) Then
@@ -294,7 +294,7 @@ Partial Public Class Form_sales
                     ' The count includes the edited row itself, so 1 means the serial is unique
                     ' and anything above 1 means another row already holds it.
                     For a = 0 To Me.DataGridView1.Rows.Count - 1
-                        If Me.DataGridView1.Rows(a).Cells(Me.Column_imei.Index).Value.ToString.Trim = str Then
+                        If Convert.ToString(Me.DataGridView1.Rows(a).Cells(Me.Column_imei.Index).Value).Trim = str Then
                             qty = qty + 1
                         End If
                     Next
