@@ -295,7 +295,11 @@ Partial Public Class Form_sales
             ' decimals.
             Tx_Total.Text = FormatCurrency(Me.Tx_Total.Text)
             Me.Tx_subTotal.Text = FormatCurrency(Me.Tx_subTotal.Text)
-            Tx_Total_paid_percent.Text = Decimal.Parse(Tx_Total_paid.Text * 100 / Tx_Total_net_to_pay.Text)
+            If Tx_Total_net_to_pay.Text <> 0 Then
+                Tx_Total_paid_percent.Text = Decimal.Parse(Tx_Total_paid.Text * 100 / Tx_Total_net_to_pay.Text)
+            Else
+                Tx_Total_paid_percent.Text = 0
+            End If
 
 
             ' A cash invoice can be posted only when the remaining amount is exactly 0. Other
