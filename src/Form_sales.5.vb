@@ -323,7 +323,7 @@ Partial Public Class Form_sales
         Call calculate_total()
     End Sub
 
-    Private Sub TabControl_payments_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl_payments.TabIndexChanged
+    Private Sub TabControl_payments_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl_payments.SelectedIndexChanged
         ' On tab 1 a blank card name is filled with the buyer's name. A name already typed is left
         ' alone.
         If TabControl_payments.SelectedIndex = 1 Then
