@@ -182,8 +182,8 @@ Partial Public Class Form_sales
 
     Private Sub tx_taxAmount_text_TextChanged(sender As Object, e As EventArgs) Handles tx_taxAmount_text.TextChanged
         ' Any non-numeric tax text is replaced with 0.
-        If Not IsNumeric(tx_taxAmount.Text) Then
-            tx_taxAmount.Text = 0
+        If Not IsNumeric(tx_taxAmount_text.Text) Then
+            tx_taxAmount_text.Text = 0
         End If
     End Sub
 End Class
