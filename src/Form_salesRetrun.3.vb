@@ -69,12 +69,13 @@ Partial Public Class Form_salesRetrun
     End Sub
 
     ''' <summary>
-    ''' Every change here recalculates the total and then moves focus to the buyer box.
+    ''' Every change here recalculates the total; a change made while the box does not have focus
+    ''' also moves focus to the buyer box.
     ''' </summary>
     Private Sub Tx_extra_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx_extra.TextChanged
         calculate_total()
 
-        ComboBox_buyers.Focus()
+        If Not Tx_extra.Focused Then ComboBox_buyers.Focus()
 
     End Sub
 
@@ -220,7 +221,7 @@ Partial Public Class Form_salesRetrun
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' generate Whole sales
 
-        If ws_tx_itemid.Text > 0 And ws_tx_description.Text.Trim.Length > 0 And ws_tx_qty.Text > 0 And ws_tx_price.Text > 0 Then
+        If IsNumeric(ws_tx_itemid.Text) AndAlso ws_tx_itemid.Text > 0 AndAlso ws_tx_description.Text.Trim.Length > 0 AndAlso IsNumeric(ws_tx_qty.Text) AndAlso ws_tx_qty.Text > 0 AndAlso IsNumeric(ws_tx_price.Text) AndAlso ws_tx_price.Text > 0 Then
             Dim totalItemInGroup As Integer = 0
             ' The quantity sets how many rows are added, not the quantity on each row: 3 adds
             ' three rows of quantity 1, each at the full price. Text such as 2.5 is rounded to an
