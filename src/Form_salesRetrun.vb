@@ -218,8 +218,8 @@ Partial Public Class Form_salesRetrun
                 For i = Me.DataGridView1.Rows.Count - 1 To 0 Step -1
                     ' Rows are walked from last to first so that RemoveAt does not shift the rows
                     ' still to be checked. The uncommitted new row is skipped. A line is removed
-                    ' when its item ID, price or quantity is 0, or its item ID is null.
-                    If Not Me.DataGridView1.Rows(i).IsNewRow AndAlso (Me.DataGridView1.Rows(i).Cells(Me.ItemID_Column.Index).Value = 0 Or IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.ItemID_Column.Index).Value) Or Me.DataGridView1.Rows(i).Cells(Me.Price_Column.Index).Value = 0 Or Me.DataGridView1.Rows(i).Cells(Me.Qty_Column.Index).Value = 0) Then
+                    ' when its item ID, price or quantity is 0, or its item ID or price is null.
+                    If Not Me.DataGridView1.Rows(i).IsNewRow AndAlso (IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.ItemID_Column.Index).Value) OrElse Me.DataGridView1.Rows(i).Cells(Me.ItemID_Column.Index).Value = 0 OrElse IsDBNull(Me.DataGridView1.Rows(i).Cells(Me.Price_Column.Index).Value) OrElse Me.DataGridView1.Rows(i).Cells(Me.Price_Column.Index).Value = 0 OrElse Me.DataGridView1.Rows(i).Cells(Me.Qty_Column.Index).Value = 0) Then
                         Me.InvoicedetailsBindingSource.RemoveAt(i)
                     End If
                 Next
