@@ -9,6 +9,7 @@ Public Class Form_salespersons
         SalespersonsTableAdapter.Connection.Open()
 
         Me.SalespersonsTableAdapter.Fill(Me.DataSet_salespersons.salespersons)
+        SalespersonsTableAdapter.Connection.Close()
 
     End Sub
 
