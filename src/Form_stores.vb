@@ -9,12 +9,19 @@ Public Class Form_stores
         ' ClearBeforeFill is True, so each Fill replaces the grid rows rather than appending to
         ' them.
         Me.StoresTableAdapter.Fill(Me.DataSet_stores.stores)
+        Me.StoresTableAdapter.Connection.Close()
 
     End Sub
 
     Private Sub Bt_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_new.Click
         Tx_ID.Text = LastIDforStores()
         Tx_Name.Text = ""
+        Tx_City.Text = ""
+        tx_country.Text = ""
+        tx_manager.Text = ""
+        tx_tel.Text = ""
+        tx_Address.Text = ""
+        tx_description.Text = ""
         BT_post.Text = "SAVE"
         BT_post.Enabled = True
         Tx_Name.Focus()
