@@ -9,6 +9,7 @@ Public Class Form_translates
         ' ClearBeforeFill is set in the designer, so this fill and the later refills replace the
         ' rows instead of appending to them.
         TlangsTableAdapter.Fill(Me.DataSet_translates.tlangs)
+        TlangsTableAdapter.Connection.Close()
     End Sub
 
 
@@ -20,9 +21,11 @@ Public Class Form_translates
 
         ' Creating a Excel object.
         Dim excel As Microsoft.Office.Interop.Excel._Application = New Microsoft.Office.Interop.Excel.Application()
-        Dim workbook As Microsoft.Office.Interop.Excel._Workbook = excel.Workbooks.Add(Type.Missing)
+        Dim workbook As Microsoft.Office.Interop.Excel._Workbook = Nothing
 
         Dim worksheet1 As Microsoft.Office.Interop.Excel._Worksheet = Nothing
+        Try
+        workbook = excel.Workbooks.Add(Type.Missing)
 
         worksheet1 = workbook.ActiveSheet
 
@@ -65,10 +68,12 @@ Public Class Form_translates
             MessageBox.Show("Export Successful")
         End If
         ' This also runs when the dialog is cancelled, so a cancelled export leaves no file.
+        Finally
         excel.Quit()
 
         workbook = Nothing
         excel = Nothing
+        End Try
     End Sub
 
     Private Sub Button_save_Click(sender As Object, e As EventArgs) Handles Button_save.Click
