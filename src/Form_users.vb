@@ -16,7 +16,7 @@ Public Class Form_users
             Exit Sub
         End If
 
-        If Not Me.TextBox_pass1.Text.Trim = Me.TextBox_pass2.Text.Trim Then
+        If Not Me.TextBox_pass1.Text = Me.TextBox_pass2.Text Then
             MsgBox("Please enter password twist same in textbox of passwords")
             Me.TextBox_pass1.Focus()
             Exit Sub
