@@ -56,6 +56,8 @@ Partial Public Class Form_warehouse_change
             Catch ex As Exception
                 tx_vat_amount.Text = Convert.ToDouble(0)
             End Try
+        Else
+            tx_vat_amount.Text = Convert.ToDouble(0)
         End If
 
         If Not IsNumeric(tx_vat_amount.Text) Then
@@ -87,7 +89,7 @@ Partial Public Class Form_warehouse_change
                     tx_size_sqft_balance.Visible = False
                     Label_full_exit_sqft.Visible = True
                     calculate()
-                ElseIf Convert.ToDouble(tx_exit_size_sqft.Text) < Convert.ToDouble(Tx_Sqft.Text) Then
+                ElseIf Convert.ToDouble(tx_exit_size_sqft.Text) < Convert.ToDouble(Tx_Sqft.Text) AndAlso Convert.ToDouble(tx_exit_size_sqft.Text) >= 0 Then
                     Label_balance_sqft.Visible = True
                     Label_balance_voucher_no.Visible = True
                     tx_balance_voucher_no.Visible = True
@@ -97,8 +99,8 @@ Partial Public Class Form_warehouse_change
                     ' Saving fetches it again before posting.
                     tx_balance_voucher_no.Text = Class_center.LastIDforWarehousingNo() ' the voucher balance goes to the warhouse as entry to be deleted if the exit is posted
                     calculate()
-                ElseIf Convert.ToDouble(tx_exit_size_sqft.Text) > Convert.ToDouble(Tx_Sqft.Text) Then
-                    ' An exit larger than the stored size is reset to the full stored size.
+                ElseIf Convert.ToDouble(tx_exit_size_sqft.Text) > Convert.ToDouble(Tx_Sqft.Text) OrElse Convert.ToDouble(tx_exit_size_sqft.Text) < 0 Then
+                    ' An exit below zero or larger than the stored size is reset to the full stored size.
                     MsgBox("حجم بار حروجی نباید کمتر از صفر و یا بیشتر از حجم بار موجود در انبار باشد")
                     tx_exit_size_sqft.Text = Convert.ToDouble(Tx_Sqft.Text)
                     calculate()
@@ -316,7 +318,7 @@ Partial Public Class Form_warehouse_change
         Tx_type.Text = ""
         tx_qtystring.Text = ""
         tx_other_charges.Text = 0
-        tx_other_charges_desc.Text = 0
+        tx_other_charges_desc.Text = ""
     End Sub
 
     Private Sub GB_list_Enter(sender As Object, e As EventArgs) Handles GB_list.Enter
