@@ -69,9 +69,9 @@ Partial Public Class Form_warehouse_change
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles tx_oldID.TextChanged
-        ' CDbl throws on empty or non-numeric text. Values below 1, such as 0 or 0.5, hide the
+        ' Empty or non-numeric text, and values below 1 such as 0 or 0.5, hide the
         ' load button.
-        If CDbl(tx_oldID.Text) < 1 Then
+        If Not IsNumeric(tx_oldID.Text) OrElse CDbl(tx_oldID.Text) < 1 Then
             bt_search_load_old.Visible = False
         Else
             bt_search_load_old.Visible = True
@@ -90,7 +90,7 @@ Partial Public Class Form_warehouse_change
     End Sub
 
     Private Sub tx_NewID_TextChanged(sender As Object, e As EventArgs) Handles tx_NewID.TextChanged
-        If CDbl(tx_NewID.Text) < 1 Then
+        If Not IsNumeric(tx_NewID.Text) OrElse CDbl(tx_NewID.Text) < 1 Then
             bt_search_load_new.Visible = False
         Else
             bt_search_load_new.Visible = True
