@@ -21,7 +21,7 @@ Public Class Form_xml
 
             decr = clearText
         Catch ex As Exception
-            decr = ex.Message
+            decr = ""
         End Try
 
     End Function
@@ -152,7 +152,7 @@ Public Class Form_xml
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         SaveFileDialog1.DefaultExt = "xml"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Class_xml.Export_xml_server(enc(tx_server.Text), enc(tx_password.Text), enc(tx_user.Text), enc(tx_database.Text), SaveFileDialog1.FileName)
         MsgBox("Information of Server has been saved")
 
@@ -161,7 +161,7 @@ Public Class Form_xml
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         OpenFileDialog1.DefaultExt = "xml"
 
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim _file As String = OpenFileDialog1.FileName
         tx_server.Text = decr(Class_xml.Load_xml_server(_file))
 
