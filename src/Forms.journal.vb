@@ -13,6 +13,11 @@ Public Class Form_journal
         Me.Voucher_dtlsTableAdapter.Connection.Open()
     End Sub
 
+    Private Sub Form_journal_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.Voucher_hdrTableAdapter.Connection.Close()
+        Me.Voucher_dtlsTableAdapter.Connection.Close()
+    End Sub
+
     ''' <summary>
     ''' Starts a voucher. The base currency is preselected, and if its symbol is not in the list the
     ''' first currency is chosen. The currency list must not be empty, since setting SelectedIndex
