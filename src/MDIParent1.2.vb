@@ -351,13 +351,14 @@ Partial Public Class MDIParent1
 
     ''' <summary>
     ''' Opens the invoice report for the number typed in TextBox_Qprint. Int floors the converted
-    ''' value, so "12.7" opens invoice 12. Text that is not a number throws on conversion. And does
+    ''' value, so "12.7" opens invoice 12. Text that is not a number shows the not-found message. And does
     ''' not short-circuit, so the lookup runs even for zero or negative numbers, which the second
     ''' test then rejects.
     ''' </summary>
     Private Sub Button56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Qprint.Click
 
-        If Class_invoices.load_total_items_invoice(Int(TextBox_Qprint.Text)) > 0 And TextBox_Qprint.Text > 0 Then
+        Dim qprint As Double
+        If Double.TryParse(TextBox_Qprint.Text, qprint) AndAlso Class_invoices.load_total_items_invoice(Int(qprint)) > 0 And qprint > 0 Then
             ' The integer is stored back as text, so "12.7" becomes "12".
             Form_report_invoice.Tx_invoiceID.Text = Int(TextBox_Qprint.Text)
             Form_report_invoice.TextBox_voucherTypre.Text = Class_vouchers.VoucherType_invoice

@@ -53,6 +53,18 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub Quick_print_of_text_that_is_no_number_says_no_invoice_has_it()
+        TestDb.NewBook()
+        Using d As New Dialogs(), f As New MDIParent1()
+            f.Show()
+            f.GroupBox_simple.Visible = True        ' the EASY dashboard
+            f.TextBox_Qprint.Text = "abc"
+            f.Button_Qprint.PerformClick()
+            Assert.Contains("No invoice exists with number:abc", d.Texts)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Deleted_invoice_is_recovered_unless_a_live_invoice_has_its_number()
         TestDb.NewBook()
         Dim customer As Integer = Class_center.LastIDforAccounts()
