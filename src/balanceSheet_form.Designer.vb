@@ -98,7 +98,7 @@ Partial Class balanceSheet_form
         'TextBox_balance_Capital
         '
         Me.TextBox_balance_Capital.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TextBox_balance_Capital.Location = New System.Drawing.Point(64, 745)
+        Me.TextBox_balance_Capital.Location = New System.Drawing.Point(879, 479)
         Me.TextBox_balance_Capital.Name = "TextBox_balance_Capital"
         Me.TextBox_balance_Capital.Size = New System.Drawing.Size(100, 20)
         Me.TextBox_balance_Capital.TabIndex = 2
