@@ -40,6 +40,8 @@ Public Class balanceSheet_form
         ' earlier sums would carry into the new total.
         TextBox_balance_Assets.Text = 0
         TextBox_balance_Liabilities.Text = 0
+        TextBox_balance_Income.Text = 0
+        TextBox_balance_Expense.Text = 0
 
         ' Calculating Assets
         For i = 0 To Me.DataGridView_assets.Rows.Count() - 1
