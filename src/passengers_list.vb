@@ -6,6 +6,7 @@ Public Class passengers_list
         Me.PassengersTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection
         Me.PassengersTableAdapter.Connection.Open()
         Me.PassengersTableAdapter.Fill(Me.DataSet_visa.passengers)
+        Me.PassengersTableAdapter.Connection.Close()
 
     End Sub
 
@@ -15,7 +16,7 @@ Public Class passengers_list
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        If (e.ColumnIndex = Me.Column_select.Index()) Then
+        If (e.ColumnIndex = Me.Column_select.Index() AndAlso e.RowIndex >= 0) Then
             ' The hidden box keeps "0" unless a select button is clicked; callers read it after
             ' Close.
             Me.tx_selected_id.Text = Me.DataGridView1.Rows(e.RowIndex).Cells(Me.Id_Column.Name).Value
