@@ -25,6 +25,7 @@ Public Class z_server2
             ' ClearBeforeFill is set, so each click replaces the grid rows rather than adding to
             ' them.
             Me.BooksTableAdapter.Fill(Me.DataSet_books.books)
+            Me.BooksTableAdapter.Connection.Close()
 
         End If
 
@@ -39,5 +40,6 @@ Public Class z_server2
         Me.BooksTableAdapter.Connection.ConnectionString = tx_connection_string.Text.Trim
 
         Me.BooksTableAdapter.Connection.Open()
+        Me.BooksTableAdapter.Connection.Close()
     End Sub
 End Class
