@@ -3,7 +3,7 @@ Public Class z_sqlserver
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        Dim connection As New SqlConnection()
+        Using connection As New SqlConnection()
         connection.ConnectionString = tx_connection_string.Text.Trim()
 
 
@@ -17,6 +17,7 @@ Public Class z_sqlserver
             Label5.Text = "It is ok"
 
         End If
+        End Using
 
     End Sub
 
