@@ -1389,8 +1389,7 @@ Public Class Class_initial_accounts
                 "  [voucherid] [int] NULL" & _
                 ") "
 
-            ' id is the only Not NULL column. CurrencyRate is numeric(18, 0) here, so it
-            ' stores whole numbers only.
+            ' id is the only Not NULL column. CurrencyRate is numeric(18, 10) here as well.
             Case 39 ' voucher_hdr
                 sql = "CREATE TABLE [voucher_hdr](" & _
                 "  [id] [int] Not NULL," & _
@@ -1434,7 +1433,7 @@ Public Class Class_initial_accounts
                 "  [PrintFooter] [nvarchar](850) NULL," & _
                 "  [PrintHeader] [nvarchar](850) NULL," & _
                 "  [currencyID] [int] NULL," & _
-                "  [CurrencyRate] [numeric](18, 0) NULL," & _
+                "  [CurrencyRate] [numeric](18, 10) NULL," & _
                 "  [ReverseAccountID] [int] NULL," & _
                 "  [fdateofApproved] [nchar](10) NULL," & _
                 "  [DateofApproved] [date] NULL," & _
