@@ -74,8 +74,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -99,7 +101,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -118,8 +122,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -127,7 +133,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
     ''' <summary>
@@ -153,8 +161,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -168,7 +178,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -188,8 +200,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -201,7 +215,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -231,8 +247,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -264,7 +282,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -285,8 +305,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -296,7 +318,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -315,8 +339,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -326,7 +352,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -345,8 +373,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -356,7 +386,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -383,8 +415,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -406,7 +440,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -425,8 +461,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -436,7 +474,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -455,8 +495,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -466,7 +508,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -520,8 +564,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -539,7 +585,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -560,8 +608,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -571,7 +621,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -591,8 +643,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -602,7 +656,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
     ''' <summary>
@@ -622,8 +678,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -635,7 +693,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
     ''' <summary>
@@ -654,9 +714,11 @@ Partial Public Class Class_center
             Try
                 _conn2.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
 
+        Try
         With _command
             .Connection = _conn2
             .CommandType = CommandType.Text
@@ -693,7 +755,9 @@ Partial Public Class Class_center
 
         End With
 
+        Finally
         _conn2.Close()
+        End Try
         Return True
     End Function
 
@@ -709,8 +773,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -722,7 +788,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
     ''' <summary>
@@ -741,8 +809,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -759,7 +829,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -780,8 +852,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -801,7 +875,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -821,8 +897,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -832,7 +910,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
@@ -851,6 +931,7 @@ Partial Public Class Class_center
             Try
                 _conn2.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
         With _command
@@ -897,8 +978,10 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
+        Try
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text
@@ -923,7 +1006,9 @@ Partial Public Class Class_center
             .CommandText = _commandtext
             k = .ExecuteNonQuery <> 0
         End With
+        Finally
         _conn22.Close()
+        End Try
         Return k
     End Function
 
