@@ -14,13 +14,13 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        ' The connection is closed first so the loop always runs at least once. Open failures are
-        ' swallowed and retried with no delay or count, so the call does not return until the
-        ' server accepts a connection. Every method in this class opens its connection this way.
+        ' The connection is closed first so the loop always runs at least once. A failed Open is
+        ' passed on to the caller. Every method in this class opens its connection this way.
         Do While cn.State = ConnectionState.Closed
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -58,6 +58,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -91,6 +92,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -124,6 +126,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -157,6 +160,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -190,6 +194,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -225,6 +230,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -260,6 +266,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -294,6 +301,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -330,6 +338,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -366,6 +375,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -405,6 +415,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -444,6 +455,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -476,6 +488,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -508,6 +521,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -540,6 +554,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -591,6 +606,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -620,6 +636,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -646,6 +663,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -673,6 +691,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -707,6 +726,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
