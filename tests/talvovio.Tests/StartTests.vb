@@ -18,10 +18,16 @@ Public Class StartTests
 
     <Fact>
     Public Sub Form_CreateBook_creates_a_company_with_its_tables_and_seed_rows()
-        TestDb.NewBook()
+        Dim taken As String = TestDb.NewBook()
         Using d As New Dialogs(), f As New Form_CreateBook()
             f.Show()
             f.Tx_business.Text = "Second company"
+            ' A database name that is taken fails (createBook says why) and gives the button back for another name.
+            Dim fresh As String = f.Tx_dbname.Text
+            f.Tx_dbname.Text = taken
+            f.Bt_Create.PerformClick()
+            Assert.True(f.Bt_Create.Enabled)
+            f.Tx_dbname.Text = fresh
             f.Bt_Create.PerformClick()
             Assert.True(f.CheckBox_created.Checked)
             Assert.Contains("New company has been created", d.Texts)
@@ -127,6 +133,10 @@ Public Class StartTests
         Assert.False(Class_center.CheckDB_Exists(Class_center.ActiveDataBase()))
         Dim ex = Assert.Throws(Of SqlException)(Sub() TestDb.Scalar("select 1"))
         Assert.Equal(4060, ex.Number)
+        ' Form_Start runs the upgrade on the active book even when its database is missing: it ends and reports nothing.
+        Dim upgrade = Task.Run(Function() Class_alters.Update_tables01())
+        Assert.True(upgrade.Wait(30000))
+        Assert.False(upgrade.Result)
 
         Using d As New Dialogs(), f As New Form_selectBook()
             f.Show()
