@@ -92,11 +92,23 @@ Partial Public Class Form_salesRetrun
         search_invoices()
     End Sub
     Sub search_invoices()
-        ' Single quotes are doubled so the typed text cannot end the filter's string literal. An
-        ' empty box gives '%%', which matches every invoice number.
-        InvoiceheaderBindingSource.Filter = "invno like '%" & TX_search_invoice_no.Text.ToString().Trim().Replace("'", "''") & "%'"
+        ' Single quotes are doubled and brackets and wildcards are bracketed, so the typed text
+        ' matches as it is. An empty box gives '%%', which matches every invoice number.
+        InvoiceheaderBindingSource.Filter = "invno like '%" & EscapeLike(TX_search_invoice_no.Text.ToString().Trim()) & "%'"
 
     End Sub
+
+    Private Function EscapeLike(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each ch As Char In value
+            If ch = "["c OrElse ch = "]"c OrElse ch = "*"c OrElse ch = "%"c Then
+                sb.Append("[").Append(ch).Append("]")
+            Else
+                sb.Append(ch)
+            End If
+        Next
+        Return sb.ToString().Replace("'", "''")
+    End Function
 
     Private Sub TX_search_voucher_ID_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX_search_voucher_ID.TextChanged
 
