@@ -117,7 +117,7 @@ Partial Public Class Form_salesRetrun
         If Not IsNumeric(TX_search_voucher_ID.Text) OrElse TX_search_voucher_ID.Text = 0 Or IsDBNull(TX_search_voucher_ID.Text) Then
             InvoiceheaderBindingSource.Filter = ""
         Else
-            InvoiceheaderBindingSource.Filter = "id like " & TX_search_voucher_ID.Text.ToString()
+            InvoiceheaderBindingSource.Filter = "id = " & TX_search_voucher_ID.Text.ToString()
         End If
 
 
