@@ -149,7 +149,7 @@ Partial Public Class Form_salesRetrun
     Private Sub tx_buyerID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tx_buyerID.KeyPress
         If tx_buyerID.Text.Trim.Length = 0 Then tx_buyerID.Text = 0
         If e.KeyChar <> ChrW(Keys.Enter) Then Exit Sub
-        If tx_buyerID.Text = 0 Then
+        If IsNumeric(tx_buyerID.Text) AndAlso tx_buyerID.Text = 0 Then
             Form_buyer_list.CheckBox_selected.Checked = False
             Form_buyer_list.CheckBox_Customers.Checked = True
             Form_buyer_list.ShowDialog()
