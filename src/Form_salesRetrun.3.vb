@@ -64,6 +64,11 @@ Partial Public Class Form_salesRetrun
     End Sub
 
     Private Sub tx_discount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tx_discount.TextChanged
+        ' A cleared box counts as 0, so the total and the post can still read it.
+        If tx_discount.Text.Trim = "" Then
+            tx_discount.Text = 0
+            tx_discount.SelectAll()
+        End If
         calculate_total()
 
     End Sub
@@ -73,6 +78,10 @@ Partial Public Class Form_salesRetrun
     ''' also moves focus to the buyer box.
     ''' </summary>
     Private Sub Tx_extra_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx_extra.TextChanged
+        If Tx_extra.Text.Trim = "" Then
+            Tx_extra.Text = 0
+            Tx_extra.SelectAll()
+        End If
         calculate_total()
 
         If Not Tx_extra.Focused Then ComboBox_buyers.Focus()
