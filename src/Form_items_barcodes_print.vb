@@ -9,6 +9,7 @@ Public Class Form_items_barcodes_print
         Me.itemsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.itemsTableAdapter.Connection.Open()
         Me.itemsTableAdapter.Fill(Me.DataSet_items.items)
+        Me.itemsTableAdapter.Connection.Close()
 
 
         ' These defaults must be set before prepare() runs, because it parses the quantity text
