@@ -325,6 +325,7 @@ Partial Public Class Form_purchase_new01
         Me.Invoice_headerTableAdapter.ClearBeforeFill = True
 
         Me.Invoice_headerTableAdapter.FillOnlyPurchase(Me.DataSet_invoice.Invoice_header)
+        Me.Invoice_headerTableAdapter.Connection.Close()
 
         ' The list is ordered by date, and entries with the same date are ordered by id.
         InvoiceheaderBindingSource.Sort = "date, id"
