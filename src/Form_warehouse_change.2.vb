@@ -240,7 +240,7 @@ Partial Public Class Form_warehouse_change
 
 
     Private Sub DataGridView_list_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_list.CellContentClick
-        If e.ColumnIndex = Me.Column_select.Index() Then
+        If e.ColumnIndex = Me.Column_select.Index() AndAlso e.RowIndex >= 0 Then
             Tx_enter_voucherNo.Text = DataGridView_list.Rows(e.RowIndex).Cells(column_Id.Index).Value
             GB_list.Visible = False
             load()
@@ -480,7 +480,7 @@ Partial Public Class Form_warehouse_change
     End Sub
 
     Private Sub DataGridView_exits_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_exits.CellContentClick
-        If e.ColumnIndex = Me.Column_select_exits.Index() Then
+        If e.ColumnIndex = Me.Column_select_exits.Index() AndAlso e.RowIndex >= 0 Then
             Tx_enter_voucherNo.Text = DataGridView_exits.Rows(e.RowIndex).Cells(Id_exits_Column.Index).Value
             GroupBox_exits.Visible = False
             ' Exit details are read from the clicked grid row.
