@@ -226,7 +226,7 @@ Public Class Form_beginning_inventory
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        If e.ColumnIndex = Me.Column_add_to_label_print.Index Then
+        If e.ColumnIndex = Me.Column_add_to_label_print.Index AndAlso e.RowIndex >= 0 Then
             If MessageBox.Show("Are you sure to add this item to add print labels ?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
 
                 Dim ItemId, nbofprints As Integer
