@@ -19,7 +19,7 @@ Public Class Form_pos
     End Sub
 
     Private Sub BT_post_Click(sender As Object, e As EventArgs) Handles BT_post.Click
-        If Tx_pos_name.Text.Trim.Length > 0 AndAlso IsNumeric(Tx_bank_account_debit_pos.Text) AndAlso Tx_bank_account_debit_pos.Text > 0 Then
+        If Tx_pos_name.Text.Trim.Length > 0 AndAlso IsNumeric(Tx_pos_id.Text) AndAlso IsNumeric(Tx_bank_account_debit_pos.Text) AndAlso Tx_bank_account_debit_pos.Text > 0 Then
 
             If AddNewPOSDEVICE(Tx_pos_id.Text, Tx_pos_name.Text, Tx_bank_account_debit_pos.Text, Tx_bank_account_debit_pos_name.Text) = True Then
                 MsgBox("NEW POS device: " & Tx_pos_name.Text & " has been added")
