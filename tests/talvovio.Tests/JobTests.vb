@@ -146,6 +146,22 @@ Public Class JobTests
         End Using
     End Sub
 
+    ' Working the balance sheet out again sums each total afresh, income and expenses as well.
+    <Fact>
+    Public Sub Balance_sheet_worked_out_again_keeps_its_income_and_expense_totals()
+        TestDb.NewBook()
+        Assert.True(Class_center.AddAccounts(40100, "Service Income", 40, 2, 4, "", 0, False))
+        Dim vno As Integer = Class_center.LastIDforJournalEntry()
+        Assert.True(Class_vouchers.insertvouchersdetails(vno, 1, 70000, "Elevator monthly expense", "", 30D, 0, 1, 1, 0, "USD", vno, Today, 0, "", Class_vouchers.VoucherType_expense_payment, 30D, 0))
+        Assert.True(Class_vouchers.insertvouchersdetails(vno, 2, 40100, "Service Income", "", 0, 80D, 1, 1, 0, "USD", vno, Today, 0, "", Class_vouchers.VoucherType_Cash_Receive, 0, 80D))
+        Using d As New Dialogs(), f As New balanceSheet_form()
+            f.Show()
+            f.calculate()
+            Assert.Equal(-80D, CDec(f.TextBox_balance_Income.Text))
+            Assert.Equal(30D, CDec(f.TextBox_balance_Expense.Text))
+        End Using
+    End Sub
+
     ' The statement of a guest still in the hostel adds the nights not yet posted as a line of its own, once
     ' however often the statement is shown.
     <Fact>
