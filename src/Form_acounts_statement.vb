@@ -62,6 +62,9 @@ Public Class Form_acounts_statement
         Me.Text = ""
 
     End Sub
+    Private Sub Form_acounts_statement_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.Voucher_dtlsTableAdapter.Connection.Close()
+    End Sub
     Private Sub tx_CashID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tx_CashID.KeyPress
         If e.KeyChar = Chr(13) AndAlso CDbl(tx_CashID.Text) = 0 Then
         End If
