@@ -203,4 +203,7 @@ Public Class balanceSheet_form
         ' Shown fires after Load, so the connection is already set and open here.
         calculate()
     End Sub
+    Private Sub balanceSheet_form_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.AccountsTableAdapter.Connection.Close()
+    End Sub
 End Class
