@@ -219,8 +219,8 @@ Public Class Form_Test
             Dim LPhone As String = talvovio.Class_center.Gold_L_Phone1
             Dim Ltext1 As String = talvovio.Class_center.Gold_Text1
             Dim FDate As String = DataGridView1.Rows(e.RowIndex).Cells(FDate_Column.Index).Value.ToString.Trim.PadLeft(6, "0"c)
-            ' FDate holds six digits, e.g. 950715 prints as 95/07/15.
-            FDate = FDate.Substring(0, 2) & "/" & FDate.Substring(2, 2) & "/" & FDate.Substring(4, 2)
+            ' FDate holds six digits, e.g. 950715 prints as 95/07/15, unless the list tab already formatted it.
+            If Not FDate.Contains("/") Then FDate = FDate.Substring(0, 2) & "/" & FDate.Substring(2, 2) & "/" & FDate.Substring(4, 2)
             Dim Weight As String = FormatNumber(DataGridView1.Rows(e.RowIndex).Cells(MainWeight_column.Index).Value)
             Dim SampleWeight As String = FormatNumber(DataGridView1.Rows(e.RowIndex).Cells(SampleWeight_column.Index).Value)
             Dim pakat_no As String = DataGridView1.Rows(e.RowIndex).Cells(Testno_Column.Index).Value.ToString
