@@ -36,10 +36,12 @@ Public Class Form_Test
         Me.Gold_testsTableAdapter.Connection.ConnectionString = talvovio.Class_center.ActiveDBConnection
         Me.Gold_testsTableAdapter.Connection.Open()
         Me.Gold_testsTableAdapter.Fill(Me.DataSet_Gold.Gold_tests)
+        Me.Gold_testsTableAdapter.Connection.Close()
         Me.AccountsTableAdapter.Connection.Close()
         Me.AccountsTableAdapter.Connection.ConnectionString = talvovio.Class_center.ActiveDBConnection
         Me.AccountsTableAdapter.Connection.Open()
         Me.AccountsTableAdapter.FillByCustomers(Me.DataSet_accounts.accounts)
+        Me.AccountsTableAdapter.Connection.Close()
         ' The list is cleared first so a reload does not add each name twice.
         Tx_Customer.AutoCompleteCustomSource.Clear()
         For i As Integer = 0 To Me.DataSet_accounts.accounts.Count - 1
