@@ -68,7 +68,7 @@ Public Class Form_ExistingPassengers
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        If e.ColumnIndex = Checkout_column.Index Then
+        If e.ColumnIndex = Checkout_column.Index AndAlso e.RowIndex >= 0 Then
             ' Loads this row's passenger and bed into the booking form before showing it.
             Form_bookBed.CheckBox_RequestNew.Checked = False
             Form_bookBed.GroupBox_beds.Visible = False
