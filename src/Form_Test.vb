@@ -211,7 +211,7 @@ Public Class Form_Test
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        If e.ColumnIndex = print_column.Index Then
+        If e.ColumnIndex = print_column.Index AndAlso e.RowIndex >= 0 Then
             ' The record ID goes through TextBox1 of the print form. The parameters are set one by
             ' one before its load routine is called directly.
             Form_print_pakat.TextBox1.Text = DataGridView1.Rows(e.RowIndex).Cells(Id_Column.Index).Value
