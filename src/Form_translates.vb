@@ -121,7 +121,7 @@ Public Class Form_translates
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        If e.ColumnIndex = Column_select.Index Then
+        If e.ColumnIndex = Column_select.Index AndAlso e.RowIndex >= 0 Then
             TextBox_eng.Text = DataGridView1.Rows(e.RowIndex).Cells(Orgtexteng_Column.Index).Value
             If Class_center.findTranslate(TextBox_eng.Text, TextBox_farsi.Text, TextBox_german.Text, TextBox_france.Text, TextBox_arabic.Text, TextBox_indian.Text, TextBox_china.Text) = True Then
                 ' some data selected on form
