@@ -9,14 +9,13 @@ Partial Public Class Class_center
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        ' State 0 is ConnectionState.Closed. Each failed Open is swallowed and retried at once, so
-        ' the call does not return until the database accepts the connection. Every lookup below
-        ' opens its connection with this same loop.
+        ' State 0 is ConnectionState.Closed. A failed Open is passed on to the caller. Every lookup
+        ' below opens its connection with this same loop.
         Do While Conne.State = 0
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -131,7 +130,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -165,7 +164,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -201,7 +200,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -236,7 +235,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -273,7 +272,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -309,7 +308,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -344,7 +343,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -379,7 +378,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -414,7 +413,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -452,7 +451,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -496,7 +495,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -531,7 +530,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -565,7 +564,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -607,7 +606,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -645,7 +644,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
             Try
                 Conne.Open()
             Catch ex As Exception
-
+                Throw
             End Try
 
 
