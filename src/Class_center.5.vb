@@ -550,6 +550,7 @@ Partial Public Class Class_center
             Try
                 _conn2.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
         With _command
@@ -587,6 +588,7 @@ Partial Public Class Class_center
             Try
                 _conn2.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
         With _command
@@ -617,6 +619,7 @@ Partial Public Class Class_center
             Try
                 _conn22.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
         With _command
