@@ -281,6 +281,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
@@ -738,6 +739,7 @@ Partial Public Class Class_center
             Try
                 cn.Open()
             Catch ex As Exception
+                Throw
             End Try
         Loop
         Cmd.Connection = cn
