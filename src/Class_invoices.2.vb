@@ -86,6 +86,7 @@ Partial Public Class Class_invoices
             .Invoice_detailsTableAdapter.Connection.Open()
             .Invoice_detailsTableAdapter.ClearBeforeFill = True
             .Invoice_detailsTableAdapter.FillByVoucherType(.DataSet_invoice.invoice_details, _invid, Class_vouchers.VoucherType_purchase)
+            .Invoice_detailsTableAdapter.Connection.Close()
             .DataGridView1.Refresh()
         End With
     End Sub
