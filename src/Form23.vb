@@ -17,6 +17,10 @@ Public Class Form23
     End Sub
 
 
+    Private Sub Form23_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.voucher_dtlsTableAdapter.Connection.Close()
+    End Sub
+
     Private Sub ComboBox_buyers_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_buyers.SelectedIndexChanged
 
         ' A result of -1 or lower means no matching account; the previous statement then stays
