@@ -17,6 +17,8 @@ Public Class Form_PaidCash
         Else
             ComboBox_type.SelectedIndex = 0
         End If
+        Me.Voucher_hdrTableAdapter.Connection.Close()
+        Me.Voucher_dtlsTableAdapter.Connection.Close()
     End Sub
 
     Private Sub ComboBox_type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_type.SelectedIndexChanged
