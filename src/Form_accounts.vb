@@ -8,6 +8,7 @@ Public Class Form_accounts
         Me.AccountsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.AccountsTableAdapter.Connection.Open()
         loadTree()
+        Me.AccountsTableAdapter.Connection.Close()
     End Sub
 
     ''' <summary>
