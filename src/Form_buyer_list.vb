@@ -12,6 +12,7 @@ Public Class Form_buyer_list
         Me.ClientsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.ClientsTableAdapter.Connection.Open()
         Me.ClientsTableAdapter.Fill(Me.DataSet_Clients_new.clients)
+        Me.ClientsTableAdapter.Connection.Close()
         ' Sorted once the rows are in: Mono refuses a sort set while the form is being built.
         Me.ClientsBindingSource.Sort = "name"
         applyFilter()
