@@ -10,6 +10,7 @@ Partial Public Class Form_goods
         SerialsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Invoice_detailsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         ItemsTableAdapter.Fill(DataSet_items.items)
+        ItemsTableAdapter.Connection.Close()
         TabControl1.Visible = False
         BT_Save.Visible = False
         Bt_update.Visible = False
@@ -170,8 +171,8 @@ Partial Public Class Form_goods
     End Sub
 
     Private Sub Bt_update_Click(sender As Object, e As EventArgs) Handles Bt_update.Click
-        If Me.TX_itemID.Text = 0 Or TX_Name.Text.Trim.Length = 0 Or TX_Model.Text.Trim.Length = 0 Then
-            MessageBox.Show("Please enter name of item", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign, False)
+        If Me.TX_itemID.Text = 0 Or TX_Name.Text.Trim.Length = 0 Or (TX_Model.Text.Trim.Length = 0 And CheckBox_service.Checked = False) Then
+            MessageBox.Show(IIf(CheckBox_service.Checked, "Please enter Name of Service", "Please enter name and model of item"), "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign, False)
             TX_Name.Focus()
             Exit Sub
         ElseIf Not IsNumeric(Tx_PurchasePrice.Text) Then
@@ -204,7 +205,9 @@ Partial Public Class Form_goods
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
                 PictureBox_main.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-                PictureBox_main.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                Dim oldImage As System.Drawing.Image = PictureBox_main.BackgroundImage
+                PictureBox_main.BackgroundImage = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -212,7 +215,9 @@ Partial Public Class Form_goods
     End Sub
 
     Private Sub BT_Remove_Photo_Click(sender As Object, e As EventArgs) Handles BT_Remove_Photo.Click
+        Dim oldImage As System.Drawing.Image = PictureBox_main.BackgroundImage
         PictureBox_main.BackgroundImage = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
