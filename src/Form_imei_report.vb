@@ -8,6 +8,10 @@ Public Class Form_imei_report
         Me.SerialsTableAdapter.Connection.Open()
     End Sub
 
+    Private Sub Form_imei_report_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.SerialsTableAdapter.Connection.Close()
+    End Sub
+
     Shared Sub dosearch()
 
     End Sub
