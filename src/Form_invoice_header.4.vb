@@ -96,7 +96,9 @@ Partial Public Class Form_invoice_header
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
                 pb.BackgroundImageLayout = ImageLayout.Zoom
+                Dim oldImage As Image = pb.BackgroundImage
                 pb.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 Return True
             Catch ex As System.Exception
                 MsgBox(ex.Message)
@@ -110,7 +112,9 @@ Partial Public Class Form_invoice_header
     End Sub
 
     Private Sub Bt_RemoveLogo_Click(sender As Object, e As EventArgs) Handles Bt_RemoveLogo.Click
+        Dim oldImage As Image = PictureBox_Invoice_Header.BackgroundImage
         PictureBox_Invoice_Header.BackgroundImage = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
@@ -118,7 +122,9 @@ Partial Public Class Form_invoice_header
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Dim oldImage As Image = PictureBox_footerImage.BackgroundImage
         PictureBox_footerImage.BackgroundImage = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
