@@ -22,6 +22,7 @@ Public Class Form_labels_priceCodes
         Me.PricecodesTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.PricecodesTableAdapter.Connection.Open()
         loadQueue()
+        Me.PricecodesTableAdapter.Connection.Close()
     End Sub
 
     Sub loadQueue()
