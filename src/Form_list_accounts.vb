@@ -12,6 +12,7 @@ Public Class Form_list_accounts
         Me.AccountsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.AccountsTableAdapter.Connection.Open()
         fillAccounts()
+        Me.AccountsTableAdapter.Connection.Close()
         ' Sorted once the rows are in: Mono refuses a sort set while the form is being built.
         Me.AccountsBindingSource.Sort = "id"
         TextBox_filter.Focus()
