@@ -6,6 +6,7 @@ Public Class Form_passenger
         Me.PassengersTableAdapter.Connection.ConnectionString = ActiveDBConnection()
         Me.PassengersTableAdapter.Connection.Open()
         Me.PassengersTableAdapter.Fill(Me.DataSet_visa.passengers)
+        Me.PassengersTableAdapter.Connection.Close()
     End Sub
 
     Sub blNKER()
