@@ -102,6 +102,7 @@ Partial Public Class Form_purchase_new01
         ' Loads the detail rows stored under this voucher number for the purchase type, so the
         ' grid starts from whatever that voucher already holds.
         Invoice_detailsTableAdapter.FillByVoucherType(Me.DataSet_invoice.invoice_details, tx_voucherNo.Text, Class_vouchers.VoucherType_purchase)
+        Invoice_detailsTableAdapter.Connection.Close()
         ' Comparing the text with 0 converts it to a number, and non-numeric text throws. Both
         ' paths therefore end with 1.
         Try
@@ -127,7 +128,7 @@ Partial Public Class Form_purchase_new01
     Private Sub tx_buyerID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tx_buyerID.KeyPress
         ' Empty text becomes 0 so the numeric comparisons below do not throw on "".
         If tx_buyerID.Text.Trim.Length = 0 Then tx_buyerID.Text = 0
-        If e.KeyChar = ChrW(Keys.Enter) And tx_buyerID.Text = 0 Then
+        If e.KeyChar = ChrW(Keys.Enter) And IsNumeric(tx_buyerID.Text) AndAlso tx_buyerID.Text = 0 Then
             Form_supplier_list2.CheckBox_selected.Checked = False
             Form_supplier_list2.CheckBox_Customers.Checked = False
             Form_supplier_list2.CheckBox_Vendors.Checked = True
@@ -145,7 +146,7 @@ Partial Public Class Form_purchase_new01
 
         ' This also runs after a supplier was just picked above, e.g. code 25, so findbuyer fills
         ' that supplier's details and focus moves to the grid.
-        If e.KeyChar = ChrW(Keys.Enter) And tx_buyerID.Text > 0 Then
+        If e.KeyChar = ChrW(Keys.Enter) And (Not IsNumeric(tx_buyerID.Text) OrElse tx_buyerID.Text > 0) Then
             Dim s = tx_buyerID.Text
             ' TryParse overwrites this initial value.
             Dim C As Integer = 7
@@ -456,7 +457,7 @@ Partial Public Class Form_purchase_new01
     Sub RemoveBadRows()
         Try
             For i = DataGridView1.Rows.Count - 1 To 0 Step -1
-                If DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value = 0 Or IsDBNull(DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value) Or DataGridView1.Rows(i).Cells(Price_Column.Index).Value = 0 Or DataGridView1.Rows(i).Cells(Qty_Column.Index).Value = 0 Then
+                If IsDBNull(DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value) OrElse DataGridView1.Rows(i).Cells(ItemID_Column.Index).Value = 0 OrElse DataGridView1.Rows(i).Cells(Price_Column.Index).Value = 0 OrElse DataGridView1.Rows(i).Cells(Qty_Column.Index).Value = 0 Then
                     InvoicedetailsBindingSource.RemoveAt(i)
                 End If
             Next
