@@ -10,7 +10,7 @@ Partial Public Class Form_qutation
         End If
 
         ' The typed text goes into the filter expression unquoted.
-        InvoiceheaderBindingSource.Filter = "id like " + TX_search_voucher_ID.Text.ToString
+        InvoiceheaderBindingSource.Filter = "id = " + TX_search_voucher_ID.Text.ToString
 
     End Sub
 
