@@ -18,6 +18,7 @@ Public Class Form_report_vat
         subtotaler()
         Me.Invoice_headerTableAdapter.ClearBeforeFill = True
         Me.Invoice_headerTableAdapter.FillOnlyInvoices(Me.DataSet_invoice.Invoice_header)
+        Me.Invoice_headerTableAdapter.Connection.Close()
 
 
         ' Index of the last row; -1 when there are no invoices, which leaves the pickers at their
