@@ -11,9 +11,9 @@ Partial Public Class Form_sales
             ' forwards would skip the row after each removal.
             For cntrRemove As Integer = DataGridView1.Rows.Count - 1 To 0 Step -1
                 ' A line is dropped when its item ID is 0 or null, or its price or quantity is 0.
-                If (DataGridView1.Rows(cntrRemove).Cells(ItemID_Column.Index).Value = 0 Or
-                IsDBNull(DataGridView1.Rows(cntrRemove).Cells(ItemID_Column.Index).Value) Or
-                DataGridView1.Rows(cntrRemove).Cells(Price_Column.Index).Value = 0 Or
+                If (IsDBNull(DataGridView1.Rows(cntrRemove).Cells(ItemID_Column.Index).Value) OrElse
+                DataGridView1.Rows(cntrRemove).Cells(ItemID_Column.Index).Value = 0 OrElse
+                DataGridView1.Rows(cntrRemove).Cells(Price_Column.Index).Value = 0 OrElse
                 DataGridView1.Rows(cntrRemove).Cells(Qty_Column.Index).Value = 0) Then
                     ' Mono's grid drops only its own row and leaves the line behind it, so the line goes through the
                     ' binding source.
@@ -33,6 +33,7 @@ Partial Public Class Form_sales
         ' Makes the fill replace the invoice rows instead of appending to the rows already loaded.
         Invoice_headerTableAdapter.ClearBeforeFill = True
         Invoice_headerTableAdapter.FillOnlyInvoices(Me.DataSet_invoice.Invoice_header)
+        Invoice_headerTableAdapter.Connection.Close()
         ' Sorting by date puts the earliest invoice in row 0 and the latest in the last row, which
         ' the picker setup below relies on.
         Me.InvoiceheaderBindingSource.Sort = "date"
@@ -442,7 +443,7 @@ Partial Public Class Form_sales
 
         ' Filter replaces the whole expression, so the number, voucher and date searches never
         ' combine. The last one applied wins.
-        InvoiceheaderBindingSource.Filter = "id like " + TX_search_voucher_ID.Text.ToString
+        InvoiceheaderBindingSource.Filter = "id = " + TX_search_voucher_ID.Text.ToString
 
     End Sub
     Private Sub Label40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label40.Click
