@@ -262,6 +262,7 @@ Partial Public Class Form_salesRetrun
         Invoice_detailsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Invoice_detailsTableAdapter.Connection.Open()
         Invoice_detailsTableAdapter.FillByVoucherType(Me.DataSet_invoice.invoice_details, tx_voucherNo.Text, Class_vouchers.VoucherType_SalesReturn)
+        Invoice_detailsTableAdapter.Connection.Close()
         Tx_deliveryAddress.Text = ""
         Tx_Buyer_address.Text = ""
         Tx_Buyer_phone.Text = ""
@@ -281,6 +282,7 @@ Partial Public Class Form_salesRetrun
         Me.Invoice_headerTableAdapter.Connection.Open()
         Me.Invoice_headerTableAdapter.ClearBeforeFill = True
         Me.Invoice_headerTableAdapter.FillByVoucherType(Me.DataSet_invoice.Invoice_header, Class_vouchers.VoucherType_SalesReturn)
+        Me.Invoice_headerTableAdapter.Connection.Close()
         ' Sorted by date, then id, so returns on the same day keep their saved order.
         Me.InvoiceheaderBindingSource.Sort = "date, id"
 
