@@ -88,7 +88,9 @@ Public Class Form_ticket
         Dim dialog As New OpenFileDialog With {.Filter = "Images|*.jpg;*.jpeg;*.png;*.bmp;*.gif"}
         If dialog.ShowDialog() = DialogResult.OK Then
             PictureBox_passport.SizeMode = PictureBoxSizeMode.Zoom
+            Dim oldImage As Image = PictureBox_passport.Image
             PictureBox_passport.Image = Image.FromFile(dialog.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 End Class
