@@ -19,6 +19,7 @@ Partial Public Class Form_warehouse_report
         Next
         DateTimePicker1.Value = Today
         Button1_Click(sender, e)
+        WarehouseTableAdapter.Connection.Close()
     End Sub
 
     ' Days, rent and running total of every listed cargo row up to the date of DateTimePicker1,
