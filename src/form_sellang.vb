@@ -6,6 +6,7 @@ Public Class form_sellang
         Me.LangsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.LangsTableAdapter.Connection.Open()
         Me.LangsTableAdapter.Fill(Me.DataSet_langs.langs)
+        Me.LangsTableAdapter.Connection.Close()
     End Sub
 
 End Class
