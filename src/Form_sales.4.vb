@@ -410,7 +410,7 @@ Partial Public Class Form_sales
             Tx_extra.Text = 0
         End If
         calculate_total()
-        ComboBox_buyers.Focus()
+        If Not Tx_extra.Focused Then ComboBox_buyers.Focus()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
