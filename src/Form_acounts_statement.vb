@@ -503,7 +503,7 @@ Public Class Form_acounts_statement
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        If e.ColumnIndex = _column_seeVoucher.Index Then
+        If e.ColumnIndex = _column_seeVoucher.Index AndAlso e.RowIndex >= 0 Then
             Dim voucher2edit As Integer = DataGridView1.Rows(e.RowIndex).Cells(_column_VoucherID.Name).Value
             Dim voucher_type As Integer = DataGridView1.Rows(e.RowIndex).Cells(_column_vouchertype.Name).Value
 

@@ -111,7 +111,7 @@ Public Class Form_users
     End Sub
 
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
-        If e.ColumnIndex = Column_delete.Index Then
+        If e.ColumnIndex = Column_delete.Index AndAlso e.RowIndex >= 0 Then
 
             Dim UserId As Integer = Me.DataGridView2.Rows(e.RowIndex).Cells(Column_ID.Index).Value
             Dim UserName As String = Me.DataGridView2.Rows(e.RowIndex).Cells(UserName_Column.Index).Value

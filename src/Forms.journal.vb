@@ -188,7 +188,7 @@ Public Class Form_journal
     ''' RefID column.
     ''' </summary>
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
-        If e.ColumnIndex = _column_Select.Index Then
+        If e.ColumnIndex = _column_Select.Index AndAlso e.RowIndex >= 0 Then
             tx_voucher_system_id.Text = DataGridView2.Rows(e.RowIndex).Cells(_column_hdr_journalNo.Name).Value
             tx_voucherID.Text = DataGridView2.Rows(e.RowIndex).Cells(_column_hdr_RefID.Name).Value
             DateTimePicker1.Value = DataGridView2.Rows(e.RowIndex).Cells(_column_hdr_date.Name).Value
