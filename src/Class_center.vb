@@ -1036,4 +1036,17 @@ Partial Public Class Class_center
             If TypeOf c Is GroupBox OrElse TypeOf c Is Panel OrElse TypeOf c Is ContainerControl Then DrawChildren(g, c, at)
         Next
     End Sub
+    ''' <summary>The text for a DataView LIKE filter's string literal: quotes doubled, brackets and wildcards
+    ''' bracketed, so the typed text matches as it is.</summary>
+    Public Shared Function EscapeLike(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each ch As Char In value
+            If ch = "["c OrElse ch = "]"c OrElse ch = "*"c OrElse ch = "%"c Then
+                sb.Append("[").Append(ch).Append("]")
+            Else
+                sb.Append(ch)
+            End If
+        Next
+        Return sb.ToString().Replace("'", "''")
+    End Function
 End Class

@@ -126,9 +126,9 @@ Partial Class Form_purchase_new01
     End Sub
 
     Sub search_invoices()
-        ' Single quotes are doubled so the typed text stays one string literal in the filter
-        ' expression. An empty box gives '%%', which matches every invoice with a number.
-        InvoiceheaderBindingSource.Filter = "invno like '%" + TX_search_invoice_no.Text.ToString.Trim.Replace("'", "''") + "%'"
+        ' EscapeLike keeps the typed text one string literal in the filter expression that matches
+        ' as it is. An empty box gives '%%', which matches every invoice with a number.
+        InvoiceheaderBindingSource.Filter = "invno like '%" + EscapeLike(TX_search_invoice_no.Text.ToString.Trim) + "%'"
     End Sub
 
     Private Sub TX_search_voucher_ID_TextChanged(sender As Object, e As EventArgs) Handles TX_search_voucher_ID.TextChanged

@@ -592,18 +592,6 @@ Partial Public Class Form_qutation
 
     End Sub
 
-    Private Function EscapeLike(value As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each ch As Char In value
-            If ch = "["c OrElse ch = "]"c OrElse ch = "*"c OrElse ch = "%"c Then
-                sb.Append("[").Append(ch).Append("]")
-            Else
-                sb.Append(ch)
-            End If
-        Next
-        Return sb.ToString().Replace("'", "''")
-    End Function
-
     Private Function AmountOrZero(text As String) As Decimal
         If text.Trim = "" Then
             Return 0

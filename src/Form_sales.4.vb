@@ -426,10 +426,10 @@ Partial Public Class Form_sales
         search_invoices()
     End Sub
     Sub search_invoices()
-        ' Single quotes are doubled so the text stays inside the filter's string literal. This
+        ' EscapeLike keeps the text inside the filter's string literal, matching as it is. This
         ' matches any invoice number containing the text.
         InvoiceheaderBindingSource.Filter =
-            "invno like '%" + TX_search_invoice_no.Text.ToString.Trim.Replace("'", "''") + "%'"
+            "invno like '%" + EscapeLike(TX_search_invoice_no.Text.ToString.Trim) + "%'"
     End Sub
 
 

@@ -107,18 +107,6 @@ Partial Public Class Form_salesRetrun
 
     End Sub
 
-    Private Function EscapeLike(value As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each ch As Char In value
-            If ch = "["c OrElse ch = "]"c OrElse ch = "*"c OrElse ch = "%"c Then
-                sb.Append("[").Append(ch).Append("]")
-            Else
-                sb.Append(ch)
-            End If
-        Next
-        Return sb.ToString().Replace("'", "''")
-    End Function
-
     Private Sub TX_search_voucher_ID_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX_search_voucher_ID.TextChanged
 
         ' OrElse keeps the comparison with 0 from running on non-numeric text. Non-numeric or zero
