@@ -527,6 +527,7 @@ Partial Public Class Form_qutation
                     Else
                         MessageBox.Show("Please select a client", "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign, False)
                         ComboBox_buyers.Focus()
+                        Exit Sub
                     End If
                 Else
 

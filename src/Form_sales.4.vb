@@ -351,6 +351,7 @@ Partial Public Class Form_sales
                         MessageBox.Show("Please select a client", "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1,
                         MessageBoxOptions.RightAlign, False)
                         ComboBox_buyers.Focus()
+                        Exit Sub
                     End If
 
                 Else

@@ -34,6 +34,7 @@ Partial Public Class Form_salesRetrun
                         MessageBox.Show("Please select a client", "", MessageBoxButtons.OK, MessageBoxIcon.Error, _
                 MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign, False)
                         ComboBox_buyers.Focus()
+                        Exit Sub
                     End If
                 Else
                     'save a new buyer 
@@ -43,8 +44,8 @@ Partial Public Class Form_salesRetrun
                     AddAccounts(tx_buyerID.Text, ComboBox_buyers.Text.Trim(), 11000, 2, 1, "", Class_vouchers.Type_details_account_customer, False)
                 End If
             End If
-            ' Runs on every path, so focus always ends in the phone box, even after
-            ' SelectNextControl or the error message.
+            ' Runs on every path but the error message, so focus ends in the phone box, even after
+            ' SelectNextControl.
             Tx_Buyer_phone.Focus()
         End If
 
