@@ -25,8 +25,8 @@ Public Class Form_print_pakat
 
         Dim width = 21
         Dim height = 15
-        ' PaperSize is in hundredths of an inch: 21*100/2.53 ≈ 830 wide, 15*100/2.53 ≈ 593 high.
-        Pagesetup.PaperSize = New PaperSize("A5", CInt(width * 100 / 2.53), CInt(height * 100 / 2.53))
+        ' PaperSize is in hundredths of an inch: 21*100/2.54 ≈ 827 wide, 15*100/2.54 ≈ 591 high.
+        Pagesetup.PaperSize = New PaperSize("A5", CInt(width * 100 / 2.54), CInt(height * 100 / 2.54))
         Pagesetup.Margins.Left = 0
         Pagesetup.Margins.Right = 0
         Pagesetup.Margins.Top = 0
