@@ -20,6 +20,7 @@ Public Class Form_list_goods
         ItemsTableAdapter.Connection.Open()
 
         ItemsTableAdapter.Fill(DataSet_items.items)
+        ItemsTableAdapter.Connection.Close()
         TextBox_filter_name.Focus()
     End Sub
 

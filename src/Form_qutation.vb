@@ -58,6 +58,7 @@ Partial Public Class Form_qutation
             Invoice_detailsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection
             Invoice_detailsTableAdapter.Connection.Open()
             Invoice_detailsTableAdapter.FillByInvoiceID(Me.DataSet_invoice.invoice_details, CInt(tx_voucherNo.Text))
+            Invoice_detailsTableAdapter.Connection.Close()
             tx_salesperson_id.Text = CInt(1)
             Tx_deliveryAddress.Text = ""
             Tx_Buyer_address.Text = ""

@@ -130,6 +130,7 @@ Partial Public Class Form_sales
         Me.Invoice_headerTableAdapter.Connection.Open()
         Me.Invoice_headerTableAdapter.ClearBeforeFill = True
         Me.Invoice_headerTableAdapter.FillOnlyInvoices(Me.DataSet_invoice.Invoice_header)
+        Me.Invoice_headerTableAdapter.Connection.Close()
 
         ' Sorting by id makes the repost run in invoice id order.
         InvoiceheaderBindingSource.Sort = "id"
@@ -515,6 +516,7 @@ Partial Public Class Form_sales
         Me.Invoice_detailsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.Invoice_detailsTableAdapter.Connection.Open()
         Me.Invoice_detailsTableAdapter.FillByVoucherType(Me.DataSet_invoice.invoice_details, tx_voucherNo.Text, Class_vouchers.VoucherType_invoice)
+        Me.Invoice_detailsTableAdapter.Connection.Close()
 
         Try
             ' Comparing non-numeric text to 0 throws, so the catch gives the same default

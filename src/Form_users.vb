@@ -67,6 +67,8 @@ Public Class Form_users
         Me.BranchTableAdapter.Connection.Open()
 
         loadData()
+        Me.UsersTableAdapter.Connection.Close()
+        Me.BranchTableAdapter.Connection.Close()
     End Sub
 
     Sub loadData()
