@@ -15,9 +15,7 @@ Public Class Form_images
         ImagesTableAdapter.Connection.Close()
         ImagesTableAdapter.Connection.ConnectionString = ActiveDBConnection()
         ImagesTableAdapter.Connection.Open()
-        ' The Text is converted to a number for this comparison, so non-numeric text throws here.
-        ' TextChanged guards this with IsNumeric first.
-        If TextBox_invoiceID.Text > 0 Then
+        If IsNumeric(TextBox_invoiceID.Text) AndAlso TextBox_invoiceID.Text > 0 Then
             Button_add.Text = "+ Add new image to Voucher ID:" + TextBox_invoiceID.Text.ToString
             ImagesTableAdapter.FillByVoucherID(DataSet_image.images, CInt(TextBox_invoiceID.Text), CInt(TextBox_vtype.Text))
             DataGridView1.Refresh()
