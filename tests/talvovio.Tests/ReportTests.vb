@@ -163,6 +163,41 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub An_invoice_printed_from_its_print_button_comes_out_on_the_paper_set_in_the_form()
+        TestDb.NewBook()
+        Dim id As Integer = PostVoucher(Class_vouchers.VoucherType_invoice, NewCustomer("Acme Trading"), "Acme Trading", NewItem("Phone", 100), 1, 100)
+        ' The CUPS PDF printer writes each job to ~/PDF.
+        Dim dir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before As New HashSet(Of String)(If(Directory.Exists(dir), Directory.GetFiles(dir), {}))
+        Dim paper As Drawing.Printing.PaperSize
+        Using f As New Form_report_invoice()
+            f.Tx_invoiceID.Text = id
+            f.TextBox_voucherTypre.Text = Class_vouchers.VoucherType_invoice
+            f.Show()
+            f.CheckBox_preview.Checked = False
+            f.Button1.PerformClick()
+            paper = f.PrintDocument1.DefaultPageSettings.PaperSize
+        End Using
+        Dim info As String = ""
+        Dim until As Date = Now.AddSeconds(30)
+        While Not info.Contains("Page size") AndAlso Now < until
+            Threading.Thread.Sleep(300)
+            Dim pdf As String = If(Directory.Exists(dir), Directory.GetFiles(dir).FirstOrDefault(Function(x) Not before.Contains(x)), Nothing)
+            If pdf IsNot Nothing Then
+                Using p = Process.Start(New ProcessStartInfo("pdfinfo", """" & pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    info = p.StandardOutput.ReadToEnd()
+                    p.WaitForExit()
+                End Using
+            End If
+        End While
+        Dim size = System.Text.RegularExpressions.Regex.Match(info, "Page size:\s+([\d.]+) x ([\d.]+)")
+        Assert.True(size.Success, info)
+        ' Points from hundredths of an inch.
+        Assert.InRange(Val(size.Groups(1).Value), paper.Width * 0.72 - 1.5, paper.Width * 0.72 + 1.5)
+        Assert.InRange(Val(size.Groups(2).Value), paper.Height * 0.72 - 1.5, paper.Height * 0.72 + 1.5)
+    End Sub
+
+    <Fact>
     Public Sub A_sales_return_prints_with_its_own_rows()
         TestDb.NewBook()
         Dim customer As Integer = NewCustomer("Acme Trading")
