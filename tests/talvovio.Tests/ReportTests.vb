@@ -20,7 +20,7 @@ Public Class ReportTests
 
     ''' <summary>Saves a voucher of type vtype (on credit) for the customer with lines (item, qty, price) as the document forms do.</summary>
     Private Shared Function PostVoucher(vtype As Integer, customer As Integer, name As String, ParamArray lines() As Decimal) As Integer
-        Dim id As Integer = CInt(Class_center.LastIDforJournalEntry())
+        Dim id As Integer = Class_center.LastIDforJournalEntry()
         Dim total As Decimal = 0
         For i As Integer = 0 To lines.Length - 1 Step 3
             Assert.True(Class_invoices.PostNewInvoice_rows(Today, id, vtype, id, i \ 3 + 1, CInt(lines(i)), lines(i + 1), lines(i + 2), Class_center.ItemID_to_name(CInt(lines(i))),
@@ -220,7 +220,7 @@ Public Class ReportTests
         Dim customer As Integer = NewCustomer("Acme Trading")
         Dim other As Integer = NewCustomer("Other Co")
         For Each c In {customer, customer, other}
-            Dim no As Integer = CInt(Class_center.LastIDforWarehousingNo())
+            Dim no As Integer = Class_center.LastIDforWarehousingNo()
             Assert.True(Class_center.PostNewWarehouse(no, c, "CONT" & no, 1, 10, Today.AddDays(-3), Now, 2, 0, 0, 0, "Boxes", Today, "", 1, "A1", 1, "admin", "", 0, 0,
                                                       False, False, True, False, 20, 0, 0, "", "", 0, "", 0))
         Next
@@ -245,7 +245,7 @@ Public Class ReportTests
     Public Sub Statement_of_account_exports_to_PDF_with_its_rows()
         TestDb.NewBook()
         Dim customer As Integer = NewCustomer("Acme Trading")
-        Dim vno As Integer = CInt(Class_center.LastIDforJournalEntry())
+        Dim vno As Integer = Class_center.LastIDforJournalEntry()
         Assert.True(Class_vouchers.insertvouchersdetails(1, 1, customer, "Acme Trading", "Invoice 7", 115D, 0, 1, 1, 1, "", vno, Today, 0, "", Class_vouchers.VoucherType_invoice, 115D, 0))
         Assert.True(Class_vouchers.insertvouchersdetails(1, 2, customer, "Acme Trading", "Paid in cash", 0, 40D, 1, 1, 1, "", vno + 1, Today, 0, "", Class_vouchers.VoucherType_Cash_Receive, 0, 40D))
         Dim file As String = TempFile("soa.pdf")
