@@ -280,7 +280,7 @@ Namespace Microsoft.Reporting.WinForms
             Dim rects As New List(Of Rectangle)
             Dim open As New Dictionary(Of Long, Integer)
             For y = 0 To h
-                Dim now As New Dictionary(Of Long, Integer)
+                Dim rowRuns As New Dictionary(Of Long, Integer)
                 Dim x = 0
                 Do While y < h AndAlso x < w
                     If (px(y * w + x) And &HFF) < 128 Then
@@ -296,12 +296,12 @@ Namespace Microsoft.Reporting.WinForms
                             idx = rects.Count
                             rects.Add(New Rectangle(x0, y, x - x0, 1))
                         End If
-                        now(key) = idx
+                        rowRuns(key) = idx
                     Else
                         x += 1
                     End If
                 Loop
-                open = now
+                open = rowRuns
             Next
             Using ms As New MemoryStream(), bw As New BinaryWriter(ms)
                 Dim polySize = 8 + 16 + 8 + rects.Count * 4 + rects.Count * 16

@@ -113,8 +113,8 @@ Namespace Microsoft.Reporting.WinForms
         End Sub
 
         Friend Sub ShowReport()
-            Dim w = LocalReport.PageSizePt()
-            _lines = LocalReport.Lines(LocalReport.CharsPerLine(w.Width))
+            Dim pageSize = LocalReport.PageSizePt()
+            _lines = LocalReport.Lines(LocalReport.CharsPerLine(pageSize.Width))
             Dim longest = 0
             For Each l In _lines
                 longest = Math.Max(longest, l.Length)
