@@ -187,8 +187,7 @@ Namespace Microsoft.Office.Interop.Excel
                 Return New Range(_ws, r, c, r, c, 0)
             End Get
             Set(value As Object)
-                Dim cell = DirectCast(Item(RowIndex, ColumnIndex), Range)
-                cell.Value = value
+                DirectCast(Item(RowIndex, ColumnIndex), Range).Value = value
             End Set
         End Property
 
