@@ -14,8 +14,8 @@ Public Module TdsNtlm
     Private Const NEGOTIATE_TARGET_INFO As UInteger = &H800000UI
     Private Const NEGOTIATE_VERSION As UInteger = &H2000000UI
     ' flags the server may grant when the client asks for them
-    Private Const GRANTABLE As UInteger = &H1UI Or &H4UI Or &H10UI Or &H20UI Or &H200UI Or &H8000UI Or &H80000UI Or
-        &H100000UI Or &H2000000UI Or &H20000000UI Or &H40000000UI Or &H80000000UI
+    Private Const GRANTABLE As UInteger = NEGOTIATE_UNICODE Or REQUEST_TARGET Or &H10UI Or &H20UI Or NEGOTIATE_NTLM Or &H8000UI Or &H80000UI Or
+        &H100000UI Or NEGOTIATE_VERSION Or &H20000000UI Or &H40000000UI Or &H80000000UI
 
     ''' <summary>Offset of "NTLMSSP\0" in a token, -1 if none.</summary>
     Public Function FindNtlm(token As Byte()) As Integer
