@@ -89,7 +89,7 @@ Public Module TdsRpc
                                 Case Else : p.Value = BitConverter.ToInt64(b, 0)
                             End Select
                         Case &H68 : p.Value = b(0) <> 0
-                        Case &H6D : p.Value = If(len = 4, CDbl(BitConverter.ToSingle(b, 0)), BitConverter.ToDouble(b, 0))
+                        Case &H6D : p.Value = If(len = 4, BitConverter.ToSingle(b, 0), BitConverter.ToDouble(b, 0))
                         Case &H6E : p.Value = Money(b)
                         Case &H6F : p.Value = DateTimeOf(b)
                         Case &H24 : p.Value = New Guid(b)

@@ -292,7 +292,7 @@ Public Class TdsConnection
                     Next
                     pending = {DONE_COUNT, CMD_SELECT, CLng(res.Rows.Count)}
                 Case ResultKind.RowCount
-                    pending = {CLng(DONE_COUNT), CMD_DML, Math.Max(0L, res.RowCount)}
+                    pending = {DONE_COUNT, CMD_DML, Math.Max(0L, res.RowCount)}
                 Case ResultKind.Error
                     WriteError(w, res.ErrorNumber, res.State, res.Severity, res.ErrorMessage)
                     If res.Severity >= 11 Then
