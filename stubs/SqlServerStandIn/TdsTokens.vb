@@ -219,8 +219,7 @@ Public Module TdsTokens
     Public Sub WriteRow(w As TdsWriter, cols As List(Of SqlColumn), row As Object())
         w.Byte(&HD1)
         For i = 0 To cols.Count - 1
-            Dim v As Object = If(i < row.Length, row(i), DBNull.Value)
-            WriteValue(w, cols(i), v)
+            WriteValue(w, cols(i), If(i < row.Length, row(i), DBNull.Value))
         Next
     End Sub
 

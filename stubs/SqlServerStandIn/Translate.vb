@@ -48,9 +48,8 @@ Friend Class Translator
 
     Public Function Param(value As Object) As String
         Dim name = "@_p" & Params.Count
-        Dim v = value
-        If v Is Nothing Then v = DBNull.Value
-        Params.Add(New MySqlParameter(name, v))
+        If value Is Nothing Then value = DBNull.Value
+        Params.Add(New MySqlParameter(name, value))
         Return name
     End Function
 
@@ -694,8 +693,7 @@ Friend Class Translator
                 Case TypeOf q Is QuerySpecification
                     Return Spec(DirectCast(q, QuerySpecification), top)
                 Case TypeOf q Is QueryParenthesisExpression
-                    Dim inner = "(" & Query(DirectCast(q, QueryParenthesisExpression).QueryExpression, top) & ")"
-                    Return inner & Tail(q)
+                    Return "(" & Query(DirectCast(q, QueryParenthesisExpression).QueryExpression, top) & ")" & Tail(q)
                 Case TypeOf q Is BinaryQueryExpression
                     Dim b = DirectCast(q, BinaryQueryExpression)
                     Dim op As String
