@@ -959,7 +959,7 @@ Friend Class Translator
                 If a.Column IsNot Nothing Then
                     sets.Add(Column(a.Column) & " = " & value)
                 Else
-                    ' SET @v = expr without a column: keep it in a no-op assignment of the first column set, or fail
+                    ' SET @v = expr without a column: not supported
                     Throw Unsupported(sc)
                 End If
             Next
