@@ -107,7 +107,7 @@ Public Module TdsTokens
         Return c.Length < 0 OrElse c.Length > 8000
     End Function
 
-    Private Function TypeOf_(c As SqlColumn) As String
+    Private Function SqlTypeOf(c As SqlColumn) As String
         Return If(c.SqlType, "nvarchar").ToLowerInvariant().Trim()
     End Function
 
@@ -147,14 +147,14 @@ Public Module TdsTokens
                 w.BVarChar(c.Name)
                 Continue For
             End If
-            Select Case TypeOf_(c)
+            Select Case SqlTypeOf(c)
                 Case "int" : w.Byte(&H26) : w.Byte(4)
                 Case "bigint" : w.Byte(&H26) : w.Byte(8)
                 Case "smallint" : w.Byte(&H26) : w.Byte(2)
                 Case "tinyint" : w.Byte(&H26) : w.Byte(1)
                 Case "bit" : w.Byte(&H68) : w.Byte(1)
                 Case "decimal", "numeric"
-                    w.Byte(If(TypeOf_(c) = "numeric", &H6C, &H6A))
+                    w.Byte(If(SqlTypeOf(c) = "numeric", &H6C, &H6A))
                     w.Byte(DecimalBytes(Prec(c)))
                     w.Byte(Prec(c))
                     w.Byte(c.Scale)
@@ -173,7 +173,7 @@ Public Module TdsTokens
                 Case "char" : w.Byte(&HAF) : w.UShort(Math.Min(charLen, 8000)) : w.Bytes(Collation)
                 Case "varchar", "text"
                     w.Byte(&HA7)
-                    w.UShort(If(IsMax(c) OrElse TypeOf_(c) = "text", &HFFFF, If(c.Length = 0, 8000, charLen)))
+                    w.UShort(If(IsMax(c) OrElse SqlTypeOf(c) = "text", &HFFFF, If(c.Length = 0, 8000, charLen)))
                     w.Bytes(Collation)
                 Case "binary" : w.Byte(&HAD) : w.UShort(Math.Min(charLen, 8000))
                 Case "varbinary", "timestamp", "rowversion"
@@ -185,7 +185,7 @@ Public Module TdsTokens
                     w.Byte(0)                                 ' table name: no parts
                 Case Else ' nvarchar, ntext and anything else as text
                     w.Byte(&HE7)
-                    If TypeOf_(c) = "nvarchar" AndAlso Not IsMax(c) AndAlso c.Length <= 4000 Then
+                    If SqlTypeOf(c) = "nvarchar" AndAlso Not IsMax(c) AndAlso c.Length <= 4000 Then
                         w.UShort(If(c.Length = 0, 8000, charLen * 2))
                     Else
                         w.UShort(&HFFFF)
@@ -199,7 +199,7 @@ Public Module TdsTokens
     ''' <summary>The fixed-length type SQL Server sends for a NOT NULL column of these types (no length bytes), else 0.</summary>
     Private Function FixedTypeOf(c As SqlColumn) As Integer
         If c.Nullable Then Return 0
-        Select Case TypeOf_(c)
+        Select Case SqlTypeOf(c)
             Case "int" : Return &H38
             Case "bigint" : Return &H7F
             Case "smallint" : Return &H34
@@ -232,9 +232,9 @@ Public Module TdsTokens
         Dim bare = FixedTypeOf(c) <> 0
         If null AndAlso bare Then   ' a fixed-length type has no NULL: send its zero
             null = False
-            v = If(TypeOf_(c).EndsWith("datetime"), CObj(New DateTime(1900, 1, 1)), CObj(0))
+            v = If(SqlTypeOf(c).EndsWith("datetime"), CObj(New DateTime(1900, 1, 1)), CObj(0))
         End If
-        Select Case TypeOf_(c)
+        Select Case SqlTypeOf(c)
             Case "int" : WriteFixed(w, null, bare, Function() BitConverter.GetBytes(Convert.ToInt32(v)))
             Case "bigint" : WriteFixed(w, null, bare, Function() BitConverter.GetBytes(Convert.ToInt64(v)))
             Case "smallint" : WriteFixed(w, null, bare, Function() BitConverter.GetBytes(Convert.ToInt16(v)))
@@ -265,7 +265,7 @@ Public Module TdsTokens
             Case "char"
                 If null Then w.UShort(&HFFFF) Else WriteUShortBytes(w, Ansi.GetBytes(PadTo(ToText(v), c.Length)))
             Case "varchar", "text"
-                If IsMax(c) OrElse TypeOf_(c) = "text" Then
+                If IsMax(c) OrElse SqlTypeOf(c) = "text" Then
                     WritePlp(w, If(null, Nothing, Ansi.GetBytes(ToText(v))))
                 ElseIf null Then
                     w.UShort(&HFFFF)
@@ -300,7 +300,7 @@ Public Module TdsTokens
                     w.Bytes(b)
                 End If
             Case Else
-                If TypeOf_(c) = "nvarchar" AndAlso Not IsMax(c) AndAlso c.Length <= 4000 Then
+                If SqlTypeOf(c) = "nvarchar" AndAlso Not IsMax(c) AndAlso c.Length <= 4000 Then
                     If null Then w.UShort(&HFFFF) Else WriteUShortBytes(w, Encoding.Unicode.GetBytes(ToText(v)))
                 Else
                     WritePlp(w, If(null, Nothing, Encoding.Unicode.GetBytes(ToText(v))))
