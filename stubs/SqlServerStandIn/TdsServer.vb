@@ -353,7 +353,7 @@ Public Class TdsConnection
             WriteResults(w, results, TOKEN_DONEINPROC, pending, hadError)
             If pending IsNot Nothing Then WriteDone(w, TOKEN_DONEINPROC, CInt(pending(0)) Or DONE_MORE, CInt(pending(1)), pending(2))
             WriteReturnStatus(w, 0)
-            WriteDone(w, TOKEN_DONEPROC, If(i < calls.Count - 1, DONE_MORE, 0) Or If(hadError, DONE_ERROR, 0), &HE0, 0)
+            WriteDone(w, TOKEN_DONEPROC, If(i < calls.Count - 1, DONE_MORE, DONE_FINAL) Or If(hadError, DONE_ERROR, 0), &HE0, 0)
         Next
         Send(w)
     End Sub
