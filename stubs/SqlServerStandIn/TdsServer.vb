@@ -204,11 +204,11 @@ Public Class TdsConnection
             Dim token(cbSspi - 1) As Byte
             Array.Copy(body, ibSspi, token, 0, cbSspi)
             Dim challenge = TdsNtlm.ChallengeFor(token)
-            Dim w0 As New TdsWriter()
-            w0.Byte(&HED)
-            w0.UShort(challenge.Length)
-            w0.Bytes(challenge)
-            Send(w0)
+            Dim sspi As New TdsWriter()
+            sspi.Byte(&HED)
+            sspi.UShort(challenge.Length)
+            sspi.Bytes(challenge)
+            Send(sspi)
             Dim type As Integer, status As Integer
             Dim auth = ReadMessage(type, status)
             If auth Is Nothing OrElse type <> PT_SSPI Then Return False
