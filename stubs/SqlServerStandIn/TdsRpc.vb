@@ -204,7 +204,7 @@ Public Module TdsRpc
         Else
             v = (CLng(BitConverter.ToInt32(b, 0)) << 32) Or CLng(BitConverter.ToUInt32(b, 4))
         End If
-        Return CDec(v) / 10000D
+        Return v / 10000D
     End Function
 
     Private Function DateTimeOf(b As Byte()) As DateTime
