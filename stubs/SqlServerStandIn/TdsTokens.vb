@@ -125,12 +125,12 @@ Public Module TdsTokens
     End Function
 
     Private Function Prec(c As SqlColumn) As Integer
-        Return If(c.Precision = 0, 18, CInt(c.Precision))
+        Return If(c.Precision = 0, 18, c.Precision)
     End Function
 
     Private Function TimeScale(c As SqlColumn) As Integer
         ' time/datetime2 without a given scale are time(7)/datetime2(7)
-        Return If(c.Scale = 0 AndAlso c.Precision = 0, 7, CInt(c.Scale))
+        Return If(c.Scale = 0 AndAlso c.Precision = 0, 7, c.Scale)
     End Function
 
     ''' <summary>COLMETADATA (0x81) for the columns of a result set.</summary>
