@@ -23,7 +23,7 @@ Partial Public Class Form_report_invoice
 
         ' 1 is a purchase, 2 an invoice, 3 a quotation and 4 a sales return. Any other value loads
         ' nothing and leaves the title from the previous run.
-        If _invtype = 1 Then ' Purchase
+        If _invtype = Class_vouchers.VoucherType_purchase Then ' Purchase
 
 
             Invoice_detailsTableAdapter.FillBypurchaseID(Me.DataSet_invoice.invoice_details, Tx_invoiceID.Text)
@@ -33,7 +33,7 @@ Partial Public Class Form_report_invoice
             __reportTitle = "Purchase"
 
 
-        ElseIf _invtype = 2 Then
+        ElseIf _invtype = Class_vouchers.VoucherType_invoice Then
 
             Invoice_detailsTableAdapter.FillByInvoiceID(Me.DataSet_invoice.invoice_details, Tx_invoiceID.Text)
             tx_invoiceno.Text = "Inovice No:" & _invoiceno & " ID:" & Tx_invoiceID.Text.ToString
@@ -41,14 +41,14 @@ Partial Public Class Form_report_invoice
             Me.Text = "Print Invoice No:" & tx_invoiceno.Text & " ID:" & Tx_invoiceID.Text.ToString
             __reportTitle = "TAX INVOICE"
 
-        ElseIf _invtype = 3 Then
+        ElseIf _invtype = Class_vouchers.VoucherType_Quotation Then
 
             Invoice_detailsTableAdapter.FillByQuot(Me.DataSet_invoice.invoice_details, Tx_invoiceID.Text)
             tx_invoiceno.Text = "QUOTATION No: " & _invoiceno & " ID:" & Tx_invoiceID.Text.ToString
 
 
             __reportTitle = "QUOTATION"
-        ElseIf _invtype = 4 Then
+        ElseIf _invtype = Class_vouchers.VoucherType_SalesReturn Then
             Invoice_detailsTableAdapter.FillByVoucherType(Me.DataSet_invoice.invoice_details, Tx_invoiceID.Text, _invtype)
             __reportTitle = "SALES RETURN"
         End If
@@ -56,25 +56,25 @@ Partial Public Class Form_report_invoice
         txtfiller()
         ' show cash if credit memo is not cutomres credit
         If CheckBox_creditMemo.Checked = True Then
-            If _invtype = 1 Then
+            If _invtype = Class_vouchers.VoucherType_purchase Then
 
                 __reportTitle = "PURCHASE // CREDIT"
-            ElseIf _invtype = 2 Then
+            ElseIf _invtype = Class_vouchers.VoucherType_invoice Then
                 __reportTitle = "TAX INVOICE // CREDIT"
-            ElseIf _invtype = 3 Then
+            ElseIf _invtype = Class_vouchers.VoucherType_Quotation Then
                 __reportTitle = "QUOTATION"
 
             End If
 
         Else
-            If _invtype = 1 Then
+            If _invtype = Class_vouchers.VoucherType_purchase Then
 
                 __reportTitle = "PURCHASE // CASH"
 
-            ElseIf _invtype = 2 Then
+            ElseIf _invtype = Class_vouchers.VoucherType_invoice Then
 
                 __reportTitle = "TAX INVOICE // CASH"
-            ElseIf _invtype = 3 Then
+            ElseIf _invtype = Class_vouchers.VoucherType_Quotation Then
 
                 __reportTitle = "QUOTATION"
 

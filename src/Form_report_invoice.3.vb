@@ -78,13 +78,13 @@ Partial Public Class Form_report_invoice
         _ATMAmount = r(15)
         ' Nothing paid in cash, cheque or card: the voucher is on the buyer's credit.
         CheckBox_creditMemo.Checked = (_cashAmount + _ChequeAmount + _ATMAmount = 0)
-        If _invtype = 1 Then
+        If _invtype = Class_vouchers.VoucherType_purchase Then
             tx_invoiceno.Text = "Purchase No:" & _invoiceno & " ID:" & Tx_invoiceID.Text
-        ElseIf _invtype = 2 Then
+        ElseIf _invtype = Class_vouchers.VoucherType_invoice Then
             tx_invoiceno.Text = "Inovice No:" & _invoiceno & " ID:" & Tx_invoiceID.Text
-        ElseIf _invtype = 3 Then
+        ElseIf _invtype = Class_vouchers.VoucherType_Quotation Then
             tx_invoiceno.Text = "QUOTATION No: " & _invoiceno & " ID:" & Tx_invoiceID.Text
-        ElseIf _invtype = 4 Then
+        ElseIf _invtype = Class_vouchers.VoucherType_SalesReturn Then
             tx_invoiceno.Text = "Return No:" & _invoiceno & " ID:" & Tx_invoiceID.Text
         End If
     End Sub
@@ -124,7 +124,7 @@ Partial Public Class Form_report_invoice
         End If
         Dim f() As Object = ReadRow("select invoice_footer, quotation_footer from profiles where isActive = 1")
         Dim _footer As String = ""
-        If f IsNot Nothing Then _footer = IIf(_invtype = 3, f(1), f(0)).ToString
+        If f IsNot Nothing Then _footer = IIf(_invtype = Class_vouchers.VoucherType_Quotation, f(1), f(0)).ToString
         Dim p As New List(Of ReportParameter) From {
             New ReportParameter("para_title", __reportTitle, True), New ReportParameter("para_invoiceno", tx_invoiceno.Text, True),
             New ReportParameter("para_date", DateTimePicker1.Value.ToString("yyyy-MM-dd") & " " & Tx_FDate.Text, True),
