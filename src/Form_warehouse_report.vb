@@ -30,7 +30,7 @@ Partial Public Class Form_warehouse_report
         ProgressBar1.Visible = True
         Dim count As Integer = DataGridView1.Rows.Count - 1
         For j As Integer = 0 To count
-            ProgressBar1.Value = IIf(count > 0, j / IIf(count > 0, count, 1) * 100, 100)
+            ProgressBar1.Value = IIf(count > 0, j / count * 100, 100)
             With DataGridView1.Rows(j)
                 Dim dt1 As Date = .Cells(_Column_Enterdate.Index).Value
                 Dim dt2 As Date = DateTimePicker1.Value.Date
