@@ -12,11 +12,8 @@ Public Class Form_purchasedItems
     End Sub
     Sub uideir()
         For i As Integer = 0 To DataGridView1.Rows.Count - 1
-            Dim index As Integer
-            index = i
-
-            If IsDBNull(DataGridView1.Rows(index).Cells(uid_Column.Index).Value) Then
-                DataGridView1.Rows(index).Cells(uid_Column.Index).Value = Class_center.LastUIDforpurchasediTems()
+            If IsDBNull(DataGridView1.Rows(i).Cells(uid_Column.Index).Value) Then
+                DataGridView1.Rows(i).Cells(uid_Column.Index).Value = Class_center.LastUIDforpurchasediTems()
             End If
 
             Me.InvoicedetailsBindingSource.MoveNext()
