@@ -636,7 +636,6 @@ Public Class Form_acounts_statement
                     Dim fileName As String = SaveFileDialog1.FileName
                     Dim result As DialogResult = ReportViewer1.ExportDialog(myExtension, "", fileName)
 
-                    Dim printDone As Boolean = True
                     If result = Windows.Forms.DialogResult.OK Then MessageBox.Show("Done!")
                 End If
 
@@ -668,7 +667,6 @@ Public Class Form_acounts_statement
                     Dim fileName As String = SaveFileDialog1.FileName
                     Dim result As DialogResult = ReportViewer1.ExportDialog(myExtension, "", fileName)
 
-                    Dim printDone As Boolean = True
                     If result = Windows.Forms.DialogResult.OK Then MessageBox.Show("Done!")
                 End If
 
