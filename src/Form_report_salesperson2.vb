@@ -7,7 +7,7 @@ Public Class Form_report_salesperson2
         Invoice_headerTableAdapter.Connection.Open()
     End Sub
 
-    Private Sub Form_report_salesperson_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub Form_report_salesperson2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         Invoice_headerTableAdapter.Connection.Close()
     End Sub
 
