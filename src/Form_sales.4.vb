@@ -268,10 +268,6 @@ Partial Public Class Form_sales
 
     End Sub
 
-    ''' <summary>
-    ''' Setting ThrowException to False suppresses the grid's default error dialog for these columns
-    ''' only. Errors in other columns keep the default behaviour.
-    ''' </summary>
     ''' <summary>A row with no picture (image1 NULL) shows none: Mono's image cell cannot format DBNull and stops the form.</summary>
     Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
         If e.ColumnIndex = image_column.Index AndAlso IsDBNull(e.Value) Then
@@ -279,6 +275,10 @@ Partial Public Class Form_sales
             e.FormattingApplied = True
         End If
     End Sub
+    ''' <summary>
+    ''' Setting ThrowException to False suppresses the grid's default error dialog for these columns
+    ''' only. Errors in other columns keep the default behaviour.
+    ''' </summary>
     Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
         If (e.ColumnIndex() = ItemID_Column.Index) Then
             ' An item ID the cell cannot take is reset to 0. RemoveBadRows drops rows with item ID
