@@ -651,7 +651,7 @@ Partial Public Class Class_center
         Dim _w As Object = DBNull.Value
         If _image IsNot Nothing Then
             Dim myConverter22 As New ImageConverter
-            _w = DirectCast(myConverter22.ConvertTo(_image, GetType(Byte())), Byte())
+            _w = myConverter22.ConvertTo(_image, GetType(Byte()))
         End If
         Dim _p As New SqlParameter("@_image", SqlDbType.Image, 0, ParameterDirection.Input, 0, 0, _column, DataRowVersion.Current, False, _w, "", "", "")
         Return center_Execute("update profiles set " & _column & " = @_image where isActive = 1", _p)

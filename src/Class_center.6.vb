@@ -716,7 +716,7 @@ Partial Public Class Class_center
         Dim _bytes As Object = DBNull.Value
         If _image IsNot Nothing Then
             Dim myConverter22 As New ImageConverter
-            _bytes = DirectCast(myConverter22.ConvertTo(_image, GetType(Byte())), Byte())
+            _bytes = myConverter22.ConvertTo(_image, GetType(Byte()))
         End If
         Return New SqlParameter(_name, SqlDbType.Image, 0, ParameterDirection.Input, 0, 0, "image", DataRowVersion.Current, False, _bytes, "", "", "")
     End Function

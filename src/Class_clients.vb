@@ -63,7 +63,7 @@ Public Class Class_clients
                 .Parameters.Add("@image", SqlDbType.Image).Value = DBNull.Value
             Else
                 Dim myConverter22 As New ImageConverter
-                .Parameters.Add("@image", SqlDbType.Image).Value = DirectCast(myConverter22.ConvertTo(_image, GetType(Byte())), Byte())
+                .Parameters.Add("@image", SqlDbType.Image).Value = myConverter22.ConvertTo(_image, GetType(Byte()))
             End If
             .Parameters.AddWithValue("@ParentID", _ParentID)
             .Parameters.AddWithValue("@imageAlbum", _imageAlbum)

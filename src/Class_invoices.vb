@@ -115,7 +115,7 @@ Partial Public Class Class_invoices
                 .Parameters.Add("@image1", SqlDbType.Image).Value = DBNull.Value
             Else
                 Dim myConverter22 As New ImageConverter
-                .Parameters.Add("@image1", SqlDbType.Image).Value = DirectCast(myConverter22.ConvertTo(_image1, GetType(Byte())), Byte())
+                .Parameters.Add("@image1", SqlDbType.Image).Value = myConverter22.ConvertTo(_image1, GetType(Byte()))
             End If
             k = .ExecuteNonQuery <> 0
         End With
