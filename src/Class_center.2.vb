@@ -12,11 +12,7 @@ Partial Public Class Class_center
         ' State 0 is ConnectionState.Closed. A failed Open is passed on to the caller. Every lookup
         ' below opens its connection with this same loop.
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -127,11 +123,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -161,11 +153,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -197,11 +185,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -232,11 +216,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -269,11 +249,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -305,11 +281,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -340,11 +312,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -375,11 +343,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -410,11 +374,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -448,11 +408,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -492,11 +448,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -527,11 +479,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -561,11 +509,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -603,11 +547,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop
@@ -641,11 +581,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
         Do While Conne.State = 0
-            Try
-                Conne.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            Conne.Open()
 
 
         Loop

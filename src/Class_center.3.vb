@@ -17,11 +17,7 @@ Partial Public Class Class_center
         ' The connection is closed first so the loop always runs at least once. A failed Open is
         ' passed on to the caller. Every method in this class opens its connection this way.
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -55,11 +51,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -89,11 +81,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -123,11 +111,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -157,11 +141,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -191,11 +171,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -227,11 +203,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -263,11 +235,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -298,11 +266,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -335,11 +299,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -372,11 +332,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -412,11 +368,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -452,11 +404,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -485,11 +433,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -518,11 +462,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -551,11 +491,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -603,11 +539,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -633,11 +565,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -660,11 +588,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -688,11 +612,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -723,11 +643,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text

@@ -547,11 +547,7 @@ Partial Public Class Class_center
         _conn2.ConnectionString = ActiveDBConnection()
         _conn2.Close()
         While _conn2.State = System.Data.ConnectionState.Closed
-            Try
-                _conn2.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn2.Open()
         End While
         With _command
             .Connection = _conn2
@@ -585,11 +581,7 @@ Partial Public Class Class_center
         _conn2.ConnectionString = ActiveDBConnection()
         _conn2.Close()
         While _conn2.State = System.Data.ConnectionState.Closed
-            Try
-                _conn2.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn2.Open()
         End While
         With _command
             .Connection = _conn2
@@ -616,11 +608,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         With _command
             .Connection = _conn22

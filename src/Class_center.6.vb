@@ -278,11 +278,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
@@ -736,11 +732,7 @@ Partial Public Class Class_center
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
         Do While cn.State = ConnectionState.Closed
-            Try
-                cn.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            cn.Open()
         Loop
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text

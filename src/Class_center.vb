@@ -21,11 +21,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -71,11 +67,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -119,11 +111,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -158,11 +146,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -197,11 +181,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -244,11 +224,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -302,11 +278,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -336,11 +308,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -370,11 +338,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -412,11 +376,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -458,11 +418,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -492,11 +448,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -561,11 +513,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -605,11 +553,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -640,11 +584,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -675,11 +615,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -711,11 +647,7 @@ Partial Public Class Class_center
         _conn2.Close()
 
         While _conn2.State = System.Data.ConnectionState.Closed
-            Try
-                _conn2.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn2.Open()
         End While
 
         Try
@@ -770,11 +702,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -806,11 +734,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -849,11 +773,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -894,11 +814,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command
@@ -928,11 +844,7 @@ Partial Public Class Class_center
         _conn2.Close()
 
         While _conn2.State = System.Data.ConnectionState.Closed
-            Try
-                _conn2.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn2.Open()
         End While
         With _command
             .Connection = _conn2
@@ -975,11 +887,7 @@ Partial Public Class Class_center
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
         While _conn22.State = System.Data.ConnectionState.Closed
-            Try
-                _conn22.Open()
-            Catch ex As Exception
-                Throw
-            End Try
+            _conn22.Open()
         End While
         Try
         With _command

@@ -191,7 +191,7 @@ Public Class Class_initial_accounts
         ' Open is called until the state is no longer Closed. An exception from Open is passed
         ' on to the caller, so a failed open ends the loop instead of repeating it.
         While clsConn.State = ConnectionState.Closed
-            Try : clsConn.Open() : Catch ex As Exception : Throw : End Try
+            clsConn.Open()
         End While
 
 
