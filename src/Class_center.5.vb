@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 ''' Accounts, clients, currencies, the active profile, print settings (setting01), translations,
 ''' invoice counters and lookups, sales persons and voucher images. Every member opens its own
 ''' connection from ActiveDBConnection() in the same way as the rest of this class, through the
-''' Center5_ helpers at the end of this part.
+''' center_ helpers at the end of this part.
 ''' </summary>
 Partial Public Class Class_center
 
@@ -73,17 +73,17 @@ Partial Public Class Class_center
 
     ''' <summary>Names of the customer (under 11000) and supplier (under 20000) accounts.</summary>
     Public Shared Function Listofclients() As List(Of String)
-        Return Center5_List("select accname from accounts where (parent = 11000 or parent = 20000) and (deleted = 0 or deleted is null) order by accname")
+        Return center_List("select accname from accounts where (parent = 11000 or parent = 20000) and (deleted = 0 or deleted is null) order by accname")
     End Function
 
     ''' <summary>Names of the customer accounts, which sit under 11000.</summary>
     Public Shared Function listofBuyers() As List(Of String)
-        Return Center5_List("select accname from accounts where parent = 11000 and (deleted = 0 or deleted is null) order by accname")
+        Return center_List("select accname from accounts where parent = 11000 and (deleted = 0 or deleted is null) order by accname")
     End Function
 
     ''' <summary>Names of the supplier accounts, which sit under 20000.</summary>
     Public Shared Function listofSuppliers() As List(Of String)
-        Return Center5_List("select accname from accounts where parent = 20000 and (deleted = 0 or deleted is null) order by accname")
+        Return center_List("select accname from accounts where parent = 20000 and (deleted = 0 or deleted is null) order by accname")
     End Function
 
     ''' <summary>The address of the client tied to this account, or "".</summary>
@@ -143,7 +143,7 @@ Partial Public Class Class_center
 
 #Region "currencies"
     Public Shared Function listofCurrencies() As List(Of String)
-        Return Center5_List("select symbol from currency order by id")
+        Return center_List("select symbol from currency order by id")
     End Function
 
     ''' <summary>The symbol of the currency marked isbase, or "".</summary>
@@ -180,44 +180,44 @@ Partial Public Class Class_center
 
 #Region "active profile"
     Public Shared Function ActiveProfile_to_name() As String
-        Return Center5_ActiveProfileText("Business")
+        Return center_ActiveProfileText("Business")
     End Function
     Public Shared Function ActiveProfile_to_tel() As String
-        Return Center5_ActiveProfileText("tel")
+        Return center_ActiveProfileText("tel")
     End Function
     Public Shared Function ActiveProfile_to_tel2() As String
-        Return Center5_ActiveProfileText("tel2")
+        Return center_ActiveProfileText("tel2")
     End Function
     Public Shared Function ActiveProfile_to_fax() As String
-        Return Center5_ActiveProfileText("fax")
+        Return center_ActiveProfileText("fax")
     End Function
     Public Shared Function ActiveProfile_to_email() As String
-        Return Center5_ActiveProfileText("email")
+        Return center_ActiveProfileText("email")
     End Function
     Public Shared Function ActiveProfile_to_website() As String
-        Return Center5_ActiveProfileText("website")
+        Return center_ActiveProfileText("website")
     End Function
     Public Shared Function ActiveProfile_to_about() As String
-        Return Center5_ActiveProfileText("about")
+        Return center_ActiveProfileText("about")
     End Function
     Public Shared Function ActiveProfile_to_city() As String
-        Return Center5_ActiveProfileText("city")
+        Return center_ActiveProfileText("city")
     End Function
     Public Shared Function ActiveProfile_to_country() As String
-        Return Center5_ActiveProfileText("country")
+        Return center_ActiveProfileText("country")
     End Function
     Public Shared Function ActiveProfile_to_pobox() As String
-        Return Center5_ActiveProfileText("pobox")
+        Return center_ActiveProfileText("pobox")
     End Function
     Public Shared Function ActiveProfile_to_OfficeAddress() As String
-        Return Center5_ActiveProfileText("OfficeAddress")
+        Return center_ActiveProfileText("OfficeAddress")
     End Function
     ''' <summary>The second address line, kept in ShowroomAddress.</summary>
     Public Shared Function ActiveProfile_to_OfficeAddress1() As String
-        Return Center5_ActiveProfileText("ShowroomAddress")
+        Return center_ActiveProfileText("ShowroomAddress")
     End Function
     Public Shared Function ActiveProfile_to_vatno() As String
-        Return Center5_ActiveProfileText("vatno")
+        Return center_ActiveProfileText("vatno")
     End Function
     ''' <summary>The sales tax percentage of the active profile, 0 when not set.</summary>
     Public Shared Function ActiveProfile_to_salestax() As Decimal
@@ -230,11 +230,11 @@ Partial Public Class Class_center
     End Function
     ''' <summary>The logo, or Nothing when none is stored.</summary>
     Public Shared Function ActiveProfile_to_logo_image() As Image
-        Return Center5_Image(center_FirstValue("select logo from profiles where isActive = 1"))
+        Return center_Image(center_FirstValue("select logo from profiles where isActive = 1"))
     End Function
     ''' <summary>The invoice header picture, or Nothing when none is stored.</summary>
     Public Shared Function ActiveProfile_to_header_image() As Image
-        Return Center5_Image(center_FirstValue("select Print_invoice_header from profiles where isActive = 1"))
+        Return center_Image(center_FirstValue("select Print_invoice_header from profiles where isActive = 1"))
     End Function
     ''' <summary>True when a profiles row has isActive = 1.</summary>
     Public Shared Function ActiveProfile_to_exist() As Boolean
@@ -243,26 +243,26 @@ Partial Public Class Class_center
 
     ''' <summary>Stores the logo of the active profile; Nothing clears it.</summary>
     Public Shared Function Save_Profile_image_To_active(ByVal _logoImage As Image) As Boolean
-        Return Center5_Save_Profile_image("logo", _logoImage)
+        Return center_Save_Profile_image("logo", _logoImage)
     End Function
 
     ''' <summary>Stores the invoice header picture of the active profile; Nothing clears it.</summary>
     Public Shared Function Save_header_image_To_active(ByVal _headerImage As Image) As Boolean
-        Return Center5_Save_Profile_image("Print_invoice_header", _headerImage)
+        Return center_Save_Profile_image("Print_invoice_header", _headerImage)
     End Function
 #End Region
 
 #Region "print settings (setting01, row ID 1)"
     ''' <summary>Stores the index of the paper size chosen for invoices (0 A5, 1 A4, 2 letter, 3 7 cm).</summary>
     Public Shared Function Save_to_seting01_papersize_inv(ByVal _papersize As Integer) As Boolean
-        Center5_seting01_row()
+        center_seting01_row()
         Return center_Execute("update setting01 set print_size_invoice = @size where ID = 1", center_Par("@size", _papersize))
     End Function
 
     ''' <summary>Stores the printer of each paper size, [0prnt] to [3prnt], and the default paper size, given in the
     ''' order of Form_invoice_header's list (7 cm, A5, A4, A3) and kept as Form_report_invoice reads it (A5, A4, letter, 7 cm).</summary>
     Public Shared Function Save_to_seting01_PrinterofPsize_inv(ByVal _printer0 As String, ByVal _printer1 As String, ByVal _printer2 As String, ByVal _printer3 As String, ByVal _papersize As Integer) As Boolean
-        Center5_seting01_row()
+        center_seting01_row()
         Return center_Execute("update setting01 set [0prnt] = @p0, [1prnt] = @p1, [2prnt] = @p2, [3prnt] = @p3, print_size_invoice = @size where ID = 1",
                                center_Par("@p0", If(_printer0, "")), center_Par("@p1", If(_printer1, "")), center_Par("@p2", If(_printer2, "")),
                                center_Par("@p3", If(_printer3, "")), center_Par("@size", If(_papersize = 0, 3, Math.Min(_papersize - 1, 1))))
@@ -271,7 +271,7 @@ Partial Public Class Class_center
     ''' <summary>Stores the ten letters that stand for the digits 0 to 9 on price labels.</summary>
     Public Shared Function Save_to_seting01_secretCodes(ByVal _c0 As Char, ByVal _c1 As Char, ByVal _c2 As Char, ByVal _c3 As Char, ByVal _c4 As Char,
                                                         ByVal _c5 As Char, ByVal _c6 As Char, ByVal _c7 As Char, ByVal _c8 As Char, ByVal _c9 As Char) As Boolean
-        Center5_seting01_row()
+        center_seting01_row()
         Return center_Execute("update setting01 set [0_slabel] = @c0, [1_slabel] = @c1, [2_slabel] = @c2, [3_slabel] = @c3, [4_slabel] = @c4, " _
                                & "[5_slabel] = @c5, [6_slabel] = @c6, [7_slabel] = @c7, [8_slabel] = @c8, [9_slabel] = @c9 where ID = 1",
                                center_Par("@c0", CStr(_c0)), center_Par("@c1", CStr(_c1)), center_Par("@c2", CStr(_c2)), center_Par("@c3", CStr(_c3)),
@@ -303,7 +303,7 @@ Partial Public Class Class_center
     End Function
 
     Public Shared Function UpdateSetting01_Color(ByVal _forecolor As String, ByVal _backcolor As String) As Boolean
-        Center5_seting01_row()
+        center_seting01_row()
         Return center_Execute("update setting01 set inv_p_hdr_f_clr = @fore, inv_p_hdr_b_clr = @back where ID = 1",
                                center_Par("@fore", If(_forecolor, "")), center_Par("@back", If(_backcolor, "")))
     End Function
@@ -311,7 +311,7 @@ Partial Public Class Class_center
     ''' <summary>Stores which item texts print on invoices, and 1 or 0 for printing item images.</summary>
     Public Shared Function UpdateSetting01_printTexts(ByVal _itemID As Boolean, ByVal _color As Boolean, ByVal _country As Boolean, ByVal _comments As Boolean,
                                                       ByVal _category As Boolean, ByVal _image As Integer) As Boolean
-        Center5_seting01_row()
+        center_seting01_row()
         Return center_Execute("update setting01 set print_item_ID = @id, print_item_color = @color, print_item_country = @country, " _
                                & "print_item_comments = @comments, print_item_category = @category, print_img_invoice = @img where ID = 1",
                                center_Par("@id", _itemID), center_Par("@color", _color), center_Par("@country", _country),
@@ -320,7 +320,7 @@ Partial Public Class Class_center
 
     ''' <summary>Names of the POS devices in id order.</summary>
     Public Shared Function listofPOS() As List(Of String)
-        Return Center5_List("select name from poslist order by id")
+        Return center_List("select name from poslist order by id")
     End Function
 #End Region
 
@@ -499,7 +499,7 @@ Partial Public Class Class_center
 #Region "sales persons and voucher images"
     ''' <summary>The ids of the sales persons as text, in id order.</summary>
     Public Shared Function listofSalespersons() As List(Of String)
-        Return Center5_List("select id from salespersons order by id")
+        Return center_List("select id from salespersons order by id")
     End Function
 
     ''' <summary>First and last name of the sales person, or "".</summary>
@@ -517,13 +517,13 @@ Partial Public Class Class_center
 
     ''' <summary>The picture of the images row, or Nothing.</summary>
     Public Shared Function id_voucher_to_image(ByVal _id As Integer, ByVal _voucherID As Integer, ByVal _sortno As Integer) As Image
-        Return Center5_Image(center_FirstValue("select [image] from images where id = @id and voucherID = @voucherID and sortno = @sortno",
+        Return center_Image(center_FirstValue("select [image] from images where id = @id and voucherID = @voucherID and sortno = @sortno",
                                                 center_Par("@id", _id), center_Par("@voucherID", _voucherID), center_Par("@sortno", _sortno)))
     End Function
 
     ''' <summary>The thumbnail of the images row, or Nothing.</summary>
     Public Shared Function id_voucher_to_Thumbimage(ByVal _id As Integer, ByVal _voucherID As Integer, ByVal _sortno As Integer) As Image
-        Return Center5_Image(center_FirstValue("select tumbimage from images where id = @id and voucherID = @voucherID and sortno = @sortno",
+        Return center_Image(center_FirstValue("select tumbimage from images where id = @id and voucherID = @voucherID and sortno = @sortno",
                                                 center_Par("@id", _id), center_Par("@voucherID", _voucherID), center_Par("@sortno", _sortno)))
     End Function
 
@@ -573,7 +573,7 @@ Partial Public Class Class_center
     End Function
 
     ''' <summary>The first column of every row as text (a null gives "").</summary>
-    Private Shared Function Center5_List(ByVal _commandtext As String, ByVal ParamArray _parameters() As SqlParameter) As List(Of String)
+    Private Shared Function center_List(ByVal _commandtext As String, ByVal ParamArray _parameters() As SqlParameter) As List(Of String)
         Dim _list As New List(Of String)
         Dim _command As New SqlCommand
         Dim _reader As SqlDataReader
@@ -622,20 +622,20 @@ Partial Public Class Class_center
     End Function
 
     ''' <summary>A text column of the active profile, "" when null or when no profile is active.</summary>
-    Private Shared Function Center5_ActiveProfileText(ByVal _column As String) As String
+    Private Shared Function center_ActiveProfileText(ByVal _column As String) As String
         Dim r As Object = center_FirstValue("select " & _column & " from profiles where isActive = 1")
         Return IIf(IsDBNull(r), "", r)
     End Function
 
     ''' <summary>Turns the bytes of an image column into an Image; a null gives Nothing.</summary>
-    Private Shared Function Center5_Image(ByVal _value As Object) As Image
+    Private Shared Function center_Image(ByVal _value As Object) As Image
         If IsDBNull(_value) Then Return Nothing
         Dim myConverter22 As New ImageConverter
         Return DirectCast(myConverter22.ConvertFrom(_value), Image)
     End Function
 
     ''' <summary>Writes a picture into an image column of the active profile; Nothing stores NULL.</summary>
-    Private Shared Function Center5_Save_Profile_image(ByVal _column As String, ByVal _image As Image) As Boolean
+    Private Shared Function center_Save_Profile_image(ByVal _column As String, ByVal _image As Image) As Boolean
         Dim _w As Object = DBNull.Value
         If _image IsNot Nothing Then
             Dim myConverter22 As New ImageConverter
@@ -646,7 +646,7 @@ Partial Public Class Class_center
     End Function
 
     ''' <summary>Adds the settings row ID 1 when setting01 has none yet, so the updates above have a row to change.</summary>
-    Private Shared Sub Center5_seting01_row()
+    Private Shared Sub center_seting01_row()
         If center_FirstRow("select ID from setting01 where ID = 1") Is Nothing Then
             center_Execute("insert into setting01 (ID, Active) values (1, 1)")
         End If

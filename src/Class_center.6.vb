@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 ''' <summary>
 ''' Items, stock, serials and price codes; stores, branches, POS devices and sales persons; travel
 ''' and hostel; warehousing; the gold laboratory. Every member opens its own connection from
-''' ActiveDBConnection() in the same way as the rest of this class, through the Center6_ helpers at
+''' ActiveDBConnection() in the same way as the rest of this class, through the center_ helpers at
 ''' the end of this part. A LastIDfor… member gives the highest id of its table plus 1 (1 for an
 ''' empty table), deleted rows included, so an id is never given twice.
 ''' </summary>
@@ -12,7 +12,7 @@ Partial Public Class Class_center
 #Region "items, stock, serials, price codes"
     ''' <summary>The next free item id.</summary>
     Public Shared Function LastIDforItems() As Integer
-        Return Center6_NextID("select max(id) from items")
+        Return center_NextID("select max(id) from items")
     End Function
 
     ''' <summary>
@@ -33,7 +33,7 @@ Partial Public Class Class_center
                                center_Par("@id", _id), center_Par("@barcode2", If(_itemCode, "").Trim), center_Par("@name", If(_name, "").Trim),
                                center_Par("@model", If(_model, "").Trim), center_Par("@brand", If(_brand, "").Trim),
                                center_Par("@barcode1", If(_barcode1, "").Trim), center_Par("@partno", If(_partno, "").Trim),
-                               Center6_ImagePar("@image", _image), center_Par("@country", If(_country, "").Trim),
+                               center_ImagePar("@image", _image), center_Par("@country", If(_country, "").Trim),
                                center_Par("@TRAno", If(_TRAno, "").Trim), center_Par("@color", If(_color, "").Trim),
                                center_Par("@fixedprc", _fixedprc), center_Par("@description", If(_description, "")),
                                center_Par("@Service", _service), center_Par("@LastPurchasePrice", _lastPurchasePrice),
@@ -56,7 +56,7 @@ Partial Public Class Class_center
                                center_Par("@barcode2", If(_itemCode, "").Trim), center_Par("@name", If(_name, "").Trim),
                                center_Par("@model", If(_model, "").Trim), center_Par("@brand", If(_brand, "").Trim),
                                center_Par("@barcode1", If(_barcode1, "").Trim), center_Par("@partno", If(_partno, "").Trim),
-                               Center6_ImagePar("@image", _image), center_Par("@country", If(_country, "").Trim),
+                               center_ImagePar("@image", _image), center_Par("@country", If(_country, "").Trim),
                                center_Par("@TRAno", If(_TRAno, "").Trim), center_Par("@color", If(_color, "").Trim),
                                center_Par("@fixedprc", _fixedprc), center_Par("@description", If(_description, "")),
                                center_Par("@Service", _service), center_Par("@LastPurchasePrice", _lastPurchasePrice),
@@ -141,27 +141,27 @@ Partial Public Class Class_center
 
     ''' <summary>The distinct names of the items that are not deleted (empty ones left out).</summary>
     Public Shared Function listofProductsNames() As List(Of String)
-        Return Center6_List("select distinct [name] from [items] where (deleted = 0)")
+        Return center_NonEmptyList("select distinct [name] from [items] where (deleted = 0)")
     End Function
 
     ''' <summary>The distinct brands of the items that are not deleted.</summary>
     Public Shared Function listofProductsBrands() As List(Of String)
-        Return Center6_List("select distinct [brand] from [items] where (deleted = 0)")
+        Return center_NonEmptyList("select distinct [brand] from [items] where (deleted = 0)")
     End Function
 
     ''' <summary>The distinct models of the items that are not deleted.</summary>
     Public Shared Function listofProductsmodels() As List(Of String)
-        Return Center6_List("select distinct [model] from [items] where (deleted = 0)")
+        Return center_NonEmptyList("select distinct [model] from [items] where (deleted = 0)")
     End Function
 
     ''' <summary>The distinct colours of the items that are not deleted.</summary>
     Public Shared Function listofProductsColors() As List(Of String)
-        Return Center6_List("select distinct [color] from [items] where (deleted = 0)")
+        Return center_NonEmptyList("select distinct [color] from [items] where (deleted = 0)")
     End Function
 
     ''' <summary>The distinct countries of the items that are not deleted.</summary>
     Public Shared Function listofProductsCountry() As List(Of String)
-        Return Center6_List("select distinct [country] from [items] where (deleted = 0)")
+        Return center_NonEmptyList("select distinct [country] from [items] where (deleted = 0)")
     End Function
 
     ''' <summary>
@@ -226,7 +226,7 @@ Partial Public Class Class_center
 
     ''' <summary>The next free uid of the invoice lines.</summary>
     Public Shared Function LastUIDforpurchasediTems() As Integer
-        Return Center6_NextID("select max(uid) from invoice_details")
+        Return center_NextID("select max(uid) from invoice_details")
     End Function
 
     ''' <summary>
@@ -243,7 +243,7 @@ Partial Public Class Class_center
 #Region "stores, branches, POS devices, sales persons"
     ''' <summary>The next free store id.</summary>
     Public Shared Function LastIDforStores() As Integer
-        Return Center6_NextID("select max(id) from stores")
+        Return center_NextID("select max(id) from stores")
     End Function
 
     ''' <summary>Adds one store. Empty texts are stored as "", not NULL, so the stores grid can load them back.</summary>
@@ -295,7 +295,7 @@ Partial Public Class Class_center
 
     ''' <summary>The next free branch id.</summary>
     Public Shared Function LastIDforbranch() As Integer
-        Return Center6_NextID("select max(id) from branch")
+        Return center_NextID("select max(id) from branch")
     End Function
 
     ''' <summary>Adds one branch with its name.</summary>
@@ -306,7 +306,7 @@ Partial Public Class Class_center
 
     ''' <summary>The next free POS device id.</summary>
     Public Shared Function LastIDforPOSList() As Integer
-        Return Center6_NextID("select max(id) from poslist")
+        Return center_NextID("select max(id) from poslist")
     End Function
 
     ''' <summary>Adds one POS device and the bank account its takings are deposited to.</summary>
@@ -318,7 +318,7 @@ Partial Public Class Class_center
 
     ''' <summary>The next free sales person id.</summary>
     Public Shared Function LastIDforSalesperson() As Integer
-        Return Center6_NextID("select max(id) from salespersons")
+        Return center_NextID("select max(id) from salespersons")
     End Function
 
     ''' <summary>Adds one sales person with the commission percentage; the last text is the position.</summary>
@@ -335,22 +335,22 @@ Partial Public Class Class_center
 #Region "travel and hostel"
     ''' <summary>The next free passenger id.</summary>
     Public Shared Function LastIDforpassenger() As Integer
-        Return Center6_NextID("select max(id) from passengers")
+        Return center_NextID("select max(id) from passengers")
     End Function
 
     ''' <summary>The next free passport id.</summary>
     Public Shared Function LastIDforPassport() As Integer
-        Return Center6_NextID("select max(id) from passports")
+        Return center_NextID("select max(id) from passports")
     End Function
 
     ''' <summary>The next free visa voucher id.</summary>
     Public Shared Function LastIDforvisaVoucher() As Integer
-        Return Center6_NextID("select max(voucherID) from visa")
+        Return center_NextID("select max(voucherID) from visa")
     End Function
 
     ''' <summary>The next free ticket voucher id.</summary>
     Public Shared Function LastIDforticketVoucher() As Integer
-        Return Center6_NextID("select max(voucherid) from tickets")
+        Return center_NextID("select max(voucherid) from tickets")
     End Function
 
     ''' <summary>
@@ -401,12 +401,12 @@ Partial Public Class Class_center
         Return center_Execute("insert into passports (id, serialno, issue, expire, place, country, scan) values (@id, @serialno, @issue, @expire, @place, @country, @scan)",
                                center_Par("@id", _id), center_Par("@serialno", If(_serialno, "")), center_Par("@issue", _issue.Date),
                                center_Par("@expire", _expire.Date), center_Par("@place", If(_place, "")), center_Par("@country", If(_country, "")),
-                               Center6_ImagePar("@scan", _scan))
+                               center_ImagePar("@scan", _scan))
     End Function
 
     ''' <summary>The next free room id.</summary>
     Public Shared Function LastIDforRooms() As Integer
-        Return Center6_NextID("select max(roomid) from rooms")
+        Return center_NextID("select max(roomid) from rooms")
     End Function
 
     ''' <summary>Adds one room with its name, number of beds, floor, description and block.</summary>
@@ -420,7 +420,7 @@ Partial Public Class Class_center
     ''' <summary>The ids of all rooms in order, for the bed form's room list.</summary>
     Public Shared Function listofRoomID() As List(Of Integer)
         Dim _list As New List(Of Integer)
-        For Each s As String In Center6_List("select roomid from rooms order by roomid")
+        For Each s As String In center_NonEmptyList("select roomid from rooms order by roomid")
             _list.Add(CInt(s))
         Next
         Return _list
@@ -428,7 +428,7 @@ Partial Public Class Class_center
 
     ''' <summary>The next free bed id.</summary>
     Public Shared Function LastIDforbeds() As Integer
-        Return Center6_NextID("select max(BedID) from beds")
+        Return center_NextID("select max(BedID) from beds")
     End Function
 
     ''' <summary>Adds one bed to a room. A new bed is free (isFull = 0).</summary>
@@ -495,7 +495,7 @@ Partial Public Class Class_center
 #Region "warehousing"
     ''' <summary>The next free warehousing number.</summary>
     Public Shared Function LastIDforWarehousingNo() As Integer
-        Return Center6_NextID("select max(id) from warehouse")
+        Return center_NextID("select max(id) from warehouse")
     End Function
 
     ''' <summary>True when a warehousing record with this number exists and is not deleted.</summary>
@@ -625,12 +625,12 @@ Partial Public Class Class_center
 #Region "gold laboratory"
     ''' <summary>The next free id of the test receipts.</summary>
     Public Shared Function LastIDforTestInvoice() As Integer
-        Return Center6_NextID("select max(id) from Gold_tests")
+        Return center_NextID("select max(id) from Gold_tests")
     End Function
 
     ''' <summary>The next packet number of the test receipts.</summary>
     Public Shared Function LastTestNoforTestInvoice() As Integer
-        Return Center6_NextID("select max(testno) from Gold_tests")
+        Return center_NextID("select max(testno) from Gold_tests")
     End Function
 
     ''' <summary>
@@ -667,32 +667,32 @@ Partial Public Class Class_center
 
     ''' <summary>The name of the active laboratory profile, or "".</summary>
     Public Shared Function Gold_LabName() As String
-        Return Center6_GoldProfile("labratoryName")
+        Return center_GoldProfile("labratoryName")
     End Function
 
     ''' <summary>The address of the active laboratory profile, or "".</summary>
     Public Shared Function Gold_L_Address() As String
-        Return Center6_GoldProfile("Address")
+        Return center_GoldProfile("Address")
     End Function
 
     ''' <summary>The first phone of the active laboratory profile, or "".</summary>
     Public Shared Function Gold_L_Phone1() As String
-        Return Center6_GoldProfile("Phone1")
+        Return center_GoldProfile("Phone1")
     End Function
 
     ''' <summary>The first packet text of the active laboratory profile, or "".</summary>
     Public Shared Function Gold_Text1() As String
-        Return Center6_GoldProfile("Text1Pakat")
+        Return center_GoldProfile("Text1Pakat")
     End Function
 
     ''' <summary>The footer of the active laboratory profile, or "".</summary>
     Public Shared Function Gold_Footer() As String
-        Return Center6_GoldProfile("footer")
+        Return center_GoldProfile("footer")
     End Function
 
     ''' <summary>The manager of the active laboratory profile, or "".</summary>
     Public Shared Function Gold_Manager() As String
-        Return Center6_GoldProfile("manager")
+        Return center_GoldProfile("manager")
     End Function
 
     ''' <summary>Switches the input language to Farsi when a Farsi keyboard is installed; otherwise nothing changes.</summary>
@@ -708,7 +708,7 @@ Partial Public Class Class_center
 
 #Region "helpers of this part (it also uses the center_* helpers of Class_center.5.vb)"
     ''' <summary>A picture as an image parameter: its bytes, or NULL when there is no picture.</summary>
-    Private Shared Function Center6_ImagePar(ByVal _name As String, ByVal _image As Image) As SqlParameter
+    Private Shared Function center_ImagePar(ByVal _name As String, ByVal _image As Image) As SqlParameter
         Dim _bytes As Object = DBNull.Value
         If _image IsNot Nothing Then
             Dim myConverter22 As New ImageConverter
@@ -718,13 +718,13 @@ Partial Public Class Class_center
     End Function
 
     ''' <summary>The highest value the statement returns plus 1, or 1 when the table is empty.</summary>
-    Private Shared Function Center6_NextID(ByVal _commandtext As String) As Integer
+    Private Shared Function center_NextID(ByVal _commandtext As String) As Integer
         Dim r As Object = center_FirstValue(_commandtext)
         Return IIf(IsDBNull(r), 0, r) + 1
     End Function
 
     ''' <summary>The first column of every row as text, leaving out NULL and empty values.</summary>
-    Private Shared Function Center6_List(ByVal _commandtext As String, ByVal ParamArray _parameters() As SqlParameter) As List(Of String)
+    Private Shared Function center_NonEmptyList(ByVal _commandtext As String, ByVal ParamArray _parameters() As SqlParameter) As List(Of String)
         Dim _list As New List(Of String)
         Dim Cmd As New SqlCommand
         Dim Dr As SqlDataReader
@@ -749,7 +749,7 @@ Partial Public Class Class_center
     End Function
 
     ''' <summary>One text column of the active laboratory profile, or "" when there is none.</summary>
-    Private Shared Function Center6_GoldProfile(ByVal _column As String) As String
+    Private Shared Function center_GoldProfile(ByVal _column As String) As String
         Dim r As Object = center_FirstValue("select " & _column & " from Gold_Labratory_Profile where active = 1 order by id")
         Return IIf(IsDBNull(r), "", r)
     End Function
