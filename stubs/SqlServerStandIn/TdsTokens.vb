@@ -420,7 +420,7 @@ Public Module TdsTokens
 
     Private Function MoneyBytes(d As Decimal) As Byte()
         Dim v = CLng(Decimal.Round(d * 10000D))
-        Return Concat(BitConverter.GetBytes(CInt(v >> 32)), BitConverter.GetBytes(CInt(v And &HFFFFFFFFL)))
+        Return Concat(BitConverter.GetBytes(CInt(v >> 32)), BitConverter.GetBytes(CUInt(v And &HFFFFFFFFL)))
     End Function
 
     ''' <summary>DECIMALN value: length, sign (1 = positive), magnitude scaled to the column's scale.</summary>
