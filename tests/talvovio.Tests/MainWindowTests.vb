@@ -1,5 +1,5 @@
 ' The main window's handlers that do more than open a form: home currency, password change,
-' deleted-invoice recovery and update of the tables. The window is not shown (closing it ends the program).
+' deleted-invoice recovery, update of the tables and quick print. The window is shown only where a click needs it.
 Public Class MainWindowTests
     <Fact>
     Public Sub Home_currency_chosen_in_ComboBox1_becomes_the_only_base_currency()
