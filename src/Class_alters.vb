@@ -64,21 +64,16 @@ Public Class Class_alters
         ' does not affect this connection.
         connected1.ConnectionString = Class_center.ActiveDBConnection
         comm1.Connection = connected1
-        ' Close on a new connection does nothing. The state stays Closed, so the loop below always
-        ' runs at least once.
+        ' Close on a new connection does nothing.
         connected1.Close()
 
         ' Opens the connection. If Open fails, the call returns False without running any
         ' statement.
-        While connected1.State = ConnectionState.Closed
-
-            Try
-                connected1.Open()
-            Catch ex As Exception
-                Return False
-            End Try
-
-        End While
+        Try
+            connected1.Open()
+        Catch ex As Exception
+            Return False
+        End Try
 
         _tablename = "setting01"
 
@@ -179,20 +174,16 @@ Public Class Class_alters
         connected1 = New SqlClient.SqlConnection
         connected1.ConnectionString = Class_center.ActiveDBConnection
         comm1.Connection = connected1
-        ' This Close only guarantees the Closed state that the loop below tests.
+        ' Close on a new connection does nothing.
         connected1.Close()
 
         ' Opens the connection. If Open fails, the call returns False without running any
         ' statement.
-        While connected1.State = ConnectionState.Closed
-
-            Try
-                connected1.Open()
-            Catch ex As Exception
-                Return False
-            End Try
-
-        End While
+        Try
+            connected1.Open()
+        Catch ex As Exception
+            Return False
+        End Try
 
         '###################################accuount types update
         For xxx = 1 To 58

@@ -9,13 +9,9 @@ Partial Public Class Class_center
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        ' State 0 is ConnectionState.Closed. A failed Open is passed on to the caller. Every lookup
-        ' below opens its connection with this same loop.
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        ' A failed Open is passed on to the caller. Every lookup below opens its connection this
+        ' same way.
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         ' The batch returns profit as total sales minus cost of goods sold. Cost of goods sold is
@@ -122,11 +118,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         Dim str As String = Application.StartupPath
@@ -152,11 +144,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         Dim str As String = Application.StartupPath
@@ -184,11 +172,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         Dim str As String = Application.StartupPath
@@ -215,11 +199,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         Dim str As String = Application.StartupPath
@@ -248,11 +228,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         Dim str As String = Application.StartupPath
@@ -280,11 +256,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         Dim str As String = Application.StartupPath
@@ -311,11 +283,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         Dim str As String = Application.StartupPath
@@ -342,11 +310,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         Dim str As String = Application.StartupPath
@@ -373,11 +337,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         Dim str As String = Application.StartupPath
@@ -407,11 +367,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         Dim str As String = Application.StartupPath
@@ -447,11 +403,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         cmdToExecute.CommandText = "select LastPurchasePrice from items where(id = @id);"
@@ -478,11 +430,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         cmdToExecute.CommandText = "select blabeltop from items where(id = @id);"
@@ -508,11 +456,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         cmdToExecute.CommandText = "select beginningPrice from items where(id = @id);"
@@ -546,11 +490,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         cmdToExecute.CommandText = "select * from items where(id = @id);"
@@ -580,11 +520,7 @@ select @profit as '0', @totalpurchase as '1', @totalsales as '2',  @beginninginv
         Dim Conne As New SqlConnection
         Conne.ConnectionString = Class_center.ActiveDBConnection
         Conne.Close()
-        Do While Conne.State = 0
-            Conne.Open()
-
-
-        Loop
+        Conne.Open()
         cmdToExecute.Connection = Conne
         cmdToExecute.CommandType = CommandType.Text
         cmdToExecute.CommandText = "select * from items where(id = @id);"

@@ -14,11 +14,9 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        ' The connection is closed first so the loop always runs at least once. A failed Open is
-        ' passed on to the caller. Every method in this class opens its connection this way.
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        ' A failed Open is passed on to the caller. Every method in this class opens its connection
+        ' this way.
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Cmd.CommandText = "select * from items where(id = @id);"
@@ -50,9 +48,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Cmd.CommandText = "SELECT top 1 [price] FROM [invoice_details]  where [vtype] = 2 And itemid = @itemid and deleted=0 order by invoiceID"
@@ -80,9 +76,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Cmd.CommandText = "SELECT top 1 [price] FROM [invoice_details]  where [vtype] = 1 And itemid = @itemid  and deleted=0  order by invoiceID"
@@ -110,9 +104,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Cmd.CommandText = "select LastSalesPrice from items where(id = @id);"
@@ -140,9 +132,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -170,9 +160,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -202,9 +190,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -234,9 +220,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -265,9 +249,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -298,9 +280,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -331,9 +311,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Dim startupPath As String = Application.StartupPath
@@ -367,9 +345,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Dim startupPath As String = Application.StartupPath
@@ -403,9 +379,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Cmd.CommandText = "SELECT [id] from [Invoice_header] where  [invno] = @invno and [deleted] = 0"
@@ -432,9 +406,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Cmd.CommandText = "SELECT [invno] from [Invoice_header] where  [id] = @invid and [deleted] = 0"
@@ -461,9 +433,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Cmd.CommandText = "SELECT  [invoiceid] FROM [invoice_details]  where imei01 = @imei and deleted = 0 and vtype = 2"
@@ -490,9 +460,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -538,9 +506,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -564,9 +530,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -587,9 +551,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -611,9 +573,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 
@@ -642,9 +602,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
 

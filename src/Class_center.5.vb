@@ -546,9 +546,7 @@ Partial Public Class Class_center
         Dim _conn2 As New SqlConnection()
         _conn2.ConnectionString = ActiveDBConnection()
         _conn2.Close()
-        While _conn2.State = System.Data.ConnectionState.Closed
-            _conn2.Open()
-        End While
+        _conn2.Open()
         With _command
             .Connection = _conn2
             .CommandType = CommandType.Text
@@ -580,9 +578,7 @@ Partial Public Class Class_center
         Dim _conn2 As New SqlConnection()
         _conn2.ConnectionString = ActiveDBConnection()
         _conn2.Close()
-        While _conn2.State = System.Data.ConnectionState.Closed
-            _conn2.Open()
-        End While
+        _conn2.Open()
         With _command
             .Connection = _conn2
             .CommandType = CommandType.Text
@@ -607,9 +603,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         With _command
             .Connection = _conn22
             .CommandType = CommandType.Text

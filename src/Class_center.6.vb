@@ -277,9 +277,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Cmd.CommandText = "select id, storeName from stores order by id"
@@ -731,9 +729,7 @@ Partial Public Class Class_center
         Dim cn As New SqlConnection
         cn.ConnectionString = ActiveDBConnection()
         cn.Close()
-        Do While cn.State = ConnectionState.Closed
-            cn.Open()
-        Loop
+        cn.Open()
         Cmd.Connection = cn
         Cmd.CommandType = CommandType.Text
         Cmd.CommandText = _commandtext

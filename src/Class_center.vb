@@ -20,9 +20,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -66,9 +64,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -110,9 +106,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -145,9 +139,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -180,9 +172,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -223,9 +213,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -277,9 +265,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -307,9 +293,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -337,9 +321,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -375,9 +357,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -417,9 +397,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -447,9 +425,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -512,9 +488,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -552,9 +526,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -583,9 +555,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -614,9 +584,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -646,9 +614,7 @@ Partial Public Class Class_center
         _conn2.ConnectionString = ActiveDBConnection()
         _conn2.Close()
 
-        While _conn2.State = System.Data.ConnectionState.Closed
-            _conn2.Open()
-        End While
+        _conn2.Open()
 
         Try
         With _command
@@ -701,9 +667,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -733,9 +697,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -772,9 +734,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -813,9 +773,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22
@@ -843,9 +801,7 @@ Partial Public Class Class_center
         _conn2.ConnectionString = ActiveDBConnection()
         _conn2.Close()
 
-        While _conn2.State = System.Data.ConnectionState.Closed
-            _conn2.Open()
-        End While
+        _conn2.Open()
         With _command
             .Connection = _conn2
             .CommandType = CommandType.Text
@@ -886,9 +842,7 @@ Partial Public Class Class_center
         Dim _conn22 As New SqlConnection()
         _conn22.ConnectionString = ActiveDBConnection()
         _conn22.Close()
-        While _conn22.State = System.Data.ConnectionState.Closed
-            _conn22.Open()
-        End While
+        _conn22.Open()
         Try
         With _command
             .Connection = _conn22

@@ -185,14 +185,10 @@ Public Class Class_initial_accounts
         ' Class_center.ActiveDBConnection supplies the connection string, and whichever database
         ' it names receives the rows.
         clsConn.ConnectionString = Class_center.ActiveDBConnection
-        ' A newly created SqlConnection is already closed, so this call changes nothing. It leaves
-        ' the state Closed, which is what lets the loop below run at least once.
+        ' A newly created SqlConnection is already closed, so this call changes nothing.
         clsConn.Close()
-        ' Open is called until the state is no longer Closed. An exception from Open is passed
-        ' on to the caller, so a failed open ends the loop instead of repeating it.
-        While clsConn.State = ConnectionState.Closed
-            clsConn.Open()
-        End While
+        ' An exception from Open is passed on to the caller.
+        clsConn.Open()
 
 
         Dim sql As String = ""
@@ -207,7 +203,7 @@ Public Class Class_initial_accounts
               "insert into langs (id, text, isactive, rtl) values(5,'France',0,0) " &
               "insert into langs (id, text, isactive, rtl) values(6,'Indian',0,0) " &
               "insert into langs (id, text, isactive, rtl) values(7,'Chinese',0,0) "
-        ' The command reuses the connection opened by the loop above, and ExecuteNonQuery needs it
+        ' The command reuses the connection opened above, and ExecuteNonQuery needs it
         ' to be open at this point.
         qq.Connection = clsConn
         qq.CommandText = sql

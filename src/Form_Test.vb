@@ -161,8 +161,7 @@ Public Class Form_Test
 
     Private Sub Bt_post_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_post.Click
         ' Each of these texts is read with Val for the comparison, so an empty field counts as
-        ' zero. And does not short-circuit, so all seven are converted even when an earlier
-        ' one fails.
+        ' zero.
         If Val(Tx_MainWeight.Text) > 0 And Val(Tx_SampleWeight.Text) > 0 And Tx_Customer.Text.Length > 0 And Val(Tx_pakatno.Text) > 0 And Val(Tx_Date_day.Text) > 0 And Val(Tx_Date_month.Text) > 0 And Val(Tx_Date_year.Text) > 0 Then
             If tx_customer_id.Text.Length = 0 Then
                 Tx_Customer_KeyPress(Tx_Customer, New KeyPressEventArgs(Chr(13)))

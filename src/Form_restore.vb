@@ -39,14 +39,12 @@ Public Class Form_restore
 
             mconn.Close()
             ' Opens the connection; on failure shows the error text in the label and stops.
-            While mconn.State = ConnectionState.Closed
-                Try
-                    mconn.Open()
-                Catch ex As Exception
-                    Label_message.Text = Err.Description
-                    Exit Sub
-                End Try
-            End While
+            Try
+                mconn.Open()
+            Catch ex As Exception
+                Label_message.Text = Err.Description
+                Exit Sub
+            End Try
             Label_message.Text = "..."
             mcomd.Connection = mconn
             mcomd.CommandType = Data.CommandType.Text
