@@ -321,9 +321,10 @@ Public Class ReportTests
     <Fact>
     Public Sub A_gold_sample_s_packet_print_reaches_the_print_dialog()
         TestDb.NewBook()
-        Dim shown As New List(Of String)
+        Dim shown As New List(Of String), reports As New List(Of String)
         Using d As New Dialogs(Sub(dlg)
                                    shown.Add(dlg.Text)
+                                   reports.Add(ReportText(talvovio.My.MyProject.Forms.Form_print_pakat.ReportViewer1))
                                    dlg.Close()
                                End Sub), f As New Form_Test()
             f.Show()
@@ -333,32 +334,9 @@ Public Class ReportTests
             f.Tx_MainWeight.Text = "12.5"
             f.Tx_SampleWeight.Text = "0.4"
             f.Bt_post.PerformClick()
-            Click(f.DataGridView1, f.print_column, 0)
-            Dim until As Date = Now.AddSeconds(5)
-            While shown.Count = 0 AndAlso Now < until
-                Application.DoEvents()
-            End While
-        End Using
-        Assert.Equal({"Print"}, shown)
-    End Sub
-
-    <Fact>
-    Public Sub A_gold_sample_printed_twice_from_the_list_asks_each_time_and_shows_its_Shamsi_date()
-        TestDb.NewBook()
-        Dim shown As New List(Of String)
-        Using d As New Dialogs(Sub(dlg)
-                                   shown.Add(ReportText(talvovio.My.MyProject.Forms.Form_print_pakat.ReportViewer1))
-                                   dlg.Close()
-                               End Sub), f As New Form_Test()
-            f.Show()
-            f.Bt_new.PerformClick()
-            f.Tx_Customer.Text = "Cash Customer"
-            f.tx_customer_id.Text = "72001"
-            f.Tx_MainWeight.Text = "12.5"
-            f.Tx_SampleWeight.Text = "0.4"
-            f.Bt_post.PerformClick()
-            f.TabControl1.SelectedTab = f.TabPage2
+            ' Printed once as saved, then again after the list tab has shown the date: each print asks again.
             For n As Integer = 1 To 2
+                If n = 2 Then f.TabControl1.SelectedTab = f.TabPage2
                 Click(f.DataGridView1, f.print_column, 0)
                 Dim until As Date = Now.AddSeconds(5)
                 While shown.Count < n AndAlso Now < until
@@ -366,9 +344,9 @@ Public Class ReportTests
                 End While
             Next
         End Using
+        Assert.Equal({"Print", "Print"}, shown)
         Dim p As New Globalization.PersianCalendar()
         Dim fdate As String = (p.GetYear(Now) Mod 100).ToString("00") & "/" & p.GetMonth(Now).ToString("00") & "/" & p.GetDayOfMonth(Now).ToString("00")
-        Assert.Equal(2, shown.Count)
-        Assert.All(shown, Sub(t) Assert.Contains("FDate_Parameter = " & fdate, t))
+        Assert.All(reports, Sub(r) Assert.Contains("FDate_Parameter = " & fdate, r))
     End Sub
 End Class
