@@ -182,6 +182,7 @@ Public Class Form_Start
                 MsgBox("Data Structures have been updated to the latest version")
                 MsgBox("iGreen Will be closed now, Please run it again")
                 Application.Exit()
+                Exit Sub
             End If
         End If
 
