@@ -44,7 +44,7 @@ Public Class Form_Start
                 If File.Exists(NB) Then File.Delete(NB)
                 File.Copy(NS, NB)
                 If File.Exists(NB) Then
-                    Process.Start(NB)
+                    Process.Start(NB).WaitForExit()
                     File.Delete(NB)
                 End If
             End If
