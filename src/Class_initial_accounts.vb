@@ -24,8 +24,8 @@ Public Class Class_initial_accounts
         ' no account has id 0. Level 1 accounts have two-digit ids and point to a group. Level 2
         ' accounts have five-digit ids and point to a level 1 account. For example, Petty Cash is
         ' 10000, its parent is 10 (Cash, level 1), and the parent of 10 is 1 (Assets, level 0).
-        ' For the groups, acctype equals the id, and most lower rows carry the acctype of the
-        ' group they sit under, as Cash carries 1 from Assets. The rows need not be in tree order.
+        ' For the groups, acctype equals the id, and every lower row carries the acctype of the
+        ' group it sits under, as Cash carries 1 from Assets. The rows need not be in tree order.
         ' The 17100 to 17600 rows come before their parent 17, and Cash on Hand 10100 comes after
         ' the liabilities. Since nothing in the table checks parents, moving these lines around
         ' does not change what the insert accepts.
@@ -128,14 +128,14 @@ Public Class Class_initial_accounts
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Legal and Professional Expense', 76, 6,1,6) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Licenses Expense', 77, 6,1,6) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Loss on NSF Checks', 78, 6,1,6) " &
-        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Maintenance Expense', 70, 7,1,7) " &
-        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Meals and Entertainment Exp', 71, 7,1,7) " &
-        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Office Expense', 72, 7,1,7) " &
+        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Maintenance Expense', 80, 7,1,7) " &
+        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Meals and Entertainment Exp', 81, 7,1,7) " &
+        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Office Expense', 82, 7,1,7) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Cleaning Expense', 72000, 72,2,6) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Mid-day Meals of Stuffs', 71000, 71,2,6) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Elevator monthly expense', 70000, 70,2,6) " &
-        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Other Taxes', 73, 7,1,7) " &
-        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Payroll Tax EXP', 74, 7,1,7) " &
+        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Other Taxes', 83, 7,1,7) " &
+        " insert into accounts (accname, id ,parent, acclevel, acctype) values('Payroll Tax EXP', 84, 7,1,7) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Fixed Assets', 15, 1,1,1) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Furniture and Fixtures', 15000, 15,2,1) " &
         " insert into accounts (accname, id ,parent, acclevel, acctype) values('Equipment', 15100, 15,2,1) " &

@@ -34,6 +34,8 @@ Public Class StartTests
         End Using
         Assert.True(Class_center.CheckDB_Exists(Class_center.ActiveDataBase()))
         Assert.True(CInt(TestDb.Scalar("select count(*) from accounts")) > 50)
+        ' Each seeded account has an id of its own.
+        Assert.Equal(0, CInt(TestDb.Scalar("select count(*) - count(distinct id) from accounts")))
     End Sub
 
     ' First start, as Form_Start does it with no settings.xml and an empty sq.txt: the default server is written
