@@ -789,11 +789,11 @@ Public Class Class_alters
 
         _tablename = "setting01"
 
-        ' ID is NOT NULL with no default, which the server accepts only while setting01 has no
-        ' rows. With rows present, the whole statement fails, including every other column it
-        ' lists. suf_slabel gives neither NULL nor NOT NULL, so its nullability follows the
-        ' session's ANSI null default setting.
-        comm1.CommandText = "ALTER TABLE [" + _tablename + "] ADD  [ID] int Not NULL, [userID] int NULL,[Active] bit NULL, Pre_sLabel nchar(2) NULL," _
+        ' ID is NOT NULL, so it takes the default 1, which the server needs once setting01 has
+        ' rows and which fills those rows with 1, the ID that readers of setting01 look for.
+        ' suf_slabel gives neither NULL nor NOT NULL, so its nullability follows the session's
+        ' ANSI null default setting.
+        comm1.CommandText = "ALTER TABLE [" + _tablename + "] ADD  [ID] int Not NULL default 1, [userID] int NULL,[Active] bit NULL, Pre_sLabel nchar(2) NULL," _
             + "[0_slabel] nchar(1) NULL," _
             + "	[1_slabel] nchar(1) NULL," _
             + "	[2_slabel] nchar(1) NULL," _

@@ -122,6 +122,19 @@ Public Class StartTests
         End Using
     End Sub
 
+    ' An older company whose setting01 holds a row but not yet the ID and label columns: the upgrade adds them, and the
+    ' row becomes the settings row ID 1 that the readers of setting01 look for.
+    <Fact>
+    Public Sub Upgrade_adds_the_ID_and_label_columns_to_a_setting01_that_holds_a_row()
+        TestDb.NewBook()
+        TestDb.Scalar("drop table setting01")
+        TestDb.Scalar("create table setting01 ([print_size_invoice] int NULL)")
+        TestDb.Scalar("insert into setting01 (print_size_invoice) values (2)")
+        Class_alters.Update_tables()
+        Assert.Equal(2, CInt(TestDb.Scalar("select print_size_invoice from setting01 where ID = 1")))
+        Assert.Equal(0, CInt(TestDb.Scalar("select count([0_slabel]) from setting01")))
+    End Sub
+
     ' A second company, and switching between the two with Form_selectBook; a book whose database is missing is
     ' refused there, and connecting to a missing database fails with SQL Server's login error 4060.
     <Fact>
