@@ -118,7 +118,7 @@ Partial Public Class Form_qutation
     ''' Each digit is shifted by 1728, so '0' (code 48) becomes code 1776. Other characters pass
     ''' through unchanged.
     ''' </summary>
-    Function FarsiNumber(str As String) As Integer
+    Function FarsiNumber(str As String) As String
 
         Dim s As String = ""
         Dim c As Char()
