@@ -3,8 +3,8 @@ Partial Public Class Form_qutation
 
     Private Sub TX_search_voucher_ID_TextChanged(sender As Object, e As EventArgs) Handles TX_search_voucher_ID.TextChanged
 
-        ' Empty or zero text removes the filter and shows the whole list.
-        If TX_search_voucher_ID.Text.Trim = "" OrElse TX_search_voucher_ID.Text = 0 Or IsDBNull(TX_search_voucher_ID.Text) Then
+        ' Empty, non-numeric or zero text removes the filter and shows the whole list.
+        If TX_search_voucher_ID.Text.Trim = "" OrElse Not IsNumeric(TX_search_voucher_ID.Text) OrElse TX_search_voucher_ID.Text = 0 Or IsDBNull(TX_search_voucher_ID.Text) Then
             InvoiceheaderBindingSource.Filter = ""
             Exit Sub
         End If
