@@ -224,7 +224,7 @@ Partial Public Class Form_qutation
         ' PostNewInvoice returns False, the old header is already gone and the old rows and
         ' voucher stay in place.
         Class_invoices.DeleteInvoice_header(Integer.Parse(tx_voucherNo.Text), 3, 0)
-        If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), tx_customer_name.Text, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 3, DateTimePicker1.Value, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "", Decimal.Parse(tx_taxAmount.Text), AmountOrZero(Tx_extra.Text), AmountOrZero(tx_discount.Text), "", 0, 0, 0, "", "", 0, 0, "", "", "", 0, 0) Then
+        If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), tx_customer_name.Text, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 3, DateTimePicker1.Value, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Val(tx_salesperson_id.Text), "", "", Decimal.Parse(tx_taxAmount.Text), AmountOrZero(Tx_extra.Text), AmountOrZero(tx_discount.Text), "", 0, 0, 0, "", "", 0, 0, "", "", "", 0, 0) Then
             Class_invoices.DeleteInvoice_rows(tx_voucherNo.Text, 3)
 
             'Save details
