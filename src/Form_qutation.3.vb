@@ -93,11 +93,12 @@ Partial Public Class Form_qutation
     ''' <summary>
     ''' Rebuilds one invoice from the form: it deletes and re-posts the header, then the item lines,
     ''' then the ledger voucher. Integer.Parse and Decimal.Parse throw on empty or non-numeric
-    ''' voucher, buyer, salesperson, tax, extra or discount text.
+    ''' voucher, buyer, tax, extra or discount text; an empty or non-numeric salesperson, which the
+    ''' re-post loop never fills in, is saved as 0.
     ''' </summary>
     Sub saveinvoiceAuto()
         Class_invoices.DeleteInvoice_header(Integer.Parse(tx_voucherNo.Text), 3, 0)
-        If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), tx_customer_name.Text, Class_center.CurrencySymbol2id(CType(ComboBox1.SelectedItem, String)), 2, DateTimePicker1.Value, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "", Decimal.Parse(tx_taxAmount.Text), Decimal.Parse(Tx_extra.Text), Decimal.Parse(tx_discount.Text), "", 0, 0, 0, "", "", 0, 0, "", "", "", 0, 0) Then
+        If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), tx_customer_name.Text, Class_center.CurrencySymbol2id(CType(ComboBox1.SelectedItem, String)), 2, DateTimePicker1.Value, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Val(tx_salesperson_id.Text), "", "", Decimal.Parse(tx_taxAmount.Text), Decimal.Parse(Tx_extra.Text), Decimal.Parse(tx_discount.Text), "", 0, 0, 0, "", "", 0, 0, "", "", "", 0, 0) Then
             ' Old item lines are removed only after the new header posts, so a failed header post
             ' leaves the previous lines in place.
             Class_invoices.DeleteInvoice_rows(CInt(tx_voucherNo.Text), 3)
