@@ -346,7 +346,7 @@ Partial Public Class Form_sales
         DataGridView1.Focus()
     End Sub
 
-    Public Function FarsiNumber(ByVal str As String) As Integer
+    Public Function FarsiNumber(ByVal str As String) As String
         Dim sFarsiNum As String = ""
         Dim chars() As Char = str.ToCharArray
         For Each c As Char In chars
