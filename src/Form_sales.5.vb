@@ -145,11 +145,11 @@ Partial Public Class Form_sales
 
 
             ' saveinvoiceAuto reads everything from the form controls, so each field it uses must
-            ' be set for row i before it is called. The salesperson id is not set here and keeps
-            ' whatever value it already held.
+            ' be set for row i before it is called.
             tx_voucherNo.Text = DataGridView2.Rows(i).Cells(Id_Column_invoice_lists.Name).Value
 
             tx_buyerID.Text = DataGridView2.Rows(i).Cells(ClientID_Column_invoice_lists.Name).Value
+            tx_salesperson_id.Text = DataGridView2.Rows(i).Cells(SalesPersonID_Column_invoice_lists.Name).Value
 
             tx_comments.Text = DataGridView2.Rows(i).Cells(Description_Column_invoice_lists.Name).Value.ToString()
 
