@@ -180,7 +180,7 @@ Partial Public Class Form_sales
             BT_Print.Enabled = False
 
             Call calculate_total()
-            tx_discount.Text = tx_taxAmount.Text
+            tx_discount.Text = Class_center.invID2DiscountAmount(tx_voucherNo.Text)
 
             Call calculate_total()
 
