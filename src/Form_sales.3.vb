@@ -65,6 +65,7 @@ Partial Public Class Form_sales
 
                 tx_voucherNo.Text = DataGridView2.Rows(e.RowIndex).Cells(Me.Id_Column_invoice_lists.Name).Value
                 tx_buyerID.Text = DataGridView2.Rows(e.RowIndex).Cells(Me.ClientID_Column_invoice_lists.Name).Value
+                tx_salesperson_id.Text = DataGridView2.Rows(e.RowIndex).Cells(Me.SalesPersonID_Column_invoice_lists.Name).Value
 
                 tx_comments.Text = DataGridView2.Rows(e.RowIndex).Cells(Me.Description_Column_invoice_lists.Name).Value.ToString
                 Dim fdate As String = DataGridView2.Rows(e.RowIndex).Cells(Me.Fdate_Column_invoice_lists.Name).Value.ToString
