@@ -65,6 +65,7 @@ Partial Public Class Form_sales
 
                 tx_voucherNo.Text = DataGridView2.Rows(e.RowIndex).Cells(Me.Id_Column_invoice_lists.Name).Value
                 tx_buyerID.Text = DataGridView2.Rows(e.RowIndex).Cells(Me.ClientID_Column_invoice_lists.Name).Value
+                tx_salesperson_id.Text = DataGridView2.Rows(e.RowIndex).Cells(Me.SalesPersonID_Column_invoice_lists.Name).Value
 
                 tx_comments.Text = DataGridView2.Rows(e.RowIndex).Cells(Me.Description_Column_invoice_lists.Name).Value.ToString
                 Dim fdate As String = DataGridView2.Rows(e.RowIndex).Cells(Me.Fdate_Column_invoice_lists.Name).Value.ToString
@@ -346,7 +347,7 @@ Partial Public Class Form_sales
         DataGridView1.Focus()
     End Sub
 
-    Public Function FarsiNumber(ByVal str As String) As Integer
+    Public Function FarsiNumber(ByVal str As String) As String
         Dim sFarsiNum As String = ""
         Dim chars() As Char = str.ToCharArray
         For Each c As Char In chars
