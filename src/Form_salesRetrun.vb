@@ -185,7 +185,7 @@ Partial Public Class Form_salesRetrun
         Me.CheckBox1.Checked = True
         Me.DataGridView1.CurrentCell = Me.DataGridView1.Rows(Me.DataGridView1.Rows.Count - 1).Cells(Me.ItemID_Column.Index)
     End Sub
-    Public Function FarsiNumber(ByVal str As String) As Integer
+    Public Function FarsiNumber(ByVal str As String) As String
 
         Dim intIndex As Integer
         Dim FaNumber As String = ""
