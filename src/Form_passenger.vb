@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+
 Public Class Form_passenger
     Private Sub Form_passenger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The connection is closed first because its ConnectionString cannot be changed while it
@@ -59,6 +61,18 @@ Public Class Form_passenger
             'UPDATE
             If Button_save.Text = "UPDATE" Then
                 UpdatePassenger(tx_ID.Text, tx_lname.Text, tx_fname.Text, DateTimePicker2.Value, tx_passportID.Text, tx_profession.Text, tx_father.Text, tx_nationality.Text, sex, tx_passportno.Text)
+                ' The passport row is rewritten as Addpassport writes it, the country going in as place and country.
+                Dim _conn22 As New SqlConnection(ActiveDBConnection())
+                _conn22.Open()
+                Dim _command As New SqlCommand("update passports set serialno = @serialno, issue = @issue, expire = @expire, place = @place, country = @country where id = @id", _conn22)
+                _command.Parameters.AddWithValue("@serialno", tx_passportno.Text)
+                _command.Parameters.AddWithValue("@issue", DateTimePicker_passport_issue_date.Value.Date)
+                _command.Parameters.AddWithValue("@expire", DateTimePicker_passport_Expire_date.Value.Date)
+                _command.Parameters.AddWithValue("@place", ComboBox_psport_issue_country.Text)
+                _command.Parameters.AddWithValue("@country", ComboBox_psport_issue_country.Text)
+                _command.Parameters.AddWithValue("@id", CInt(tx_passportID.Text))
+                _command.ExecuteNonQuery()
+                _conn22.Close()
                 MsgBox("PASSENGER ID: " & tx_ID.Text.ToString & "has been updated")
             End If
             'RELOAD
@@ -106,6 +120,18 @@ Public Class Form_passenger
         tx_profession.Text = DataGridView1.Rows(e.RowIndex).Cells(Profession_Column.Name).Value
         DateTimePicker2.Value = DataGridView1.Rows(e.RowIndex).Cells(Dob_Column.Name).Value
         tx_passportno.Text = DataGridView1.Rows(e.RowIndex).Cells(passportno_column.Name).Value
+        ' The passport's dates and country are in its own row of passports.
+        Dim _conn22 As New SqlConnection(ActiveDBConnection())
+        _conn22.Open()
+        Dim _command As New SqlCommand("select issue, expire, country from passports where id = @id", _conn22)
+        _command.Parameters.AddWithValue("@id", CInt(tx_passportID.Text))
+        Dim _reader As SqlDataReader = _command.ExecuteReader()
+        If _reader.Read() Then
+            DateTimePicker_passport_issue_date.Value = _reader("issue")
+            DateTimePicker_passport_Expire_date.Value = _reader("expire")
+            ComboBox_psport_issue_country.Text = _reader("country").ToString
+        End If
+        _conn22.Close()
         ' Sex values other than 1 or 2 leave both radio buttons as they were.
         If DataGridView1.Rows(e.RowIndex).Cells(Sex_Column.Name).Value = 1 Then
             Radio_male.Checked = True
