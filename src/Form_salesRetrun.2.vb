@@ -134,7 +134,9 @@ Partial Public Class Form_salesRetrun
             Dim dtlsDebit As String = ""
             Dim dtlsCredit As String = ""
             If Not Class_vouchers.insertvouchersHeader(tx_voucherNo.Text, Integer.Parse(tx_voucherNo.Text), tx_invoiceno.Text, False, DateTimePicker1.Value.Date, Now.Date, user_Id, tx_comments.Text, invoice_type, 1, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 1, "", 0, 0, 0, 0, 0, 0, 0, 0, 0) Then
-
+                MsgBox("Voucher no:" & tx_voucherNo.Text & " has not been posted !!!")
+                BT_post.Enabled = True
+                Exit Sub
             Else
 
                 Class_vouchers.insertvouchersdetails(tx_voucherNo.Text, 1, 52, "Sales Return", tx_comments.Text, Tx_Total.Text, 0, 1, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value.Date, user_Id, "", invoice_type, Tx_Total.Text, 0)
