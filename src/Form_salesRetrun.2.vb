@@ -52,7 +52,7 @@ Partial Public Class Form_salesRetrun
         Class_invoices.DeleteInvoice_header(Integer.Parse(tx_voucherNo.Text), Class_vouchers.VoucherType_SalesReturn, 0)
         ' The old rows and serials are cleared only after the new header posts, so a failed header
         ' post leaves the earlier rows in place.
-        If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), "", Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), invoice_type, DateTimePicker1.Value, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "", Decimal.Parse(tx_taxAmount.Text), Decimal.Parse(Tx_extra.Text), Decimal.Parse(tx_discount.Text), Tx_purchaseOrderNo.Text, tx_cash_payment.Text, tx_cheque_payment.Text, tx_ATM_payment.Text, "", "", 0, 0, "", "", "", 0, 0) Then
+        If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), "", Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), invoice_type, DateTimePicker1.Value, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Val(tx_salesperson_id.Text), "", "", Decimal.Parse(tx_taxAmount.Text), Decimal.Parse(Tx_extra.Text), Decimal.Parse(tx_discount.Text), Tx_purchaseOrderNo.Text, tx_cash_payment.Text, tx_cheque_payment.Text, tx_ATM_payment.Text, "", "", 0, 0, "", "", "", 0, 0) Then
             Class_invoices.DeleteInvoice_rows(tx_voucherNo.Text, Class_vouchers.VoucherType_SalesReturn)
             ' Serials of this return are stored under the key "SRTRN-" plus the trimmed voucher
             ' number, e.g. "SRTRN-15".
