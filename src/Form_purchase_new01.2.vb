@@ -213,11 +213,15 @@ Partial Public Class Form_purchase_new01
                 Else
                     rowpurchaseID = PurchaseIDtopurID(tx_voucherNo.Text)
                 End If
-                ' Detail lines are written only if the voucher header insert succeeds.
+                ' Detail lines and payments are written only if the voucher header insert succeeds.
                 If insertvouchersHeader(tx_voucherNo.Text, tx_voucherNo.Text, tx_invoiceno.Text, False, DateTimePicker1.Value, Today, userid, tx_comments.Text, VoucherType_purchase, 1, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 1, Tx_purchaseOrderNo.Text, 0, 0, rowpurchaseID, 0, 0, 0, 0, 0, 0) Then
 
                     insertvouchersdetails(tx_voucherNo.Text, 1, 52, "Purchase", tx_comments.Text, Tx_Total.Text, 0, 1, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value, userid, "", VoucherType_purchase, Tx_Total.Text, 0)
                     insertvouchersdetails(tx_voucherNo.Text, 2, tx_buyerID.Text, ComboBox_buyers.Text.Trim, tx_comments.Text, 0, Tx_Total.Text, 1, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 0, ComboBox1.SelectedItem, tx_voucherNo.Text, DateTimePicker1.Value, userid, "", VoucherType_purchase, 0, Tx_Total.Text)
+                Else
+                    MsgBox("Voucher no:" & tx_voucherNo.Text & " has not been posted !!!")
+                    BT_post.Enabled = True
+                    Exit Sub
                 End If
 
                 ' Each payment method posts its own pair, debiting the buyer account and crediting

@@ -435,6 +435,10 @@ Partial Public Class Form_sales
                     post_payment(tx_CashID.Text, Tx_AmountCash.Text, "Cash", userid)
                     post_payment(Tx_bank_account_debit_cheque.Text, Tx_AmountPaidCheque.Text, "Cheque", userid)
                     post_payment(Tx_bank_account_debit_pos.Text, Tx_ATMAmount.Text, "Card", userid)
+                Else
+                    MsgBox("Voucher no:" & tx_voucherNo.Text & " has not been posted !!!")
+                    BT_post.Enabled = True
+                    Exit Sub
                 End If
 
                 MsgBox("Invoice has been saved")
