@@ -62,17 +62,10 @@ Public Class Form_passenger
             If Button_save.Text = "UPDATE" Then
                 UpdatePassenger(tx_ID.Text, tx_lname.Text, tx_fname.Text, DateTimePicker2.Value, tx_passportID.Text, tx_profession.Text, tx_father.Text, tx_nationality.Text, sex, tx_passportno.Text)
                 ' The passport row is rewritten as Addpassport writes it, the country going in as place and country.
-                Dim _conn22 As New SqlConnection(ActiveDBConnection())
-                _conn22.Open()
-                Dim _command As New SqlCommand("update passports set serialno = @serialno, issue = @issue, expire = @expire, place = @place, country = @country where id = @id", _conn22)
-                _command.Parameters.AddWithValue("@serialno", tx_passportno.Text)
-                _command.Parameters.AddWithValue("@issue", DateTimePicker_passport_issue_date.Value.Date)
-                _command.Parameters.AddWithValue("@expire", DateTimePicker_passport_Expire_date.Value.Date)
-                _command.Parameters.AddWithValue("@place", ComboBox_psport_issue_country.Text)
-                _command.Parameters.AddWithValue("@country", ComboBox_psport_issue_country.Text)
-                _command.Parameters.AddWithValue("@id", CInt(tx_passportID.Text))
-                _command.ExecuteNonQuery()
-                _conn22.Close()
+                execOnDB(ActiveDBConnection(), "update passports set serialno = @serialno, issue = @issue, expire = @expire, place = @place, country = @country where id = @id",
+                    New SqlParameter("@serialno", tx_passportno.Text), New SqlParameter("@issue", DateTimePicker_passport_issue_date.Value.Date),
+                    New SqlParameter("@expire", DateTimePicker_passport_Expire_date.Value.Date), New SqlParameter("@place", ComboBox_psport_issue_country.Text),
+                    New SqlParameter("@country", ComboBox_psport_issue_country.Text), New SqlParameter("@id", CInt(tx_passportID.Text)))
                 MsgBox("PASSENGER ID: " & tx_ID.Text.ToString & "has been updated")
             End If
             'RELOAD
