@@ -269,30 +269,24 @@ Public Class StartTests
         Assert.Equal("-----", f.rTx_user.Text)
     End Sub
 
-    ' Invoice Settings saved in a new company, whose profile has no SMTP port yet: the port keeps the form's 25.
+    ' Invoice Settings saved in a new company, whose profile has no SMTP port yet: the port keeps the form's 25. With an
+    ' empty VAT rate the form says what to fix and saves none of the settings.
     <Fact>
     Public Sub Invoice_settings_save_in_a_new_company_keeps_the_default_smtp_port()
         TestDb.NewBook()
         Using d As New Dialogs(), f As New Form_invoice_header()
             f.Show()
-            f.Button2.PerformClick()
-            Assert.Contains("Setting of invoices for prints have been adjusted", d.Texts)
-        End Using
-        Assert.Equal(25, CInt(TestDb.Scalar("select port from profiles where isActive = 1")))
-    End Sub
-
-    ' Invoice Settings with an empty VAT rate: the form says what to fix and saves none of the settings.
-    <Fact>
-    Public Sub Invoice_settings_with_an_empty_vat_rate_save_nothing()
-        TestDb.NewBook()
-        Using d As New Dialogs(), f As New Form_invoice_header()
-            f.Show()
+            Dim vat As String = f.TextBox_sales_VAT_Amount.Text
             f.TextBox_sales_VATNo.Text = "VAT-778"
             f.TextBox_sales_VAT_Amount.Text = ""
             f.Button2.PerformClick()
             Assert.Contains("Please enter a valid VAT rate and SMTP port.", d.Texts)
+            Assert.Equal(0, CInt(TestDb.Scalar("select count(*) from profiles where vatno = 'VAT-778'")))
+            f.TextBox_sales_VAT_Amount.Text = vat
+            f.Button2.PerformClick()
+            Assert.Contains("Setting of invoices for prints have been adjusted", d.Texts)
         End Using
-        Assert.Equal(0, CInt(TestDb.Scalar("select count(*) from profiles where vatno = 'VAT-778'")))
+        Assert.Equal(25, CInt(TestDb.Scalar("select port from profiles where isActive = 1")))
     End Sub
 
     ' The saved invoice options reach the forms that read them from Form_invoice_header's boxes once the main window

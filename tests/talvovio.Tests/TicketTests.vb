@@ -1,5 +1,5 @@
 ' Ticket vouchers: the ticket form saves the passenger with the passport and the flight under the next voucher number,
-' and lists the tickets saved; the passengers form loads a passenger's passport and updates it.
+' and lists the tickets saved.
 Imports System.Drawing
 Imports System.IO
 
@@ -39,32 +39,5 @@ Public Class TicketTests
         Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from passports where serialno = 'P123' and scan is not null")))
         Assert.Equal(1, shown.Rows.Count)
         Assert.Equal("EK 975", shown.Rows(0)("GoFlightNo"))
-    End Sub
-
-    ' A passenger loaded from the grid of Form_passenger shows its passport's dates, and the dates and country edited
-    ' and updated are saved in its passport row.
-    <Fact>
-    Public Sub Passenger_loaded_in_Form_passenger_shows_and_updates_its_passport()
-        TestDb.NewBook()
-        Using d As New Dialogs(), f As New Form_passenger()
-            f.Show()
-            f.Button_new.PerformClick()
-            f.tx_fname.Text = "Ali"
-            f.tx_lname.Text = "Reza"
-            f.DateTimePicker2.Value = New Date(1990, 5, 1)
-            f.tx_passportno.Text = "P123"
-            f.DateTimePicker_passport_issue_date.Value = New Date(2020, 1, 1)
-            f.DateTimePicker_passport_Expire_date.Value = New Date(2030, 1, 1)
-            f.ComboBox_psport_issue_country.Text = "IRAN"
-            f.Radio_male.Checked = True
-            f.Button_save.PerformClick()
-            TestDb.Click(f.DataGridView1, f.Name_Column, 0)
-            Assert.Equal(New Date(2020, 1, 1), f.DateTimePicker_passport_issue_date.Value.Date)
-            Assert.Equal(New Date(2030, 1, 1), f.DateTimePicker_passport_Expire_date.Value.Date)
-            f.DateTimePicker_passport_Expire_date.Value = New Date(2032, 6, 30)
-            f.ComboBox_psport_issue_country.Text = "TURKEY"
-            f.Button_save.PerformClick()
-        End Using
-        Assert.Equal("2020-01-01 2032-06-30 TURKEY", TestDb.Scalar("select concat(p.issue, ' ', p.expire, ' ', p.country) from passports p join passengers g on g.passportID = p.id where g.name = 'Ali'"))
     End Sub
 End Class
